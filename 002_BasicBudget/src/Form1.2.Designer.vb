@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtRefuseValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblRefuse As System.Windows.Forms.Label
+    Friend WithEvents cmbElectricityPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblElectricitySub As System.Windows.Forms.Label
+    Friend WithEvents txtElectricityValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblElectricity As System.Windows.Forms.Label
+    Friend WithEvents cmbGasPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblGasSub As System.Windows.Forms.Label
+    Friend WithEvents txtGasValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblGas As System.Windows.Forms.Label
+    Friend WithEvents cmbHomePhonePP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblHomePhoneSub As System.Windows.Forms.Label
+    Friend WithEvents txtHomePhoneValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblHomePhone As System.Windows.Forms.Label
+    Friend WithEvents cmbMobilePhonePP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblMobilePhoneSub As System.Windows.Forms.Label
+    Friend WithEvents txtMobilePhoneValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblMobilePhone As System.Windows.Forms.Label
+    Friend WithEvents cmbMobilePhonePartnerPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblMobilePhonePartnerSub As System.Windows.Forms.Label
+    Friend WithEvents txtMobilePhonePartnerValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblMobilePhonePartner As System.Windows.Forms.Label
+    Friend WithEvents cmbBodyCorpPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblBodyCorpSub As System.Windows.Forms.Label
+    Friend WithEvents txtBodyCorpValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblBodyCorp As System.Windows.Forms.Label
+    Friend WithEvents cmbRenovationsPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblRenovationsSub As System.Windows.Forms.Label
+    Friend WithEvents txtRenovationsValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblRenovations As System.Windows.Forms.Label
+    Friend WithEvents cmbFurnitureOrAppliancesPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFurnitureOrAppliancesSub As System.Windows.Forms.Label
+    Friend WithEvents txtFurnitureOrAppliancesValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblFurnitureOrAppliances As System.Windows.Forms.Label
+    Friend WithEvents cmbInsurancePP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblInsuranceSub As System.Windows.Forms.Label
+    Friend WithEvents txtInsuranceValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblInsurance As System.Windows.Forms.Label
+    Friend WithEvents cmbGardenPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblGardenSub As System.Windows.Forms.Label
+    Friend WithEvents txtGardenValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblGarden As System.Windows.Forms.Label
+    Friend WithEvents btnSaveHomeData As System.Windows.Forms.Button
+    Friend WithEvents lblLastCaptureDate As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+End Class

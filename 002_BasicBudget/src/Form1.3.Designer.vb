@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtDentistValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblDentist As System.Windows.Forms.Label
+    Friend WithEvents cmbDocPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblDocSub As System.Windows.Forms.Label
+    Friend WithEvents txtDocValue As System.Windows.Forms.TextBox
+    Friend WithEvents cmbDentistPP As System.Windows.Forms.ComboBox
+    Friend WithEvents txtOptometristValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblOptometrist As System.Windows.Forms.Label
+    Friend WithEvents lblDentistSub As System.Windows.Forms.Label
+    Friend WithEvents cmbOptometristPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblOptometristSub As System.Windows.Forms.Label
+    Friend WithEvents lblSpecialistSub As System.Windows.Forms.Label
+    Friend WithEvents txtSpecialistValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblSpecialist As System.Windows.Forms.Label
+    Friend WithEvents cmbSpecialistPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPharmacySub As System.Windows.Forms.Label
+    Friend WithEvents txtPharmacyValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblPharmacy As System.Windows.Forms.Label
+    Friend WithEvents cmbPharmacyPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblHealthCustCatOneSub As System.Windows.Forms.Label
+    Friend WithEvents cmbHealthCustCatOnePP As System.Windows.Forms.ComboBox
+    Friend WithEvents txtHealthCustCatOneValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtHealthCustCatOneName As System.Windows.Forms.TextBox
+    Friend WithEvents lblHealthCustCatTwoSub As System.Windows.Forms.Label
+    Friend WithEvents cmbHealthCustCatTwoPP As System.Windows.Forms.ComboBox
+    Friend WithEvents txtHealthCustCatTwoValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtHealthCustCatTwoName As System.Windows.Forms.TextBox
+    Friend WithEvents lblHealthCaptureDate As System.Windows.Forms.Label
+    Friend WithEvents btnSaveHealthData As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents cmbSupermarketPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblSupermarketSub As System.Windows.Forms.Label
+    Friend WithEvents lblHeaderST As System.Windows.Forms.Label
+    Friend WithEvents lblHeaderPP As System.Windows.Forms.Label
+    Friend WithEvents lblHeaderValues As System.Windows.Forms.Label
+    Friend WithEvents txtSupermarketValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblSupermarket As System.Windows.Forms.Label
+    Friend WithEvents lblFoodCustOneSub As System.Windows.Forms.Label
+    Friend WithEvents cmbFoodCustOnePP As System.Windows.Forms.ComboBox
+    Friend WithEvents txtFoodCustOneValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtFoodCustNameOne As System.Windows.Forms.TextBox
+    Friend WithEvents txtFoodCustNameThree As System.Windows.Forms.TextBox
+    Friend WithEvents txtFoodCustNameTwo As System.Windows.Forms.TextBox
+    Friend WithEvents lblAlcoholSub As System.Windows.Forms.Label
+    Friend WithEvents txtAlcoholValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblAlcohol As System.Windows.Forms.Label
+End Class

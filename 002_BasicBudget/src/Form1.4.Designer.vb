@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbAlcoholPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblButcherSub As System.Windows.Forms.Label
+    Friend WithEvents txtButcherValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblButcher As System.Windows.Forms.Label
+    Friend WithEvents cmbButcherPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFruitVegetablesSub As System.Windows.Forms.Label
+    Friend WithEvents txtFruitVegetablesValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblFruitVegetables As System.Windows.Forms.Label
+    Friend WithEvents cmbFruitVegetablesPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFoodCaptureDate As System.Windows.Forms.Label
+    Friend WithEvents lblFoodCustThreeSub As System.Windows.Forms.Label
+    Friend WithEvents cmbFoodCustThreePP As System.Windows.Forms.ComboBox
+    Friend WithEvents txtFoodCustThreeValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblFoodCustTwoSub As System.Windows.Forms.Label
+    Friend WithEvents cmbFoodCustTwoPP As System.Windows.Forms.ComboBox
+    Friend WithEvents txtFoodCustTwoValue As System.Windows.Forms.TextBox
+    Friend WithEvents btnSaveFoodData As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents lblBooksSub As System.Windows.Forms.Label
+    Friend WithEvents txtBooksValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblBooksHeader As System.Windows.Forms.Label
+    Friend WithEvents cmbBooksPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblSubscriptionsSub As System.Windows.Forms.Label
+    Friend WithEvents txtSubscriptionsValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblSubscriptionsHeader As System.Windows.Forms.Label
+    Friend WithEvents cmbPetCarePP As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbSubscriptionsPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPetCareSub As System.Windows.Forms.Label
+    Friend WithEvents lblOtherSubHeader As System.Windows.Forms.Label
+    Friend WithEvents lblOtherPPHeader As System.Windows.Forms.Label
+    Friend WithEvents lblotherValueHeader As System.Windows.Forms.Label
+    Friend WithEvents txtPetCareValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblPetCareHeader As System.Windows.Forms.Label
+    Friend WithEvents txtOtherCustNameTwo As System.Windows.Forms.TextBox
+    Friend WithEvents lblDonationsSub As System.Windows.Forms.Label
+    Friend WithEvents txtDonationsValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblDonationsHeader As System.Windows.Forms.Label
+    Friend WithEvents cmbDonationsPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblGiftsSub As System.Windows.Forms.Label
+    Friend WithEvents txtGiftsValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblGiftsHeader As System.Windows.Forms.Label
+    Friend WithEvents cmbGiftsPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblOtherCustTwoSub As System.Windows.Forms.Label
+    Friend WithEvents cmbOtherCustTwoPP As System.Windows.Forms.ComboBox
+    Friend WithEvents txtOtherCustTwoValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblOtherCustOneSub As System.Windows.Forms.Label
+    Friend WithEvents cmbOtherCustOnePP As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,12 @@
+Imports DataAccessLayer
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblSelfToiletrie As System.Windows.Forms.Label
+    Friend WithEvents txtSelfToiletries As System.Windows.Forms.TextBox
+    Friend WithEvents cboSelfHairCare As System.Windows.Forms.ComboBox
+    Friend WithEvents lblSelfHairCar As System.Windows.Forms.Label
+    Friend WithEvents cboSelfClothingShoes As System.Windows.Forms.ComboBox
+    Friend WithEvents lblSelfClothingShoes As System.Windows.Forms.Label
+    Friend WithEvents cboPartnerHairCare As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPartnerHairCar As System.Windows.Forms.Label
+    Friend WithEvents txtPartnerHairCare As System.Windows.Forms.TextBox
+    Friend WithEvents cboPartnerClothingShoes As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPartnerClothingShoe As System.Windows.Forms.Label
+    Friend WithEvents txtPartnerClothingShoes As System.Windows.Forms.TextBox
+    Friend WithEvents cboPartnerToiletriesCosmetics As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPartnerToiletriesCosmetic As System.Windows.Forms.Label
+    Friend WithEvents txtPartnerToiletriesCosmetics As System.Windows.Forms.TextBox
+    Friend WithEvents lblCustomSubOnePers As System.Windows.Forms.Label
+    Friend WithEvents cboCustomePPOnePers As System.Windows.Forms.ComboBox
+    Friend WithEvents txtCustomOneValuePers As System.Windows.Forms.TextBox
+    Friend WithEvents txtCustomNameOnePers As System.Windows.Forms.TextBox
+    Friend WithEvents lblCustomSubTwoPers As System.Windows.Forms.Label
+    Friend WithEvents cboCustomePPTwoPers As System.Windows.Forms.ComboBox
+    Friend WithEvents txtCustomTwoValuePers As System.Windows.Forms.TextBox
+    Friend WithEvents txtCustomNameTwoPers As System.Windows.Forms.TextBox
+    Friend WithEvents btnSavePersonalData As System.Windows.Forms.Button
+    Friend WithEvents lblPersonalValueHead As System.Windows.Forms.Label
+    Friend WithEvents lblPersonalSubHead As System.Windows.Forms.Label
+    Friend WithEvents lblPersonalPPHead As System.Windows.Forms.Label
+    Friend WithEvents lblPersonalCaptureDte As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents lblFinValueHead As System.Windows.Forms.Label
+    Friend WithEvents lblPersonalLoans As System.Windows.Forms.Label
+    Friend WithEvents cboPersonalLoansPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPersonalLoansSub As System.Windows.Forms.Label
+    Friend WithEvents txtPersonalLoansValue As System.Windows.Forms.TextBox
+    Friend WithEvents cboCreditCardsPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCreditCardsSub As System.Windows.Forms.Label
+    Friend WithEvents txtCreditCardsValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblCreditCardsHeader As System.Windows.Forms.Label
+    Friend WithEvents cboBankFeesAndChargesPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblBankFeesAndChargesSub As System.Windows.Forms.Label
+    Friend WithEvents txtBankFeesAndChargesValue As System.Windows.Forms.TextBox
+    Friend WithEvents lblBankFeesAndChargesHead As System.Windows.Forms.Label
+    Friend WithEvents cboSelfTaxPP As System.Windows.Forms.ComboBox
+    Friend WithEvents lblSelfTaxSub As System.Windows.Forms.Label
+End Class
