@@ -7,15 +7,6 @@ Partial Public Class Form1
 #Region "Global Variables"
 
     'Global Variables
-    ''' <summary>
-    ''' These are the number of payments in a year for each period. For example, 25.00 weekly is 25
-    ''' x 52 = 1,300.00 a year, and 100.00 monthly is 100 x 12 = 1,200.00 a year.
-    ''' </summary>
-    Const Weekly As Decimal = 52D
-    Const Fortnightly As Decimal = 26D
-    Const Monthly As Decimal = 12D
-    Const Quarterly As Decimal = 4D
-    Const Annually As Decimal = 1D
 
 #End Region
 

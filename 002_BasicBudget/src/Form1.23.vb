@@ -28,7 +28,7 @@ Partial Public Class Form1
         ' inside it.
         Try
             'Make the data access layer
-            Dim dalayer As New DataAccesslayer
+            Dim dalayer As New DataAccessLayer.DataAccesslayer
 
             ' The keys looked up below must match, character for character, the keys that
             ' populateHomeDataTab writes. A Hashtable indexer returns Nothing for a missing key

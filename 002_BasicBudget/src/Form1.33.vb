@@ -1,16 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Multipliers that turn one payment into a yearly total, for example 15 weekly gives 15 * 52 =
-    ''' 780.00 and 1234 monthly gives 14,808.00. "6 Monthly" has no constant here and uses a literal
-    ''' 2 in every handler, so a change to these rates must also reach those lines.
-    ''' </summary>
-    Private Const Weekly As Decimal = 52.0
-    Private Const Fortnightly As Decimal = 26.0
-    Private Const Monthly As Decimal = 12.0
-    Private Const Quarterly As Decimal = 4.0
-    Private Const Annually As Decimal = 1.0
 
 
 #Region " Code Changed - 2nd May"

@@ -1,15 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Payments per year for each period. One payment times this factor gives the yearly total,
-    ''' e.g. 80 fortnightly gives 80 * 26 = 2080.
-    ''' </summary>
-    Private Const Weekly As Decimal = 52D
-    Private Const Fortnightly As Decimal = 26D
-    Private Const Monthly As Decimal = 12D
-    Private Const Quarterly As Decimal = 4D
-    Private Const Annually As Decimal = 1D
 
     ' ReSharper disable RedundantAssignment
     ' ReSharper disable ConvertToConstant.Local

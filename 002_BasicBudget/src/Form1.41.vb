@@ -1,16 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Each constant is the number of payments per year for that period. A yearly total is the
-    ''' entered amount times this count, so 40 paid fortnightly gives 40 × 26 = 1,040. A period
-    ''' added to the combo boxes also needs a matching branch in every handler below.
-    ''' </summary>
-    Private Const Weekly As Decimal = 1 * 52
-    Private Const Fortnightly As Decimal = 1 * 26
-    Private Const Monthly As Decimal = 1 * 12
-    Private Const Quarterly As Decimal = 1 * 4
-    Private Const Annually As Decimal = 1 * 1
 
 #Region "Insurance Event Handlers"
 

@@ -26,7 +26,7 @@ Partial Public Class Form1
 
 
             'Get data for health tab
-            Dim myDataAccesslayer As New DataAccesslayer
+            Dim myDataAccesslayer As New DataAccessLayer.DataAccesslayer
             ' A Hashtable returns Nothing for a key it does not hold. A missing entry therefore
             ' becomes Nothing rather than raising an error.
             Dim myHashTable As Hashtable = myDataAccesslayer.populateHealthDataTab
