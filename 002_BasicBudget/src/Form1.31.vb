@@ -9,9 +9,8 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Recomputes the registration subtotal on every key release, including arrow and Tab keys. Its
-    ''' period is read from cboPPClothing, so the registration label follows whatever that combo
-    ''' holds.
+    ''' Recomputes the registration subtotal on every key release, including arrow and Tab keys, with
+    ''' the period in cboRegistrationPP.
     ''' </summary>
     Private Sub txtRegistrationValue_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRegistrationValue.KeyUp
         ' An empty box is reset to "0" and its label to "0.00" before the message, so the box and
@@ -37,26 +36,26 @@ Partial Public Class Form1
         ' Decimal.MaxValue / 52 in the weekly branch.
         Dim total As Decimal = CDec(txtRegistrationValue.Text)
         Dim subTotal As Decimal
-        If cboPPClothing.Text = "Weekly" Then
+        If cboRegistrationPP.Text = "Weekly" Then
             subTotal = total * Weekly
             ' With the "#,###.00" pattern, 1234.5 shows as "1,234.50". Zero shows as ".00" because
             ' "#" drops a leading zero, while the empty-box path writes "0.00". So a zero amount
             ' can appear in either form.
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
-        ElseIf cboPPClothing.Text = "Fortnightly" Then
+        ElseIf cboRegistrationPP.Text = "Fortnightly" Then
             subTotal = total * Fortnightly
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
-        ElseIf cboPPClothing.Text = "Monthly" Then
+        ElseIf cboRegistrationPP.Text = "Monthly" Then
             subTotal = total * Monthly
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
-        ElseIf cboPPClothing.Text = "Quarterly" Then
+        ElseIf cboRegistrationPP.Text = "Quarterly" Then
             subTotal = total * Quarterly
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
-        ElseIf cboPPClothing.Text = "6 Monthly" Then
+        ElseIf cboRegistrationPP.Text = "6 Monthly" Then
             ' Twice a year, for example 300 paid 6 monthly gives 600.00.
             subTotal = total * 2
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
-        ElseIf cboPPClothing.Text = "Annually" Then
+        ElseIf cboRegistrationPP.Text = "Annually" Then
             subTotal = total * Annually
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If

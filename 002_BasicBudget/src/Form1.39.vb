@@ -336,16 +336,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Gas amount handler. On empty input only the box is reset; on non-numeric input the subtotal
-    ''' is cleared.
+    ''' Gas amount handler. On empty input the box and the subtotal are reset.
     ''' </summary>
     Private Sub txtGasValue_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtGasValue.KeyUp
         'Reset the field to zero
         If txtGasValue.Text = "" Then
-            ' On empty input lblGasSub is not touched here and keeps its last value until the next
-            ' successful calculation.
             txtGasValue.Text = "0"
             MsgBox("Please supply a value for gas rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            lblGasSub.Text = "0.00"
             txtGasValue.Focus()
             Exit Sub
         End If
@@ -353,8 +351,6 @@ Partial Public Class Form1
         ' check we have numbers only 
         If IsNumeric(txtGasValue.Text) = False Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
-            ' Unlike the empty case above, the gas subtotal is cleared to "0.00" before returning.
-            lblGasSub.Text = "0.00"
             txtGasValue.Focus()
             Exit Sub
         End If
@@ -442,15 +438,15 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Home phone amount handler. It follows the gas pattern: the box is reset on empty input, and
-    ''' the subtotal is cleared only on non-numeric input.
+    ''' Home phone amount handler. It follows the gas pattern: the box and the subtotal are reset on
+    ''' empty input.
     ''' </summary>
     Private Sub txtHomePhoneValue_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHomePhoneValue.KeyUp
         'Reset the field to zero
         If txtHomePhoneValue.Text = "" Then
-            ' lblHomePhoneSub is not reset on this path and keeps its previous value.
             txtHomePhoneValue.Text = "0"
             MsgBox("Please supply a value for home phone rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            lblHomePhoneSub.Text = "0.00"
             txtHomePhoneValue.Focus()
             Exit Sub
         End If
@@ -458,9 +454,6 @@ Partial Public Class Form1
         ' check we have numbers only 
         If IsNumeric(txtHomePhoneValue.Text) = False Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
-            ' The subtotal is cleared here so a rejected entry does not leave an old yearly figure
-            ' showing.
-            lblHomePhoneSub.Text = "0.00"
             txtHomePhoneValue.Focus()
             Exit Sub
         End If

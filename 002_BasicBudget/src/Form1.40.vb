@@ -33,7 +33,7 @@ Partial Public Class Form1
             ' MsgBoxStyle; without it the call does not compile under Option Strict.
             MsgBox("Please supply a value for mobile phone rates", CType(MsgBoxStyle.Exclamation + _
                     MsgBoxStyle.OkOnly, MsgBoxStyle), "Basic Budget - Form error")
-            ' The label keeps the subtotal it showed before the box was emptied.
+            lblMobilePhoneSub.Text = "0.00"
             txtMobilePhoneValue.Focus()
             Exit Sub
         End If
@@ -41,7 +41,6 @@ Partial Public Class Form1
         ' Only text that passes IsNumeric reaches CDec below.
         If Not IsNumeric(txtMobilePhoneValue.Text) Then
             MsgBox("Please use numbers only", CType(MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MsgBoxStyle), "Basic Budget - General form error")
-            lblMobilePhoneSub.Text = "0.00"
             ' Focus returns the caret to the box so the entry can be corrected straight away.
             txtMobilePhoneValue.Focus()
             Exit Sub
@@ -354,7 +353,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Here the blank path leaves the label unchanged, while non-numeric text resets it to "0.00".
+    ''' Here the blank path resets the box to "0" and the label to "0.00".
     ''' </summary>
     Private Sub txtRenovationsValue_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRenovationsValue.KeyUp
         Dim amount3 As Decimal
@@ -376,12 +375,12 @@ Partial Public Class Form1
             txtRenovationsValue.Text = "0"
             MsgBox("Please supply a value for renovation rates", CType(MsgBoxStyle.Exclamation + _
                     MsgBoxStyle.OkOnly, MsgBoxStyle), "Basic Budget - Form error")
+            lblRenovationsSub.Text = "0.00"
             txtRenovationsValue.Focus()
             Exit Sub
         End If
         If Not IsNumeric(txtRenovationsValue.Text) Then
             MsgBox("Please use numbers only", CType(MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MsgBoxStyle), "Basic Budget - General form error")
-            lblRenovationsSub.Text = "0.00"
             txtRenovationsValue.Focus()
             Exit Sub
         End If

@@ -18,9 +18,6 @@ Partial Public Class Form1
         ' raw sum of amounts entered for that payment period. The shorter name holds that sum
         ' scaled to a year. Keep the two apart when editing: the per-period labels and period rows
         ' read the Total variables, while the yearly and grand totals read the scaled ones.
-        ' Integer amounts are added into Decimal sums, so the running sums widen to Decimal.
-        ' Adding many large items cannot overflow Int32, even though each single item must fit in
-        ' an Integer.
         Dim ChildrenWeekly As Decimal
         Dim ChildrenFortnightlyTotal As Decimal = 0
         Dim ChildrenFortnightly As Decimal
@@ -181,103 +178,103 @@ Partial Public Class Form1
         'CHILDREN/OTHER/HOME/FINANCIAL/ENTERTAINMENT/PERSONAL/TRANSPORT/HEALTH/FOOD****************************************************
 
         If cboPPClothing.SelectedIndex = 0 Then
-            ChildrenWeeklyTotal = CType(txtChildrenClothingValue.Text, Integer)
+            ChildrenWeeklyTotal = CType(txtChildrenClothingValue.Text, Decimal)
         ElseIf cboPPClothing.SelectedIndex = 1 Then
-            ChildrenFortnightlyTotal = CType(txtChildrenClothingValue.Text, Integer)
+            ChildrenFortnightlyTotal = CType(txtChildrenClothingValue.Text, Decimal)
         ElseIf cboPPClothing.SelectedIndex = 2 Then
-            ChildrenMonthlyTotal = CType(txtChildrenClothingValue.Text, Integer)
+            ChildrenMonthlyTotal = CType(txtChildrenClothingValue.Text, Decimal)
         ElseIf cboPPClothing.SelectedIndex = 3 Then
-            ChildrenQuarterlyTotal = CType(txtChildrenClothingValue.Text, Integer)
+            ChildrenQuarterlyTotal = CType(txtChildrenClothingValue.Text, Decimal)
         ElseIf cboPPClothing.SelectedIndex = 4 Then
-            ChildrenSixMonthlyTotal = CType(txtChildrenClothingValue.Text, Integer)
+            ChildrenSixMonthlyTotal = CType(txtChildrenClothingValue.Text, Decimal)
         ElseIf cboPPClothing.SelectedIndex = 5 Then
-            ChildrenAnnuallyTotal = CType(txtChildrenClothingValue.Text, Integer)
+            ChildrenAnnuallyTotal = CType(txtChildrenClothingValue.Text, Decimal)
         End If
 
         If cboPPChildCare.SelectedIndex = 0 Then
-            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenChildCareValue.Text, Integer)
+            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenChildCareValue.Text, Decimal)
         ElseIf cboPPChildCare.SelectedIndex = 1 Then
-            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenChildCareValue.Text, Integer)
+            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenChildCareValue.Text, Decimal)
         ElseIf cboPPChildCare.SelectedIndex = 2 Then
-            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenChildCareValue.Text, Integer)
+            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenChildCareValue.Text, Decimal)
         ElseIf cboPPChildCare.SelectedIndex = 3 Then
-            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenChildCareValue.Text, Integer)
+            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenChildCareValue.Text, Decimal)
         ElseIf cboPPChildCare.SelectedIndex = 4 Then
-            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenChildCareValue.Text, Integer)
+            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenChildCareValue.Text, Decimal)
         ElseIf cboPPChildCare.SelectedIndex = 5 Then
-            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenChildCareValue.Text, Integer)
+            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenChildCareValue.Text, Decimal)
         End If
 
 
         If cboCildrenPPEducationFee.SelectedIndex = 0 Then
-            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenEduFeeValue.Text, Integer)
+            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenEduFeeValue.Text, Decimal)
         ElseIf cboCildrenPPEducationFee.SelectedIndex = 1 Then
-            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenEduFeeValue.Text, Integer)
+            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenEduFeeValue.Text, Decimal)
         ElseIf cboCildrenPPEducationFee.SelectedIndex = 2 Then
-            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenEduFeeValue.Text, Integer)
+            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenEduFeeValue.Text, Decimal)
         ElseIf cboCildrenPPEducationFee.SelectedIndex = 3 Then
-            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenEduFeeValue.Text, Integer)
+            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenEduFeeValue.Text, Decimal)
         ElseIf cboCildrenPPEducationFee.SelectedIndex = 4 Then
-            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenEduFeeValue.Text, Integer)
+            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenEduFeeValue.Text, Decimal)
         ElseIf cboCildrenPPEducationFee.SelectedIndex = 5 Then
-            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenEduFeeValue.Text, Integer)
+            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenEduFeeValue.Text, Decimal)
         End If
 
         If cboChildrenPPSport.SelectedIndex = 0 Then
-            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenSportValue.Text, Integer)
+            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenSportValue.Text, Decimal)
         ElseIf cboChildrenPPSport.SelectedIndex = 1 Then
-            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenSportValue.Text, Integer)
+            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenSportValue.Text, Decimal)
         ElseIf cboChildrenPPSport.SelectedIndex = 2 Then
-            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenSportValue.Text, Integer)
+            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenSportValue.Text, Decimal)
         ElseIf cboChildrenPPSport.SelectedIndex = 3 Then
-            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenSportValue.Text, Integer)
+            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenSportValue.Text, Decimal)
         ElseIf cboChildrenPPSport.SelectedIndex = 4 Then
-            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenSportValue.Text, Integer)
+            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenSportValue.Text, Decimal)
         ElseIf cboChildrenPPSport.SelectedIndex = 5 Then
-            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenSportValue.Text, Integer)
+            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenSportValue.Text, Decimal)
         End If
 
         If cboChildrenPPAllowances.SelectedIndex = 0 Then
-            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenAllowancesValue.Text, Integer)
+            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenAllowancesValue.Text, Decimal)
         ElseIf cboChildrenPPAllowances.SelectedIndex = 1 Then
-            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenAllowancesValue.Text, Integer)
+            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenAllowancesValue.Text, Decimal)
         ElseIf cboChildrenPPAllowances.SelectedIndex = 2 Then
-            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenAllowancesValue.Text, Integer)
+            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenAllowancesValue.Text, Decimal)
         ElseIf cboChildrenPPAllowances.SelectedIndex = 3 Then
-            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenAllowancesValue.Text, Integer)
+            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenAllowancesValue.Text, Decimal)
         ElseIf cboChildrenPPAllowances.SelectedIndex = 4 Then
-            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenAllowancesValue.Text, Integer)
+            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenAllowancesValue.Text, Decimal)
         ElseIf cboChildrenPPAllowances.SelectedIndex = 5 Then
-            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenAllowancesValue.Text, Integer)
+            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenAllowancesValue.Text, Decimal)
         End If
 
 
         If cboChildrenPPCustomOne.SelectedIndex = 0 Then
-            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenCustomOneValue.Text, Integer)
+            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenCustomOneValue.Text, Decimal)
         ElseIf cboChildrenPPCustomOne.SelectedIndex = 1 Then
-            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenCustomOneValue.Text, Integer)
+            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenCustomOneValue.Text, Decimal)
         ElseIf cboChildrenPPCustomOne.SelectedIndex = 2 Then
-            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenCustomOneValue.Text, Integer)
+            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenCustomOneValue.Text, Decimal)
         ElseIf cboChildrenPPCustomOne.SelectedIndex = 3 Then
-            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenCustomOneValue.Text, Integer)
+            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenCustomOneValue.Text, Decimal)
         ElseIf cboChildrenPPCustomOne.SelectedIndex = 4 Then
-            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenCustomOneValue.Text, Integer)
+            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenCustomOneValue.Text, Decimal)
         ElseIf cboChildrenPPCustomOne.SelectedIndex = 5 Then
-            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenCustomOneValue.Text, Integer)
+            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenCustomOneValue.Text, Decimal)
         End If
 
         If cboChildrenPPCustomTwo.SelectedIndex = 0 Then
-            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenCustomTwoValue.Text, Integer)
+            ChildrenWeeklyTotal = ChildrenWeeklyTotal + CType(txtChildrenCustomTwoValue.Text, Decimal)
         ElseIf cboChildrenPPCustomTwo.SelectedIndex = 1 Then
-            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenCustomTwoValue.Text, Integer)
+            ChildrenFortnightlyTotal = ChildrenFortnightlyTotal + CType(txtChildrenCustomTwoValue.Text, Decimal)
         ElseIf cboChildrenPPCustomTwo.SelectedIndex = 2 Then
-            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenCustomTwoValue.Text, Integer)
+            ChildrenMonthlyTotal = ChildrenMonthlyTotal + CType(txtChildrenCustomTwoValue.Text, Decimal)
         ElseIf cboChildrenPPCustomTwo.SelectedIndex = 3 Then
-            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenCustomTwoValue.Text, Integer)
+            ChildrenQuarterlyTotal = ChildrenQuarterlyTotal + CType(txtChildrenCustomTwoValue.Text, Decimal)
         ElseIf cboChildrenPPCustomTwo.SelectedIndex = 4 Then
-            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenCustomTwoValue.Text, Integer)
+            ChildrenSixMonthlyTotal = ChildrenSixMonthlyTotal + CType(txtChildrenCustomTwoValue.Text, Decimal)
         ElseIf cboChildrenPPCustomTwo.SelectedIndex = 5 Then
-            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenCustomTwoValue.Text, Integer)
+            ChildrenAnnuallyTotal = ChildrenAnnuallyTotal + CType(txtChildrenCustomTwoValue.Text, Decimal)
         End If
 
         If cmbPetCarePP.SelectedIndex = 0 Then
@@ -285,101 +282,101 @@ Partial Public Class Form1
             ' gifts, donations and the two custom Other items add after it. To add an item to a
             ' category, append another six-branch block that adds into the same six sums. The
             ' scaling and label code reads only those sums, so nothing else needs changing.
-            OtherWeeklyTotal = CType(txtPetCareValue.Text, Integer)
+            OtherWeeklyTotal = CType(txtPetCareValue.Text, Decimal)
         ElseIf cmbPetCarePP.SelectedIndex = 1 Then
-            OtherFortnightlyTotal = CType(txtPetCareValue.Text, Integer)
+            OtherFortnightlyTotal = CType(txtPetCareValue.Text, Decimal)
         ElseIf cmbPetCarePP.SelectedIndex = 2 Then
-            OtherMonthlyTotal = CType(txtPetCareValue.Text, Integer)
+            OtherMonthlyTotal = CType(txtPetCareValue.Text, Decimal)
         ElseIf cmbPetCarePP.SelectedIndex = 3 Then
-            OtherQuarterlyTotal = CType(txtPetCareValue.Text, Integer)
+            OtherQuarterlyTotal = CType(txtPetCareValue.Text, Decimal)
         ElseIf cmbPetCarePP.SelectedIndex = 4 Then
-            OtherSixMonthlyTotal = CType(txtPetCareValue.Text, Integer)
+            OtherSixMonthlyTotal = CType(txtPetCareValue.Text, Decimal)
         ElseIf cmbPetCarePP.SelectedIndex = 5 Then
-            OtherAnnuallyTotal = CType(txtPetCareValue.Text, Integer)
+            OtherAnnuallyTotal = CType(txtPetCareValue.Text, Decimal)
         End If
 
         If cmbSubscriptionsPP.SelectedIndex = 0 Then
-            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtSubscriptionsValue.Text, Integer)
+            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtSubscriptionsValue.Text, Decimal)
         ElseIf cmbSubscriptionsPP.SelectedIndex = 1 Then
-            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtSubscriptionsValue.Text, Integer)
+            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtSubscriptionsValue.Text, Decimal)
         ElseIf cmbSubscriptionsPP.SelectedIndex = 2 Then
-            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtSubscriptionsValue.Text, Integer)
+            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtSubscriptionsValue.Text, Decimal)
         ElseIf cmbSubscriptionsPP.SelectedIndex = 3 Then
-            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtSubscriptionsValue.Text, Integer)
+            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtSubscriptionsValue.Text, Decimal)
         ElseIf cmbSubscriptionsPP.SelectedIndex = 4 Then
-            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtSubscriptionsValue.Text, Integer)
+            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtSubscriptionsValue.Text, Decimal)
         ElseIf cmbSubscriptionsPP.SelectedIndex = 5 Then
-            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtSubscriptionsValue.Text, Integer)
+            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtSubscriptionsValue.Text, Decimal)
         End If
 
         If cmbBooksPP.SelectedIndex = 0 Then
-            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtBooksValue.Text, Integer)
+            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtBooksValue.Text, Decimal)
         ElseIf cmbBooksPP.SelectedIndex = 1 Then
-            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtBooksValue.Text, Integer)
+            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtBooksValue.Text, Decimal)
         ElseIf cmbBooksPP.SelectedIndex = 2 Then
-            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtBooksValue.Text, Integer)
+            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtBooksValue.Text, Decimal)
         ElseIf cmbBooksPP.SelectedIndex = 3 Then
-            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtBooksValue.Text, Integer)
+            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtBooksValue.Text, Decimal)
         ElseIf cmbBooksPP.SelectedIndex = 4 Then
-            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtBooksValue.Text, Integer)
+            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtBooksValue.Text, Decimal)
         ElseIf cmbBooksPP.SelectedIndex = 5 Then
-            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtBooksValue.Text, Integer)
+            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtBooksValue.Text, Decimal)
         End If
 
         If cmbGiftsPP.SelectedIndex = 0 Then
-            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtGiftsValue.Text, Integer)
+            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtGiftsValue.Text, Decimal)
         ElseIf cmbGiftsPP.SelectedIndex = 1 Then
-            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtGiftsValue.Text, Integer)
+            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtGiftsValue.Text, Decimal)
         ElseIf cmbGiftsPP.SelectedIndex = 2 Then
-            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtGiftsValue.Text, Integer)
+            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtGiftsValue.Text, Decimal)
         ElseIf cmbGiftsPP.SelectedIndex = 3 Then
-            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtGiftsValue.Text, Integer)
+            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtGiftsValue.Text, Decimal)
         ElseIf cmbGiftsPP.SelectedIndex = 4 Then
-            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtGiftsValue.Text, Integer)
+            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtGiftsValue.Text, Decimal)
         ElseIf cmbGiftsPP.SelectedIndex = 5 Then
-            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtGiftsValue.Text, Integer)
+            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtGiftsValue.Text, Decimal)
         End If
 
         If cmbDonationsPP.SelectedIndex = 0 Then
-            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtDonationsValue.Text, Integer)
+            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtDonationsValue.Text, Decimal)
         ElseIf cmbDonationsPP.SelectedIndex = 1 Then
-            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtDonationsValue.Text, Integer)
+            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtDonationsValue.Text, Decimal)
         ElseIf cmbDonationsPP.SelectedIndex = 2 Then
-            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtDonationsValue.Text, Integer)
+            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtDonationsValue.Text, Decimal)
         ElseIf cmbDonationsPP.SelectedIndex = 3 Then
-            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtDonationsValue.Text, Integer)
+            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtDonationsValue.Text, Decimal)
         ElseIf cmbDonationsPP.SelectedIndex = 4 Then
-            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtDonationsValue.Text, Integer)
+            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtDonationsValue.Text, Decimal)
         ElseIf cmbDonationsPP.SelectedIndex = 5 Then
-            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtDonationsValue.Text, Integer)
+            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtDonationsValue.Text, Decimal)
         End If
 
         If cmbOtherCustOnePP.SelectedIndex = 0 Then
-            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtOtherCustOneValue.Text, Integer)
+            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtOtherCustOneValue.Text, Decimal)
         ElseIf cmbOtherCustOnePP.SelectedIndex = 1 Then
-            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtOtherCustOneValue.Text, Integer)
+            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtOtherCustOneValue.Text, Decimal)
         ElseIf cmbOtherCustOnePP.SelectedIndex = 2 Then
-            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtOtherCustOneValue.Text, Integer)
+            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtOtherCustOneValue.Text, Decimal)
         ElseIf cmbOtherCustOnePP.SelectedIndex = 3 Then
-            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtOtherCustOneValue.Text, Integer)
+            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtOtherCustOneValue.Text, Decimal)
         ElseIf cmbOtherCustOnePP.SelectedIndex = 4 Then
-            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtOtherCustOneValue.Text, Integer)
+            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtOtherCustOneValue.Text, Decimal)
         ElseIf cmbOtherCustOnePP.SelectedIndex = 5 Then
-            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtOtherCustOneValue.Text, Integer)
+            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtOtherCustOneValue.Text, Decimal)
         End If
 
         If cmbOtherCustTwoPP.SelectedIndex = 0 Then
-            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtOtherCustTwoValue.Text, Integer)
+            OtherWeeklyTotal = OtherWeeklyTotal + CType(txtOtherCustTwoValue.Text, Decimal)
         ElseIf cmbOtherCustTwoPP.SelectedIndex = 1 Then
-            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtOtherCustTwoValue.Text, Integer)
+            OtherFortnightlyTotal = OtherFortnightlyTotal + CType(txtOtherCustTwoValue.Text, Decimal)
         ElseIf cmbOtherCustTwoPP.SelectedIndex = 2 Then
-            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtOtherCustTwoValue.Text, Integer)
+            OtherMonthlyTotal = OtherMonthlyTotal + CType(txtOtherCustTwoValue.Text, Decimal)
         ElseIf cmbOtherCustTwoPP.SelectedIndex = 3 Then
-            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtOtherCustTwoValue.Text, Integer)
+            OtherQuarterlyTotal = OtherQuarterlyTotal + CType(txtOtherCustTwoValue.Text, Decimal)
         ElseIf cmbOtherCustTwoPP.SelectedIndex = 4 Then
-            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtOtherCustTwoValue.Text, Integer)
+            OtherSixMonthlyTotal = OtherSixMonthlyTotal + CType(txtOtherCustTwoValue.Text, Decimal)
         ElseIf cmbOtherCustTwoPP.SelectedIndex = 5 Then
-            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtOtherCustTwoValue.Text, Integer)
+            OtherAnnuallyTotal = OtherAnnuallyTotal + CType(txtOtherCustTwoValue.Text, Decimal)
         End If
 
         '////////////////////////////////////////////////////////////////////////////////////////////
@@ -393,215 +390,215 @@ Partial Public Class Form1
             ' only. The Insurances box under Transport and the self and partner insurance boxes
             ' under Financial are separate controls, so one amount is never counted in two
             ' categories.
-            HomeWeeklyTotal = CType(txtHomeMortgageOrRentValue.Text, Integer)
+            HomeWeeklyTotal = CType(txtHomeMortgageOrRentValue.Text, Decimal)
         ElseIf cmbHomeMortgageOrRentPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = CType(txtHomeMortgageOrRentValue.Text, Integer)
+            HomeFortnightlyTotal = CType(txtHomeMortgageOrRentValue.Text, Decimal)
         ElseIf cmbHomeMortgageOrRentPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = CType(txtHomeMortgageOrRentValue.Text, Integer)
+            HomeMonthlyTotal = CType(txtHomeMortgageOrRentValue.Text, Decimal)
         ElseIf cmbHomeMortgageOrRentPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = CType(txtHomeMortgageOrRentValue.Text, Integer)
+            HomeQuarterlyTotal = CType(txtHomeMortgageOrRentValue.Text, Decimal)
         ElseIf cmbHomeMortgageOrRentPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = CType(txtHomeMortgageOrRentValue.Text, Integer)
+            HomeSixMonthlyTotal = CType(txtHomeMortgageOrRentValue.Text, Decimal)
         ElseIf cmbHomeMortgageOrRentPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = CType(txtHomeMortgageOrRentValue.Text, Integer)
+            HomeAnnuallyTotal = CType(txtHomeMortgageOrRentValue.Text, Decimal)
         End If
 
         If cmbCouncilRatesPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtCouncilRatesValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtCouncilRatesValue.Text, Decimal)
         ElseIf cmbCouncilRatesPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtCouncilRatesValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtCouncilRatesValue.Text, Decimal)
         ElseIf cmbCouncilRatesPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtCouncilRatesValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtCouncilRatesValue.Text, Decimal)
         ElseIf cmbCouncilRatesPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtCouncilRatesValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtCouncilRatesValue.Text, Decimal)
         ElseIf cmbCouncilRatesPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtCouncilRatesValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtCouncilRatesValue.Text, Decimal)
         ElseIf cmbCouncilRatesPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtCouncilRatesValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtCouncilRatesValue.Text, Decimal)
         End If
 
         If cmbWaterPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtWaterValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtWaterValue.Text, Decimal)
         ElseIf cmbWaterPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtWaterValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtWaterValue.Text, Decimal)
         ElseIf cmbWaterPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtWaterValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtWaterValue.Text, Decimal)
         ElseIf cmbWaterPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtWaterValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtWaterValue.Text, Decimal)
         ElseIf cmbWaterPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtWaterValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtWaterValue.Text, Decimal)
         ElseIf cmbWaterPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtWaterValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtWaterValue.Text, Decimal)
         End If
 
         If cmbSewagePP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtSewageValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtSewageValue.Text, Decimal)
         ElseIf cmbSewagePP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtSewageValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtSewageValue.Text, Decimal)
         ElseIf cmbSewagePP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtSewageValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtSewageValue.Text, Decimal)
         ElseIf cmbSewagePP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtSewageValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtSewageValue.Text, Decimal)
         ElseIf cmbSewagePP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtSewageValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtSewageValue.Text, Decimal)
         ElseIf cmbSewagePP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtSewageValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtSewageValue.Text, Decimal)
         End If
 
         If cmbRefusePP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtRefuseValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtRefuseValue.Text, Decimal)
         ElseIf cmbRefusePP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtRefuseValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtRefuseValue.Text, Decimal)
         ElseIf cmbRefusePP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtRefuseValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtRefuseValue.Text, Decimal)
         ElseIf cmbRefusePP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtRefuseValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtRefuseValue.Text, Decimal)
         ElseIf cmbRefusePP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtRefuseValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtRefuseValue.Text, Decimal)
         ElseIf cmbRefusePP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtRefuseValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtRefuseValue.Text, Decimal)
         End If
 
         If cmbElectricityPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtElectricityValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtElectricityValue.Text, Decimal)
         ElseIf cmbElectricityPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtElectricityValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtElectricityValue.Text, Decimal)
         ElseIf cmbElectricityPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtElectricityValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtElectricityValue.Text, Decimal)
         ElseIf cmbElectricityPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtElectricityValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtElectricityValue.Text, Decimal)
         ElseIf cmbElectricityPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtElectricityValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtElectricityValue.Text, Decimal)
         ElseIf cmbElectricityPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtElectricityValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtElectricityValue.Text, Decimal)
         End If
 
         If cmbGasPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtGasValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtGasValue.Text, Decimal)
         ElseIf cmbGasPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtGasValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtGasValue.Text, Decimal)
         ElseIf cmbGasPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtGasValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtGasValue.Text, Decimal)
         ElseIf cmbGasPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtGasValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtGasValue.Text, Decimal)
         ElseIf cmbGasPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtGasValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtGasValue.Text, Decimal)
         ElseIf cmbGasPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtGasValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtGasValue.Text, Decimal)
         End If
 
         If cmbHomePhonePP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtHomePhoneValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtHomePhoneValue.Text, Decimal)
         ElseIf cmbHomePhonePP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtHomePhoneValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtHomePhoneValue.Text, Decimal)
         ElseIf cmbHomePhonePP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtHomePhoneValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtHomePhoneValue.Text, Decimal)
         ElseIf cmbHomePhonePP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtHomePhoneValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtHomePhoneValue.Text, Decimal)
         ElseIf cmbHomePhonePP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtHomePhoneValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtHomePhoneValue.Text, Decimal)
         ElseIf cmbHomePhonePP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtHomePhoneValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtHomePhoneValue.Text, Decimal)
         End If
 
 
         If cmbMobilePhonePP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtMobilePhoneValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtMobilePhoneValue.Text, Decimal)
         ElseIf cmbMobilePhonePP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtMobilePhoneValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtMobilePhoneValue.Text, Decimal)
         ElseIf cmbMobilePhonePP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtMobilePhoneValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtMobilePhoneValue.Text, Decimal)
         ElseIf cmbMobilePhonePP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtMobilePhoneValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtMobilePhoneValue.Text, Decimal)
         ElseIf cmbMobilePhonePP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtMobilePhoneValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtMobilePhoneValue.Text, Decimal)
         ElseIf cmbMobilePhonePP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtMobilePhoneValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtMobilePhoneValue.Text, Decimal)
         End If
 
         If cmbMobilePhonePartnerPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtMobilePhonePartnerValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtMobilePhonePartnerValue.Text, Decimal)
         ElseIf cmbMobilePhonePartnerPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtMobilePhonePartnerValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtMobilePhonePartnerValue.Text, Decimal)
         ElseIf cmbMobilePhonePartnerPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtMobilePhonePartnerValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtMobilePhonePartnerValue.Text, Decimal)
         ElseIf cmbMobilePhonePartnerPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtMobilePhonePartnerValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtMobilePhonePartnerValue.Text, Decimal)
         ElseIf cmbMobilePhonePartnerPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtMobilePhonePartnerValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtMobilePhonePartnerValue.Text, Decimal)
         ElseIf cmbMobilePhonePartnerPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtMobilePhonePartnerValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtMobilePhonePartnerValue.Text, Decimal)
         End If
 
         If cmbBodyCorpPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtBodyCorpValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtBodyCorpValue.Text, Decimal)
         ElseIf cmbBodyCorpPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtBodyCorpValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtBodyCorpValue.Text, Decimal)
         ElseIf cmbBodyCorpPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtBodyCorpValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtBodyCorpValue.Text, Decimal)
         ElseIf cmbBodyCorpPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtBodyCorpValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtBodyCorpValue.Text, Decimal)
         ElseIf cmbBodyCorpPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtBodyCorpValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtBodyCorpValue.Text, Decimal)
         ElseIf cmbBodyCorpPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtBodyCorpValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtBodyCorpValue.Text, Decimal)
         End If
 
         If cmbRenovationsPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtRenovationsValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtRenovationsValue.Text, Decimal)
         ElseIf cmbRenovationsPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtRenovationsValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtRenovationsValue.Text, Decimal)
         ElseIf cmbRenovationsPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtRenovationsValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtRenovationsValue.Text, Decimal)
         ElseIf cmbRenovationsPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtRenovationsValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtRenovationsValue.Text, Decimal)
         ElseIf cmbRenovationsPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtRenovationsValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtRenovationsValue.Text, Decimal)
         ElseIf cmbRenovationsPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtRenovationsValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtRenovationsValue.Text, Decimal)
         End If
 
         If cmbFurnitureOrAppliancesPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtFurnitureOrAppliancesValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtFurnitureOrAppliancesValue.Text, Decimal)
         ElseIf cmbFurnitureOrAppliancesPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtFurnitureOrAppliancesValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtFurnitureOrAppliancesValue.Text, Decimal)
         ElseIf cmbFurnitureOrAppliancesPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtFurnitureOrAppliancesValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtFurnitureOrAppliancesValue.Text, Decimal)
         ElseIf cmbFurnitureOrAppliancesPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtFurnitureOrAppliancesValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtFurnitureOrAppliancesValue.Text, Decimal)
         ElseIf cmbFurnitureOrAppliancesPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtFurnitureOrAppliancesValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtFurnitureOrAppliancesValue.Text, Decimal)
         ElseIf cmbFurnitureOrAppliancesPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtFurnitureOrAppliancesValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtFurnitureOrAppliancesValue.Text, Decimal)
         End If
 
         If cmbInsurancePP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtInsuranceValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtInsuranceValue.Text, Decimal)
         ElseIf cmbInsurancePP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtInsuranceValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtInsuranceValue.Text, Decimal)
         ElseIf cmbInsurancePP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtInsuranceValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtInsuranceValue.Text, Decimal)
         ElseIf cmbInsurancePP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtInsuranceValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtInsuranceValue.Text, Decimal)
         ElseIf cmbInsurancePP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtInsuranceValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtInsuranceValue.Text, Decimal)
         ElseIf cmbInsurancePP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtInsuranceValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtInsuranceValue.Text, Decimal)
         End If
 
 
         If cmbGardenPP.SelectedIndex = 0 Then
-            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtGardenValue.Text, Integer)
+            HomeWeeklyTotal = HomeWeeklyTotal + CType(txtGardenValue.Text, Decimal)
         ElseIf cmbGardenPP.SelectedIndex = 1 Then
-            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtGardenValue.Text, Integer)
+            HomeFortnightlyTotal = HomeFortnightlyTotal + CType(txtGardenValue.Text, Decimal)
         ElseIf cmbGardenPP.SelectedIndex = 2 Then
-            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtGardenValue.Text, Integer)
+            HomeMonthlyTotal = HomeMonthlyTotal + CType(txtGardenValue.Text, Decimal)
         ElseIf cmbGardenPP.SelectedIndex = 3 Then
-            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtGardenValue.Text, Integer)
+            HomeQuarterlyTotal = HomeQuarterlyTotal + CType(txtGardenValue.Text, Decimal)
         ElseIf cmbGardenPP.SelectedIndex = 4 Then
-            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtGardenValue.Text, Integer)
+            HomeSixMonthlyTotal = HomeSixMonthlyTotal + CType(txtGardenValue.Text, Decimal)
         ElseIf cmbGardenPP.SelectedIndex = 5 Then
-            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtGardenValue.Text, Integer)
+            HomeAnnuallyTotal = HomeAnnuallyTotal + CType(txtGardenValue.Text, Decimal)
         End If
 
         '////////////////////////////////////////////////////////////////////////////////////////////
@@ -613,130 +610,130 @@ Partial Public Class Form1
             ' is spelled financialAnnuallyTotal with a lower-case f. Visual Basic names are not
             ' case sensitive, so this is the same variable as FinancialAnnuallyTotal. Declaring a
             ' second variable under either spelling would clash with it.
-            FinancialWeeklyTotal = CType(txtPersonalLoansValue.Text, Integer)
+            FinancialWeeklyTotal = CType(txtPersonalLoansValue.Text, Decimal)
         ElseIf cboPersonalLoansPP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = CType(txtPersonalLoansValue.Text, Integer)
+            FinancialFortnightlyTotal = CType(txtPersonalLoansValue.Text, Decimal)
         ElseIf cboPersonalLoansPP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = CType(txtPersonalLoansValue.Text, Integer)
+            FinancialMonthlyTotal = CType(txtPersonalLoansValue.Text, Decimal)
         ElseIf cboPersonalLoansPP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = CType(txtPersonalLoansValue.Text, Integer)
+            FinancialQuarterlyTotal = CType(txtPersonalLoansValue.Text, Decimal)
         ElseIf cboPersonalLoansPP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = CType(txtPersonalLoansValue.Text, Integer)
+            FinancialSixMonthlyTotal = CType(txtPersonalLoansValue.Text, Decimal)
         ElseIf cboPersonalLoansPP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = CType(txtPersonalLoansValue.Text, Integer)
+            financialAnnuallyTotal = CType(txtPersonalLoansValue.Text, Decimal)
         End If
 
 
         If cboCreditCardsPP.SelectedIndex = 0 Then
-            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtCreditCardsValue.Text, Integer)
+            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtCreditCardsValue.Text, Decimal)
         ElseIf cboCreditCardsPP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtCreditCardsValue.Text, Integer)
+            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtCreditCardsValue.Text, Decimal)
         ElseIf cboCreditCardsPP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtCreditCardsValue.Text, Integer)
+            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtCreditCardsValue.Text, Decimal)
         ElseIf cboCreditCardsPP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtCreditCardsValue.Text, Integer)
+            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtCreditCardsValue.Text, Decimal)
         ElseIf cboCreditCardsPP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtCreditCardsValue.Text, Integer)
+            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtCreditCardsValue.Text, Decimal)
         ElseIf cboCreditCardsPP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtCreditCardsValue.Text, Integer)
+            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtCreditCardsValue.Text, Decimal)
         End If
 
         If cboBankFeesAndChargesPP.SelectedIndex = 0 Then
-            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtBankFeesAndChargesValue.Text, Integer)
+            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtBankFeesAndChargesValue.Text, Decimal)
         ElseIf cboBankFeesAndChargesPP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtBankFeesAndChargesValue.Text, Integer)
+            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtBankFeesAndChargesValue.Text, Decimal)
         ElseIf cboBankFeesAndChargesPP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtBankFeesAndChargesValue.Text, Integer)
+            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtBankFeesAndChargesValue.Text, Decimal)
         ElseIf cboBankFeesAndChargesPP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtBankFeesAndChargesValue.Text, Integer)
+            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtBankFeesAndChargesValue.Text, Decimal)
         ElseIf cboBankFeesAndChargesPP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtBankFeesAndChargesValue.Text, Integer)
+            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtBankFeesAndChargesValue.Text, Decimal)
         ElseIf cboBankFeesAndChargesPP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtBankFeesAndChargesValue.Text, Integer)
+            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtBankFeesAndChargesValue.Text, Decimal)
         End If
 
         If cboSelfTaxPP.SelectedIndex = 0 Then
-            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtSelfTaxValue.Text, Integer)
+            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtSelfTaxValue.Text, Decimal)
         ElseIf cboSelfTaxPP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtSelfTaxValue.Text, Integer)
+            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtSelfTaxValue.Text, Decimal)
         ElseIf cboSelfTaxPP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtSelfTaxValue.Text, Integer)
+            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtSelfTaxValue.Text, Decimal)
         ElseIf cboSelfTaxPP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtSelfTaxValue.Text, Integer)
+            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtSelfTaxValue.Text, Decimal)
         ElseIf cboSelfTaxPP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtSelfTaxValue.Text, Integer)
+            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtSelfTaxValue.Text, Decimal)
         ElseIf cboSelfTaxPP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtSelfTaxValue.Text, Integer)
+            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtSelfTaxValue.Text, Decimal)
         End If
 
         If cboSelfInsurancePP.SelectedIndex = 0 Then
-            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtSelfInsuranceValue.Text, Integer)
+            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtSelfInsuranceValue.Text, Decimal)
         ElseIf cboSelfInsurancePP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtSelfInsuranceValue.Text, Integer)
+            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtSelfInsuranceValue.Text, Decimal)
         ElseIf cboSelfInsurancePP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtSelfInsuranceValue.Text, Integer)
+            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtSelfInsuranceValue.Text, Decimal)
         ElseIf cboSelfInsurancePP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtSelfInsuranceValue.Text, Integer)
+            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtSelfInsuranceValue.Text, Decimal)
         ElseIf cboSelfInsurancePP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtSelfInsuranceValue.Text, Integer)
+            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtSelfInsuranceValue.Text, Decimal)
         ElseIf cboSelfInsurancePP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtSelfInsuranceValue.Text, Integer)
+            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtSelfInsuranceValue.Text, Decimal)
         End If
 
         If cboPartnerTaxPP.SelectedIndex = 0 Then
-            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtPartnerTaxValue.Text, Integer)
+            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtPartnerTaxValue.Text, Decimal)
         ElseIf cboPartnerTaxPP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtPartnerTaxValue.Text, Integer)
+            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtPartnerTaxValue.Text, Decimal)
         ElseIf cboPartnerTaxPP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtPartnerTaxValue.Text, Integer)
+            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtPartnerTaxValue.Text, Decimal)
         ElseIf cboPartnerTaxPP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtPartnerTaxValue.Text, Integer)
+            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtPartnerTaxValue.Text, Decimal)
         ElseIf cboPartnerTaxPP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtPartnerTaxValue.Text, Integer)
+            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtPartnerTaxValue.Text, Decimal)
         ElseIf cboPartnerTaxPP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtPartnerTaxValue.Text, Integer)
+            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtPartnerTaxValue.Text, Decimal)
         End If
 
         If cboPartnerInsurancePP.SelectedIndex = 0 Then
-            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtPartnerInsuranceValue.Text, Integer)
+            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtPartnerInsuranceValue.Text, Decimal)
         ElseIf cboPartnerInsurancePP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtPartnerInsuranceValue.Text, Integer)
+            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtPartnerInsuranceValue.Text, Decimal)
         ElseIf cboPartnerInsurancePP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtPartnerInsuranceValue.Text, Integer)
+            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtPartnerInsuranceValue.Text, Decimal)
         ElseIf cboPartnerInsurancePP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtPartnerInsuranceValue.Text, Integer)
+            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtPartnerInsuranceValue.Text, Decimal)
         ElseIf cboPartnerInsurancePP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtPartnerInsuranceValue.Text, Integer)
+            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtPartnerInsuranceValue.Text, Decimal)
         ElseIf cboPartnerInsurancePP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtPartnerInsuranceValue.Text, Integer)
+            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtPartnerInsuranceValue.Text, Decimal)
         End If
 
         If cboFinanCustOnePP.SelectedIndex = 0 Then
-            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtFinanCustOneValue.Text, Integer)
+            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtFinanCustOneValue.Text, Decimal)
         ElseIf cboFinanCustOnePP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtFinanCustOneValue.Text, Integer)
+            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtFinanCustOneValue.Text, Decimal)
         ElseIf cboFinanCustOnePP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtFinanCustOneValue.Text, Integer)
+            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtFinanCustOneValue.Text, Decimal)
         ElseIf cboFinanCustOnePP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtFinanCustOneValue.Text, Integer)
+            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtFinanCustOneValue.Text, Decimal)
         ElseIf cboFinanCustOnePP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtFinanCustOneValue.Text, Integer)
+            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtFinanCustOneValue.Text, Decimal)
         ElseIf cboFinanCustOnePP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtFinanCustOneValue.Text, Integer)
+            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtFinanCustOneValue.Text, Decimal)
         End If
 
         If cboFinanCustTwoPP.SelectedIndex = 0 Then
-            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtFinanCustTwoValue.Text, Integer)
+            FinancialWeeklyTotal = FinancialWeeklyTotal + CType(txtFinanCustTwoValue.Text, Decimal)
         ElseIf cboFinanCustTwoPP.SelectedIndex = 1 Then
-            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtFinanCustTwoValue.Text, Integer)
+            FinancialFortnightlyTotal = FinancialFortnightlyTotal + CType(txtFinanCustTwoValue.Text, Decimal)
         ElseIf cboFinanCustTwoPP.SelectedIndex = 2 Then
-            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtFinanCustTwoValue.Text, Integer)
+            FinancialMonthlyTotal = FinancialMonthlyTotal + CType(txtFinanCustTwoValue.Text, Decimal)
         ElseIf cboFinanCustTwoPP.SelectedIndex = 3 Then
-            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtFinanCustTwoValue.Text, Integer)
+            FinancialQuarterlyTotal = FinancialQuarterlyTotal + CType(txtFinanCustTwoValue.Text, Decimal)
         ElseIf cboFinanCustTwoPP.SelectedIndex = 4 Then
-            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtFinanCustTwoValue.Text, Integer)
+            FinancialSixMonthlyTotal = FinancialSixMonthlyTotal + CType(txtFinanCustTwoValue.Text, Decimal)
         ElseIf cboFinanCustTwoPP.SelectedIndex = 5 Then
-            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtFinanCustTwoValue.Text, Integer)
+            financialAnnuallyTotal = financialAnnuallyTotal + CType(txtFinanCustTwoValue.Text, Decimal)
         End If
 
         '////////////////////////////////////////////////////////////////////////////////////////////
@@ -745,116 +742,116 @@ Partial Public Class Form1
         If cboRestaurantsBarsPP.SelectedIndex = 0 Then
             ' Entertainment category. Restaurants and bars is the first item and so assigns. Its
             ' sums use the short Ent prefix, and a search for "Entertainment" will not find them.
-            EntWeeklyTotal = CType(txtRestaurantsBarsValue.Text, Integer)
+            EntWeeklyTotal = CType(txtRestaurantsBarsValue.Text, Decimal)
         ElseIf cboRestaurantsBarsPP.SelectedIndex = 1 Then
-            EntFortnightlyTotal = CType(txtRestaurantsBarsValue.Text, Integer)
+            EntFortnightlyTotal = CType(txtRestaurantsBarsValue.Text, Decimal)
         ElseIf cboRestaurantsBarsPP.SelectedIndex = 2 Then
-            EntMonthlyTotal = CType(txtRestaurantsBarsValue.Text, Integer)
+            EntMonthlyTotal = CType(txtRestaurantsBarsValue.Text, Decimal)
         ElseIf cboRestaurantsBarsPP.SelectedIndex = 3 Then
-            EntQuarterlyTotal = CType(txtRestaurantsBarsValue.Text, Integer)
+            EntQuarterlyTotal = CType(txtRestaurantsBarsValue.Text, Decimal)
         ElseIf cboRestaurantsBarsPP.SelectedIndex = 4 Then
-            EntSixMonthlyTotal = CType(txtRestaurantsBarsValue.Text, Integer)
+            EntSixMonthlyTotal = CType(txtRestaurantsBarsValue.Text, Decimal)
         ElseIf cboRestaurantsBarsPP.SelectedIndex = 5 Then
-            EntAnnuallyTotal = CType(txtRestaurantsBarsValue.Text, Integer)
+            EntAnnuallyTotal = CType(txtRestaurantsBarsValue.Text, Decimal)
         End If
 
 
         If cboConcertsTheatersPP.SelectedIndex = 0 Then
-            EntWeeklyTotal = EntWeeklyTotal + CType(txtConcertsTheatersValue.Text, Integer)
+            EntWeeklyTotal = EntWeeklyTotal + CType(txtConcertsTheatersValue.Text, Decimal)
         ElseIf cboConcertsTheatersPP.SelectedIndex = 1 Then
-            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtConcertsTheatersValue.Text, Integer)
+            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtConcertsTheatersValue.Text, Decimal)
         ElseIf cboConcertsTheatersPP.SelectedIndex = 2 Then
-            EntMonthlyTotal = EntMonthlyTotal + CType(txtConcertsTheatersValue.Text, Integer)
+            EntMonthlyTotal = EntMonthlyTotal + CType(txtConcertsTheatersValue.Text, Decimal)
         ElseIf cboConcertsTheatersPP.SelectedIndex = 3 Then
-            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtConcertsTheatersValue.Text, Integer)
+            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtConcertsTheatersValue.Text, Decimal)
         ElseIf cboConcertsTheatersPP.SelectedIndex = 4 Then
-            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtConcertsTheatersValue.Text, Integer)
+            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtConcertsTheatersValue.Text, Decimal)
         ElseIf cboConcertsTheatersPP.SelectedIndex = 5 Then
-            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtConcertsTheatersValue.Text, Integer)
+            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtConcertsTheatersValue.Text, Decimal)
         End If
 
         If cboMoviesVideosPP.SelectedIndex = 0 Then
-            EntWeeklyTotal = EntWeeklyTotal + CType(txtMoviesVideosValue.Text, Integer)
+            EntWeeklyTotal = EntWeeklyTotal + CType(txtMoviesVideosValue.Text, Decimal)
         ElseIf cboMoviesVideosPP.SelectedIndex = 1 Then
-            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtMoviesVideosValue.Text, Integer)
+            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtMoviesVideosValue.Text, Decimal)
         ElseIf cboMoviesVideosPP.SelectedIndex = 2 Then
-            EntMonthlyTotal = EntMonthlyTotal + CType(txtMoviesVideosValue.Text, Integer)
+            EntMonthlyTotal = EntMonthlyTotal + CType(txtMoviesVideosValue.Text, Decimal)
         ElseIf cboMoviesVideosPP.SelectedIndex = 3 Then
-            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtMoviesVideosValue.Text, Integer)
+            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtMoviesVideosValue.Text, Decimal)
         ElseIf cboMoviesVideosPP.SelectedIndex = 4 Then
-            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtMoviesVideosValue.Text, Integer)
+            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtMoviesVideosValue.Text, Decimal)
         ElseIf cboMoviesVideosPP.SelectedIndex = 5 Then
-            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtMoviesVideosValue.Text, Integer)
+            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtMoviesVideosValue.Text, Decimal)
         End If
 
         If cboCDsDVDsPP.SelectedIndex = 0 Then
-            EntWeeklyTotal = EntWeeklyTotal + CType(txtCDsDVDsValues.Text, Integer)
+            EntWeeklyTotal = EntWeeklyTotal + CType(txtCDsDVDsValues.Text, Decimal)
         ElseIf cboCDsDVDsPP.SelectedIndex = 1 Then
-            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtCDsDVDsValues.Text, Integer)
+            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtCDsDVDsValues.Text, Decimal)
         ElseIf cboCDsDVDsPP.SelectedIndex = 2 Then
-            EntMonthlyTotal = EntMonthlyTotal + CType(txtCDsDVDsValues.Text, Integer)
+            EntMonthlyTotal = EntMonthlyTotal + CType(txtCDsDVDsValues.Text, Decimal)
         ElseIf cboCDsDVDsPP.SelectedIndex = 3 Then
-            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtCDsDVDsValues.Text, Integer)
+            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtCDsDVDsValues.Text, Decimal)
         ElseIf cboCDsDVDsPP.SelectedIndex = 4 Then
-            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtCDsDVDsValues.Text, Integer)
+            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtCDsDVDsValues.Text, Decimal)
         ElseIf cboCDsDVDsPP.SelectedIndex = 5 Then
-            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtCDsDVDsValues.Text, Integer)
+            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtCDsDVDsValues.Text, Decimal)
         End If
 
         If cboSportsFitnessPP.SelectedIndex = 0 Then
-            EntWeeklyTotal = EntWeeklyTotal + CType(txtSportsFitnessValues.Text, Integer)
+            EntWeeklyTotal = EntWeeklyTotal + CType(txtSportsFitnessValues.Text, Decimal)
         ElseIf cboSportsFitnessPP.SelectedIndex = 1 Then
-            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtSportsFitnessValues.Text, Integer)
+            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtSportsFitnessValues.Text, Decimal)
         ElseIf cboSportsFitnessPP.SelectedIndex = 2 Then
-            EntMonthlyTotal = EntMonthlyTotal + CType(txtSportsFitnessValues.Text, Integer)
+            EntMonthlyTotal = EntMonthlyTotal + CType(txtSportsFitnessValues.Text, Decimal)
         ElseIf cboSportsFitnessPP.SelectedIndex = 3 Then
-            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtSportsFitnessValues.Text, Integer)
+            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtSportsFitnessValues.Text, Decimal)
         ElseIf cboSportsFitnessPP.SelectedIndex = 4 Then
-            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtSportsFitnessValues.Text, Integer)
+            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtSportsFitnessValues.Text, Decimal)
         ElseIf cboSportsFitnessPP.SelectedIndex = 5 Then
-            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtSportsFitnessValues.Text, Integer)
+            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtSportsFitnessValues.Text, Decimal)
         End If
 
         If cboClubsHobbiesPP.SelectedIndex = 0 Then
-            EntWeeklyTotal = EntWeeklyTotal + CType(txtClubsHobbiesValues.Text, Integer)
+            EntWeeklyTotal = EntWeeklyTotal + CType(txtClubsHobbiesValues.Text, Decimal)
         ElseIf cboClubsHobbiesPP.SelectedIndex = 1 Then
-            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtClubsHobbiesValues.Text, Integer)
+            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtClubsHobbiesValues.Text, Decimal)
         ElseIf cboClubsHobbiesPP.SelectedIndex = 2 Then
-            EntMonthlyTotal = EntMonthlyTotal + CType(txtClubsHobbiesValues.Text, Integer)
+            EntMonthlyTotal = EntMonthlyTotal + CType(txtClubsHobbiesValues.Text, Decimal)
         ElseIf cboClubsHobbiesPP.SelectedIndex = 3 Then
-            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtClubsHobbiesValues.Text, Integer)
+            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtClubsHobbiesValues.Text, Decimal)
         ElseIf cboClubsHobbiesPP.SelectedIndex = 4 Then
-            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtClubsHobbiesValues.Text, Integer)
+            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtClubsHobbiesValues.Text, Decimal)
         ElseIf cboClubsHobbiesPP.SelectedIndex = 5 Then
-            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtClubsHobbiesValues.Text, Integer)
+            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtClubsHobbiesValues.Text, Decimal)
         End If
 
         If cboEnterCusOnePP.SelectedIndex = 0 Then
-            EntWeeklyTotal = EntWeeklyTotal + CType(txtEnterCusOneValue.Text, Integer)
+            EntWeeklyTotal = EntWeeklyTotal + CType(txtEnterCusOneValue.Text, Decimal)
         ElseIf cboEnterCusOnePP.SelectedIndex = 1 Then
-            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtEnterCusOneValue.Text, Integer)
+            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtEnterCusOneValue.Text, Decimal)
         ElseIf cboEnterCusOnePP.SelectedIndex = 2 Then
-            EntMonthlyTotal = EntMonthlyTotal + CType(txtEnterCusOneValue.Text, Integer)
+            EntMonthlyTotal = EntMonthlyTotal + CType(txtEnterCusOneValue.Text, Decimal)
         ElseIf cboEnterCusOnePP.SelectedIndex = 3 Then
-            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtEnterCusOneValue.Text, Integer)
+            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtEnterCusOneValue.Text, Decimal)
         ElseIf cboEnterCusOnePP.SelectedIndex = 4 Then
-            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtEnterCusOneValue.Text, Integer)
+            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtEnterCusOneValue.Text, Decimal)
         ElseIf cboEnterCusOnePP.SelectedIndex = 5 Then
-            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtEnterCusOneValue.Text, Integer)
+            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtEnterCusOneValue.Text, Decimal)
         End If
 
         If cboEnterCusTwoPP.SelectedIndex = 0 Then
-            EntWeeklyTotal = EntWeeklyTotal + CType(txtEnterCusTwoValue.Text, Integer)
+            EntWeeklyTotal = EntWeeklyTotal + CType(txtEnterCusTwoValue.Text, Decimal)
         ElseIf cboEnterCusTwoPP.SelectedIndex = 1 Then
-            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtEnterCusTwoValue.Text, Integer)
+            EntFortnightlyTotal = EntFortnightlyTotal + CType(txtEnterCusTwoValue.Text, Decimal)
         ElseIf cboEnterCusTwoPP.SelectedIndex = 2 Then
-            EntMonthlyTotal = EntMonthlyTotal + CType(txtEnterCusTwoValue.Text, Integer)
+            EntMonthlyTotal = EntMonthlyTotal + CType(txtEnterCusTwoValue.Text, Decimal)
         ElseIf cboEnterCusTwoPP.SelectedIndex = 3 Then
-            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtEnterCusTwoValue.Text, Integer)
+            EntQuarterlyTotal = EntQuarterlyTotal + CType(txtEnterCusTwoValue.Text, Decimal)
         ElseIf cboEnterCusTwoPP.SelectedIndex = 4 Then
-            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtEnterCusTwoValue.Text, Integer)
+            EntSixMonthlyTotal = EntSixMonthlyTotal + CType(txtEnterCusTwoValue.Text, Decimal)
         ElseIf cboEnterCusTwoPP.SelectedIndex = 5 Then
-            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtEnterCusTwoValue.Text, Integer)
+            EntAnnuallyTotal = EntAnnuallyTotal + CType(txtEnterCusTwoValue.Text, Decimal)
         End If
 
         '////////////////////////////////////////////////////////////////////////////////////////////
@@ -862,88 +859,88 @@ Partial Public Class Form1
         If cboRegistrationPP.SelectedIndex = 0 Then
             ' Transport category. Registration is the first item and so assigns. Insurances,
             ' associations, maintenance, petrol and oil, and repayments add after it.
-            TransWeeklyTotal = CType(txtRegistrationValue.Text, Integer)
+            TransWeeklyTotal = CType(txtRegistrationValue.Text, Decimal)
         ElseIf cboRegistrationPP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = CType(txtRegistrationValue.Text, Integer)
+            TransFortnightlyTotal = CType(txtRegistrationValue.Text, Decimal)
         ElseIf cboRegistrationPP.SelectedIndex = 2 Then
-            TransMonthlyTotal = CType(txtRegistrationValue.Text, Integer)
+            TransMonthlyTotal = CType(txtRegistrationValue.Text, Decimal)
         ElseIf cboRegistrationPP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = CType(txtRegistrationValue.Text, Integer)
+            TransQuarterlyTotal = CType(txtRegistrationValue.Text, Decimal)
         ElseIf cboRegistrationPP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = CType(txtRegistrationValue.Text, Integer)
+            TransSixMonthlyTotal = CType(txtRegistrationValue.Text, Decimal)
         ElseIf cboRegistrationPP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = CType(txtRegistrationValue.Text, Integer)
+            TransAnnuallyTotal = CType(txtRegistrationValue.Text, Decimal)
         End If
 
 
         If cboInsurancesPP.SelectedIndex = 0 Then
-            TransWeeklyTotal = TransWeeklyTotal + CType(txtInsurancesValue.Text, Integer)
+            TransWeeklyTotal = TransWeeklyTotal + CType(txtInsurancesValue.Text, Decimal)
         ElseIf cboInsurancesPP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtInsurancesValue.Text, Integer)
+            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtInsurancesValue.Text, Decimal)
         ElseIf cboInsurancesPP.SelectedIndex = 2 Then
-            TransMonthlyTotal = TransMonthlyTotal + CType(txtInsurancesValue.Text, Integer)
+            TransMonthlyTotal = TransMonthlyTotal + CType(txtInsurancesValue.Text, Decimal)
         ElseIf cboInsurancesPP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtInsurancesValue.Text, Integer)
+            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtInsurancesValue.Text, Decimal)
         ElseIf cboInsurancesPP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtInsurancesValue.Text, Integer)
+            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtInsurancesValue.Text, Decimal)
         ElseIf cboInsurancesPP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtInsurancesValue.Text, Integer)
+            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtInsurancesValue.Text, Decimal)
         End If
 
         If cboAssociationsPP.SelectedIndex = 0 Then
-            TransWeeklyTotal = TransWeeklyTotal + CType(txtAssociationsValue.Text, Integer)
+            TransWeeklyTotal = TransWeeklyTotal + CType(txtAssociationsValue.Text, Decimal)
         ElseIf cboAssociationsPP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtAssociationsValue.Text, Integer)
+            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtAssociationsValue.Text, Decimal)
         ElseIf cboAssociationsPP.SelectedIndex = 2 Then
-            TransMonthlyTotal = TransMonthlyTotal + CType(txtAssociationsValue.Text, Integer)
+            TransMonthlyTotal = TransMonthlyTotal + CType(txtAssociationsValue.Text, Decimal)
         ElseIf cboAssociationsPP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtAssociationsValue.Text, Integer)
+            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtAssociationsValue.Text, Decimal)
         ElseIf cboAssociationsPP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtAssociationsValue.Text, Integer)
+            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtAssociationsValue.Text, Decimal)
         ElseIf cboAssociationsPP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtAssociationsValue.Text, Integer)
+            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtAssociationsValue.Text, Decimal)
         End If
 
         If cboMaintenancePP.SelectedIndex = 0 Then
-            TransWeeklyTotal = TransWeeklyTotal + CType(txtMaintenanceValue.Text, Integer)
+            TransWeeklyTotal = TransWeeklyTotal + CType(txtMaintenanceValue.Text, Decimal)
         ElseIf cboMaintenancePP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtMaintenanceValue.Text, Integer)
+            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtMaintenanceValue.Text, Decimal)
         ElseIf cboMaintenancePP.SelectedIndex = 2 Then
-            TransMonthlyTotal = TransMonthlyTotal + CType(txtMaintenanceValue.Text, Integer)
+            TransMonthlyTotal = TransMonthlyTotal + CType(txtMaintenanceValue.Text, Decimal)
         ElseIf cboMaintenancePP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtMaintenanceValue.Text, Integer)
+            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtMaintenanceValue.Text, Decimal)
         ElseIf cboMaintenancePP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtMaintenanceValue.Text, Integer)
+            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtMaintenanceValue.Text, Decimal)
         ElseIf cboMaintenancePP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtMaintenanceValue.Text, Integer)
+            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtMaintenanceValue.Text, Decimal)
         End If
 
         If cboPetrolOilPP.SelectedIndex = 0 Then
-            TransWeeklyTotal = TransWeeklyTotal + CType(txtPetrolOilValue.Text, Integer)
+            TransWeeklyTotal = TransWeeklyTotal + CType(txtPetrolOilValue.Text, Decimal)
         ElseIf cboPetrolOilPP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtPetrolOilValue.Text, Integer)
+            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtPetrolOilValue.Text, Decimal)
         ElseIf cboPetrolOilPP.SelectedIndex = 2 Then
-            TransMonthlyTotal = TransMonthlyTotal + CType(txtPetrolOilValue.Text, Integer)
+            TransMonthlyTotal = TransMonthlyTotal + CType(txtPetrolOilValue.Text, Decimal)
         ElseIf cboPetrolOilPP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtPetrolOilValue.Text, Integer)
+            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtPetrolOilValue.Text, Decimal)
         ElseIf cboPetrolOilPP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtPetrolOilValue.Text, Integer)
+            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtPetrolOilValue.Text, Decimal)
         ElseIf cboPetrolOilPP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtPetrolOilValue.Text, Integer)
+            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtPetrolOilValue.Text, Decimal)
         End If
 
         If cboRepaymentsPP.SelectedIndex = 0 Then
-            TransWeeklyTotal = TransWeeklyTotal + CType(txtRepaymentsValue.Text, Integer)
+            TransWeeklyTotal = TransWeeklyTotal + CType(txtRepaymentsValue.Text, Decimal)
         ElseIf cboRepaymentsPP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtRepaymentsValue.Text, Integer)
+            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtRepaymentsValue.Text, Decimal)
         ElseIf cboRepaymentsPP.SelectedIndex = 2 Then
-            TransMonthlyTotal = TransMonthlyTotal + CType(txtRepaymentsValue.Text, Integer)
+            TransMonthlyTotal = TransMonthlyTotal + CType(txtRepaymentsValue.Text, Decimal)
         ElseIf cboRepaymentsPP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtRepaymentsValue.Text, Integer)
+            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtRepaymentsValue.Text, Decimal)
         ElseIf cboRepaymentsPP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtRepaymentsValue.Text, Integer)
+            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtRepaymentsValue.Text, Decimal)
         ElseIf cboRepaymentsPP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtRepaymentsValue.Text, Integer)
+            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtRepaymentsValue.Text, Decimal)
         End If
 
         '////////////////////////////////////////////////////////////////////////////////////////////
@@ -951,45 +948,45 @@ Partial Public Class Form1
         If cboPublicTransportPP.SelectedIndex = 0 Then
             ' Public transport and the two custom transport items still add into the Transport
             ' sums, even though the divider above might suggest a new category starts here.
-            TransWeeklyTotal = TransWeeklyTotal + CType(txtPublicTransportValue.Text, Integer)
+            TransWeeklyTotal = TransWeeklyTotal + CType(txtPublicTransportValue.Text, Decimal)
         ElseIf cboPublicTransportPP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtPublicTransportValue.Text, Integer)
+            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtPublicTransportValue.Text, Decimal)
         ElseIf cboPublicTransportPP.SelectedIndex = 2 Then
-            TransMonthlyTotal = TransMonthlyTotal + CType(txtPublicTransportValue.Text, Integer)
+            TransMonthlyTotal = TransMonthlyTotal + CType(txtPublicTransportValue.Text, Decimal)
         ElseIf cboPublicTransportPP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtPublicTransportValue.Text, Integer)
+            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtPublicTransportValue.Text, Decimal)
         ElseIf cboPublicTransportPP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtPublicTransportValue.Text, Integer)
+            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtPublicTransportValue.Text, Decimal)
         ElseIf cboPublicTransportPP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtPublicTransportValue.Text, Integer)
+            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtPublicTransportValue.Text, Decimal)
         End If
 
         If cboTransportCatOnePP.SelectedIndex = 0 Then
-            TransWeeklyTotal = TransWeeklyTotal + CType(txtTransportCatOneValue.Text, Integer)
+            TransWeeklyTotal = TransWeeklyTotal + CType(txtTransportCatOneValue.Text, Decimal)
         ElseIf cboTransportCatOnePP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtTransportCatOneValue.Text, Integer)
+            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtTransportCatOneValue.Text, Decimal)
         ElseIf cboTransportCatOnePP.SelectedIndex = 2 Then
-            TransMonthlyTotal = TransMonthlyTotal + CType(txtTransportCatOneValue.Text, Integer)
+            TransMonthlyTotal = TransMonthlyTotal + CType(txtTransportCatOneValue.Text, Decimal)
         ElseIf cboTransportCatOnePP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtTransportCatOneValue.Text, Integer)
+            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtTransportCatOneValue.Text, Decimal)
         ElseIf cboTransportCatOnePP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtTransportCatOneValue.Text, Integer)
+            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtTransportCatOneValue.Text, Decimal)
         ElseIf cboTransportCatOnePP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtTransportCatOneValue.Text, Integer)
+            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtTransportCatOneValue.Text, Decimal)
         End If
 
         If cboTransportCatTwoPP.SelectedIndex = 0 Then
-            TransWeeklyTotal = TransWeeklyTotal + CType(txtTransportCatTwoValue.Text, Integer)
+            TransWeeklyTotal = TransWeeklyTotal + CType(txtTransportCatTwoValue.Text, Decimal)
         ElseIf cboTransportCatTwoPP.SelectedIndex = 1 Then
-            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtTransportCatTwoValue.Text, Integer)
+            TransFortnightlyTotal = TransFortnightlyTotal + CType(txtTransportCatTwoValue.Text, Decimal)
         ElseIf cboTransportCatTwoPP.SelectedIndex = 2 Then
-            TransMonthlyTotal = TransMonthlyTotal + CType(txtTransportCatTwoValue.Text, Integer)
+            TransMonthlyTotal = TransMonthlyTotal + CType(txtTransportCatTwoValue.Text, Decimal)
         ElseIf cboTransportCatTwoPP.SelectedIndex = 3 Then
-            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtTransportCatTwoValue.Text, Integer)
+            TransQuarterlyTotal = TransQuarterlyTotal + CType(txtTransportCatTwoValue.Text, Decimal)
         ElseIf cboTransportCatTwoPP.SelectedIndex = 4 Then
-            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtTransportCatTwoValue.Text, Integer)
+            TransSixMonthlyTotal = TransSixMonthlyTotal + CType(txtTransportCatTwoValue.Text, Decimal)
         ElseIf cboTransportCatTwoPP.SelectedIndex = 5 Then
-            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtTransportCatTwoValue.Text, Integer)
+            TransAnnuallyTotal = TransAnnuallyTotal + CType(txtTransportCatTwoValue.Text, Decimal)
         End If
 
         '////////////////////////////////////////////////////////////////////////////////////////////
@@ -999,115 +996,115 @@ Partial Public Class Form1
             ' Personal category. Self clothing and shoes is the first item and so assigns. The
             ' combos and text boxes in this category do not use the PP and Value name endings
             ' found elsewhere. A search on those endings will miss them.
-            PersWeeklyTotal = CType(txtSelfClothingShoes.Text, Integer)
+            PersWeeklyTotal = CType(txtSelfClothingShoes.Text, Decimal)
         ElseIf cboSelfClothingShoes.SelectedIndex = 1 Then
-            PersFortnightlyTotal = CType(txtSelfClothingShoes.Text, Integer)
+            PersFortnightlyTotal = CType(txtSelfClothingShoes.Text, Decimal)
         ElseIf cboSelfClothingShoes.SelectedIndex = 2 Then
-            PersMonthlyTotal = CType(txtSelfClothingShoes.Text, Integer)
+            PersMonthlyTotal = CType(txtSelfClothingShoes.Text, Decimal)
         ElseIf cboSelfClothingShoes.SelectedIndex = 3 Then
-            PersQuarterlyTotal = CType(txtSelfClothingShoes.Text, Integer)
+            PersQuarterlyTotal = CType(txtSelfClothingShoes.Text, Decimal)
         ElseIf cboSelfClothingShoes.SelectedIndex = 4 Then
-            PersSixMonthlyTotal = CType(txtSelfClothingShoes.Text, Integer)
+            PersSixMonthlyTotal = CType(txtSelfClothingShoes.Text, Decimal)
         ElseIf cboSelfClothingShoes.SelectedIndex = 5 Then
-            PersAnnuallyTotal = CType(txtSelfClothingShoes.Text, Integer)
+            PersAnnuallyTotal = CType(txtSelfClothingShoes.Text, Decimal)
         End If
 
         If cboSelfHairCare.SelectedIndex = 0 Then
-            PersWeeklyTotal = PersWeeklyTotal + CType(txtSelfHairCare.Text, Integer)
+            PersWeeklyTotal = PersWeeklyTotal + CType(txtSelfHairCare.Text, Decimal)
         ElseIf cboSelfHairCare.SelectedIndex = 1 Then
-            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtSelfHairCare.Text, Integer)
+            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtSelfHairCare.Text, Decimal)
         ElseIf cboSelfHairCare.SelectedIndex = 2 Then
-            PersMonthlyTotal = PersMonthlyTotal + CType(txtSelfHairCare.Text, Integer)
+            PersMonthlyTotal = PersMonthlyTotal + CType(txtSelfHairCare.Text, Decimal)
         ElseIf cboSelfHairCare.SelectedIndex = 3 Then
-            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtSelfHairCare.Text, Integer)
+            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtSelfHairCare.Text, Decimal)
         ElseIf cboSelfHairCare.SelectedIndex = 4 Then
-            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtSelfHairCare.Text, Integer)
+            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtSelfHairCare.Text, Decimal)
         ElseIf cboSelfHairCare.SelectedIndex = 5 Then
-            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtSelfHairCare.Text, Integer)
+            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtSelfHairCare.Text, Decimal)
         End If
 
         If cboSelfToiletries.SelectedIndex = 0 Then
-            PersWeeklyTotal = PersWeeklyTotal + CType(txtSelfToiletries.Text, Integer)
+            PersWeeklyTotal = PersWeeklyTotal + CType(txtSelfToiletries.Text, Decimal)
         ElseIf cboSelfToiletries.SelectedIndex = 1 Then
-            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtSelfToiletries.Text, Integer)
+            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtSelfToiletries.Text, Decimal)
         ElseIf cboSelfToiletries.SelectedIndex = 2 Then
-            PersMonthlyTotal = PersMonthlyTotal + CType(txtSelfToiletries.Text, Integer)
+            PersMonthlyTotal = PersMonthlyTotal + CType(txtSelfToiletries.Text, Decimal)
         ElseIf cboSelfToiletries.SelectedIndex = 3 Then
-            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtSelfToiletries.Text, Integer)
+            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtSelfToiletries.Text, Decimal)
         ElseIf cboSelfToiletries.SelectedIndex = 4 Then
-            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtSelfToiletries.Text, Integer)
+            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtSelfToiletries.Text, Decimal)
         ElseIf cboSelfToiletries.SelectedIndex = 5 Then
-            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtSelfToiletries.Text, Integer)
+            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtSelfToiletries.Text, Decimal)
         End If
 
         If cboPartnerClothingShoes.SelectedIndex = 0 Then
-            PersWeeklyTotal = PersWeeklyTotal + CType(txtPartnerClothingShoes.Text, Integer)
+            PersWeeklyTotal = PersWeeklyTotal + CType(txtPartnerClothingShoes.Text, Decimal)
         ElseIf cboPartnerClothingShoes.SelectedIndex = 1 Then
-            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtPartnerClothingShoes.Text, Integer)
+            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtPartnerClothingShoes.Text, Decimal)
         ElseIf cboPartnerClothingShoes.SelectedIndex = 2 Then
-            PersMonthlyTotal = PersMonthlyTotal + CType(txtPartnerClothingShoes.Text, Integer)
+            PersMonthlyTotal = PersMonthlyTotal + CType(txtPartnerClothingShoes.Text, Decimal)
         ElseIf cboPartnerClothingShoes.SelectedIndex = 3 Then
-            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtPartnerClothingShoes.Text, Integer)
+            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtPartnerClothingShoes.Text, Decimal)
         ElseIf cboPartnerClothingShoes.SelectedIndex = 4 Then
-            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtPartnerClothingShoes.Text, Integer)
+            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtPartnerClothingShoes.Text, Decimal)
         ElseIf cboPartnerClothingShoes.SelectedIndex = 5 Then
-            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtPartnerClothingShoes.Text, Integer)
+            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtPartnerClothingShoes.Text, Decimal)
         End If
 
         If cboPartnerHairCare.SelectedIndex = 0 Then
-            PersWeeklyTotal = PersWeeklyTotal + CType(txtPartnerHairCare.Text, Integer)
+            PersWeeklyTotal = PersWeeklyTotal + CType(txtPartnerHairCare.Text, Decimal)
         ElseIf cboPartnerHairCare.SelectedIndex = 1 Then
-            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtPartnerHairCare.Text, Integer)
+            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtPartnerHairCare.Text, Decimal)
         ElseIf cboPartnerHairCare.SelectedIndex = 2 Then
-            PersMonthlyTotal = PersMonthlyTotal + CType(txtPartnerHairCare.Text, Integer)
+            PersMonthlyTotal = PersMonthlyTotal + CType(txtPartnerHairCare.Text, Decimal)
         ElseIf cboPartnerHairCare.SelectedIndex = 3 Then
-            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtPartnerHairCare.Text, Integer)
+            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtPartnerHairCare.Text, Decimal)
         ElseIf cboPartnerHairCare.SelectedIndex = 4 Then
-            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtPartnerHairCare.Text, Integer)
+            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtPartnerHairCare.Text, Decimal)
         ElseIf cboPartnerHairCare.SelectedIndex = 5 Then
-            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtPartnerHairCare.Text, Integer)
+            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtPartnerHairCare.Text, Decimal)
         End If
 
         If cboPartnerToiletriesCosmetics.SelectedIndex = 0 Then
-            PersWeeklyTotal = PersWeeklyTotal + CType(txtPartnerToiletriesCosmetics.Text, Integer)
+            PersWeeklyTotal = PersWeeklyTotal + CType(txtPartnerToiletriesCosmetics.Text, Decimal)
         ElseIf cboPartnerToiletriesCosmetics.SelectedIndex = 1 Then
-            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtPartnerToiletriesCosmetics.Text, Integer)
+            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtPartnerToiletriesCosmetics.Text, Decimal)
         ElseIf cboPartnerToiletriesCosmetics.SelectedIndex = 2 Then
-            PersMonthlyTotal = PersMonthlyTotal + CType(txtPartnerToiletriesCosmetics.Text, Integer)
+            PersMonthlyTotal = PersMonthlyTotal + CType(txtPartnerToiletriesCosmetics.Text, Decimal)
         ElseIf cboPartnerToiletriesCosmetics.SelectedIndex = 3 Then
-            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtPartnerToiletriesCosmetics.Text, Integer)
+            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtPartnerToiletriesCosmetics.Text, Decimal)
         ElseIf cboPartnerToiletriesCosmetics.SelectedIndex = 4 Then
-            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtPartnerToiletriesCosmetics.Text, Integer)
+            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtPartnerToiletriesCosmetics.Text, Decimal)
         ElseIf cboPartnerToiletriesCosmetics.SelectedIndex = 5 Then
-            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtPartnerToiletriesCosmetics.Text, Integer)
+            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtPartnerToiletriesCosmetics.Text, Decimal)
         End If
 
         If cboCustomePPOnePers.SelectedIndex = 0 Then
-            PersWeeklyTotal = PersWeeklyTotal + CType(txtCustomOneValuePers.Text, Integer)
+            PersWeeklyTotal = PersWeeklyTotal + CType(txtCustomOneValuePers.Text, Decimal)
         ElseIf cboCustomePPOnePers.SelectedIndex = 1 Then
-            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtCustomOneValuePers.Text, Integer)
+            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtCustomOneValuePers.Text, Decimal)
         ElseIf cboCustomePPOnePers.SelectedIndex = 2 Then
-            PersMonthlyTotal = PersMonthlyTotal + CType(txtCustomOneValuePers.Text, Integer)
+            PersMonthlyTotal = PersMonthlyTotal + CType(txtCustomOneValuePers.Text, Decimal)
         ElseIf cboCustomePPOnePers.SelectedIndex = 3 Then
-            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtCustomOneValuePers.Text, Integer)
+            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtCustomOneValuePers.Text, Decimal)
         ElseIf cboCustomePPOnePers.SelectedIndex = 4 Then
-            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtCustomOneValuePers.Text, Integer)
+            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtCustomOneValuePers.Text, Decimal)
         ElseIf cboCustomePPOnePers.SelectedIndex = 5 Then
-            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtCustomOneValuePers.Text, Integer)
+            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtCustomOneValuePers.Text, Decimal)
         End If
 
         If cboCustomePPTwoPers.SelectedIndex = 0 Then
-            PersWeeklyTotal = PersWeeklyTotal + CType(txtCustomTwoValuePers.Text, Integer)
+            PersWeeklyTotal = PersWeeklyTotal + CType(txtCustomTwoValuePers.Text, Decimal)
         ElseIf cboCustomePPTwoPers.SelectedIndex = 1 Then
-            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtCustomTwoValuePers.Text, Integer)
+            PersFortnightlyTotal = PersFortnightlyTotal + CType(txtCustomTwoValuePers.Text, Decimal)
         ElseIf cboCustomePPTwoPers.SelectedIndex = 2 Then
-            PersMonthlyTotal = PersMonthlyTotal + CType(txtCustomTwoValuePers.Text, Integer)
+            PersMonthlyTotal = PersMonthlyTotal + CType(txtCustomTwoValuePers.Text, Decimal)
         ElseIf cboCustomePPTwoPers.SelectedIndex = 3 Then
-            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtCustomTwoValuePers.Text, Integer)
+            PersQuarterlyTotal = PersQuarterlyTotal + CType(txtCustomTwoValuePers.Text, Decimal)
         ElseIf cboCustomePPTwoPers.SelectedIndex = 4 Then
-            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtCustomTwoValuePers.Text, Integer)
+            PersSixMonthlyTotal = PersSixMonthlyTotal + CType(txtCustomTwoValuePers.Text, Decimal)
         ElseIf cboCustomePPTwoPers.SelectedIndex = 5 Then
-            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtCustomTwoValuePers.Text, Integer)
+            PersAnnuallyTotal = PersAnnuallyTotal + CType(txtCustomTwoValuePers.Text, Decimal)
         End If
 
         '////////////////////////////////////////////////////////////////////////////////////////////
@@ -1115,101 +1112,101 @@ Partial Public Class Form1
         If cmbDocPP.SelectedIndex = 0 Then
             ' Health category. The doctor item is first and so assigns. Dentist, optometrist,
             ' specialist, pharmacy and the two custom health items add after it.
-            HealthWeeklyTotal = CType(txtDocValue.Text, Integer)
+            HealthWeeklyTotal = CType(txtDocValue.Text, Decimal)
         ElseIf cmbDocPP.SelectedIndex = 1 Then
-            HealthFortnightlyTotal = CType(txtDocValue.Text, Integer)
+            HealthFortnightlyTotal = CType(txtDocValue.Text, Decimal)
         ElseIf cmbDocPP.SelectedIndex = 2 Then
-            HealthMonthlyTotal = CType(txtDocValue.Text, Integer)
+            HealthMonthlyTotal = CType(txtDocValue.Text, Decimal)
         ElseIf cmbDocPP.SelectedIndex = 3 Then
-            HealthQuarterlyTotal = CType(txtDocValue.Text, Integer)
+            HealthQuarterlyTotal = CType(txtDocValue.Text, Decimal)
         ElseIf cmbDocPP.SelectedIndex = 4 Then
-            HealthSixMonthlyTotal = CType(txtDocValue.Text, Integer)
+            HealthSixMonthlyTotal = CType(txtDocValue.Text, Decimal)
         ElseIf cmbDocPP.SelectedIndex = 5 Then
-            HealthAnnuallyTotal = CType(txtDocValue.Text, Integer)
+            HealthAnnuallyTotal = CType(txtDocValue.Text, Decimal)
         End If
 
         If cmbDentistPP.SelectedIndex = 0 Then
-            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtDentistValue.Text, Integer)
+            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtDentistValue.Text, Decimal)
         ElseIf cmbDentistPP.SelectedIndex = 1 Then
-            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtDentistValue.Text, Integer)
+            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtDentistValue.Text, Decimal)
         ElseIf cmbDentistPP.SelectedIndex = 2 Then
-            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtDentistValue.Text, Integer)
+            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtDentistValue.Text, Decimal)
         ElseIf cmbDentistPP.SelectedIndex = 3 Then
-            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtDentistValue.Text, Integer)
+            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtDentistValue.Text, Decimal)
         ElseIf cmbDentistPP.SelectedIndex = 4 Then
-            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtDentistValue.Text, Integer)
+            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtDentistValue.Text, Decimal)
         ElseIf cmbDentistPP.SelectedIndex = 5 Then
-            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtDentistValue.Text, Integer)
+            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtDentistValue.Text, Decimal)
         End If
 
         If cmbOptometristPP.SelectedIndex = 0 Then
-            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtOptometristValue.Text, Integer)
+            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtOptometristValue.Text, Decimal)
         ElseIf cmbOptometristPP.SelectedIndex = 1 Then
-            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtOptometristValue.Text, Integer)
+            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtOptometristValue.Text, Decimal)
         ElseIf cmbOptometristPP.SelectedIndex = 2 Then
-            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtOptometristValue.Text, Integer)
+            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtOptometristValue.Text, Decimal)
         ElseIf cmbOptometristPP.SelectedIndex = 3 Then
-            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtOptometristValue.Text, Integer)
+            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtOptometristValue.Text, Decimal)
         ElseIf cmbOptometristPP.SelectedIndex = 4 Then
-            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtOptometristValue.Text, Integer)
+            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtOptometristValue.Text, Decimal)
         ElseIf cmbOptometristPP.SelectedIndex = 5 Then
-            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtOptometristValue.Text, Integer)
+            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtOptometristValue.Text, Decimal)
         End If
 
         If cmbSpecialistPP.SelectedIndex = 0 Then
-            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtSpecialistValue.Text, Integer)
+            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtSpecialistValue.Text, Decimal)
         ElseIf cmbSpecialistPP.SelectedIndex = 1 Then
-            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtSpecialistValue.Text, Integer)
+            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtSpecialistValue.Text, Decimal)
         ElseIf cmbSpecialistPP.SelectedIndex = 2 Then
-            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtSpecialistValue.Text, Integer)
+            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtSpecialistValue.Text, Decimal)
         ElseIf cmbSpecialistPP.SelectedIndex = 3 Then
-            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtSpecialistValue.Text, Integer)
+            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtSpecialistValue.Text, Decimal)
         ElseIf cmbSpecialistPP.SelectedIndex = 4 Then
-            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtSpecialistValue.Text, Integer)
+            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtSpecialistValue.Text, Decimal)
         ElseIf cmbSpecialistPP.SelectedIndex = 5 Then
-            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtSpecialistValue.Text, Integer)
+            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtSpecialistValue.Text, Decimal)
         End If
 
         If cmbPharmacyPP.SelectedIndex = 0 Then
-            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtPharmacyValue.Text, Integer)
+            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtPharmacyValue.Text, Decimal)
         ElseIf cmbPharmacyPP.SelectedIndex = 1 Then
-            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtPharmacyValue.Text, Integer)
+            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtPharmacyValue.Text, Decimal)
         ElseIf cmbPharmacyPP.SelectedIndex = 2 Then
-            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtPharmacyValue.Text, Integer)
+            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtPharmacyValue.Text, Decimal)
         ElseIf cmbPharmacyPP.SelectedIndex = 3 Then
-            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtPharmacyValue.Text, Integer)
+            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtPharmacyValue.Text, Decimal)
         ElseIf cmbPharmacyPP.SelectedIndex = 4 Then
-            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtPharmacyValue.Text, Integer)
+            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtPharmacyValue.Text, Decimal)
         ElseIf cmbPharmacyPP.SelectedIndex = 5 Then
-            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtPharmacyValue.Text, Integer)
+            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtPharmacyValue.Text, Decimal)
         End If
 
         If cmbHealthCustCatOnePP.SelectedIndex = 0 Then
-            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtHealthCustCatOneValue.Text, Integer)
+            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtHealthCustCatOneValue.Text, Decimal)
         ElseIf cmbHealthCustCatOnePP.SelectedIndex = 1 Then
-            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtHealthCustCatOneValue.Text, Integer)
+            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtHealthCustCatOneValue.Text, Decimal)
         ElseIf cmbHealthCustCatOnePP.SelectedIndex = 2 Then
-            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtHealthCustCatOneValue.Text, Integer)
+            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtHealthCustCatOneValue.Text, Decimal)
         ElseIf cmbHealthCustCatOnePP.SelectedIndex = 3 Then
-            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtHealthCustCatOneValue.Text, Integer)
+            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtHealthCustCatOneValue.Text, Decimal)
         ElseIf cmbHealthCustCatOnePP.SelectedIndex = 4 Then
-            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtHealthCustCatOneValue.Text, Integer)
+            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtHealthCustCatOneValue.Text, Decimal)
         ElseIf cmbHealthCustCatOnePP.SelectedIndex = 5 Then
-            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtHealthCustCatOneValue.Text, Integer)
+            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtHealthCustCatOneValue.Text, Decimal)
         End If
 
         If cmbHealthCustCatTwoPP.SelectedIndex = 0 Then
-            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtHealthCustCatTwoValue.Text, Integer)
+            HealthWeeklyTotal = HealthWeeklyTotal + CType(txtHealthCustCatTwoValue.Text, Decimal)
         ElseIf cmbHealthCustCatTwoPP.SelectedIndex = 1 Then
-            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtHealthCustCatTwoValue.Text, Integer)
+            HealthFortnightlyTotal = HealthFortnightlyTotal + CType(txtHealthCustCatTwoValue.Text, Decimal)
         ElseIf cmbHealthCustCatTwoPP.SelectedIndex = 2 Then
-            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtHealthCustCatTwoValue.Text, Integer)
+            HealthMonthlyTotal = HealthMonthlyTotal + CType(txtHealthCustCatTwoValue.Text, Decimal)
         ElseIf cmbHealthCustCatTwoPP.SelectedIndex = 3 Then
-            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtHealthCustCatTwoValue.Text, Integer)
+            HealthQuarterlyTotal = HealthQuarterlyTotal + CType(txtHealthCustCatTwoValue.Text, Decimal)
         ElseIf cmbHealthCustCatTwoPP.SelectedIndex = 4 Then
-            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtHealthCustCatTwoValue.Text, Integer)
+            HealthSixMonthlyTotal = HealthSixMonthlyTotal + CType(txtHealthCustCatTwoValue.Text, Decimal)
         ElseIf cmbHealthCustCatTwoPP.SelectedIndex = 5 Then
-            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtHealthCustCatTwoValue.Text, Integer)
+            HealthAnnuallyTotal = HealthAnnuallyTotal + CType(txtHealthCustCatTwoValue.Text, Decimal)
         End If
 
 
@@ -1217,105 +1214,105 @@ Partial Public Class Form1
             ' Food category. Supermarket is the first item and so assigns. This category has three
             ' custom items, where the others have two. All of them add into the same six Food
             ' sums.
-            FoodWeeklyTotal = CType(txtSupermarketValue.Text, Integer)
+            FoodWeeklyTotal = CType(txtSupermarketValue.Text, Decimal)
         ElseIf cmbSupermarketPP.SelectedIndex = 1 Then
-            FoodFortnightlyTotal = CType(txtSupermarketValue.Text, Integer)
+            FoodFortnightlyTotal = CType(txtSupermarketValue.Text, Decimal)
         ElseIf cmbSupermarketPP.SelectedIndex = 2 Then
-            FoodMonthlyTotal = CType(txtSupermarketValue.Text, Integer)
+            FoodMonthlyTotal = CType(txtSupermarketValue.Text, Decimal)
         ElseIf cmbSupermarketPP.SelectedIndex = 3 Then
-            FoodQuarterlyTotal = CType(txtSupermarketValue.Text, Integer)
+            FoodQuarterlyTotal = CType(txtSupermarketValue.Text, Decimal)
         ElseIf cmbSupermarketPP.SelectedIndex = 4 Then
-            FoodSixMonthlyTotal = CType(txtSupermarketValue.Text, Integer)
+            FoodSixMonthlyTotal = CType(txtSupermarketValue.Text, Decimal)
         ElseIf cmbSupermarketPP.SelectedIndex = 5 Then
-            FoodAnnuallyTotal = CType(txtSupermarketValue.Text, Integer)
+            FoodAnnuallyTotal = CType(txtSupermarketValue.Text, Decimal)
         End If
 
         If cmbFruitVegetablesPP.SelectedIndex = 0 Then
-            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtFruitVegetablesValue.Text, Integer)
+            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtFruitVegetablesValue.Text, Decimal)
         ElseIf cmbFruitVegetablesPP.SelectedIndex = 1 Then
-            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtFruitVegetablesValue.Text, Integer)
+            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtFruitVegetablesValue.Text, Decimal)
         ElseIf cmbFruitVegetablesPP.SelectedIndex = 2 Then
-            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtFruitVegetablesValue.Text, Integer)
+            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtFruitVegetablesValue.Text, Decimal)
         ElseIf cmbFruitVegetablesPP.SelectedIndex = 3 Then
-            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtFruitVegetablesValue.Text, Integer)
+            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtFruitVegetablesValue.Text, Decimal)
         ElseIf cmbFruitVegetablesPP.SelectedIndex = 4 Then
-            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFruitVegetablesValue.Text, Integer)
+            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFruitVegetablesValue.Text, Decimal)
         ElseIf cmbFruitVegetablesPP.SelectedIndex = 5 Then
-            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFruitVegetablesValue.Text, Integer)
+            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFruitVegetablesValue.Text, Decimal)
         End If
 
         If cmbButcherPP.SelectedIndex = 0 Then
-            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtButcherValue.Text, Integer)
+            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtButcherValue.Text, Decimal)
         ElseIf cmbButcherPP.SelectedIndex = 1 Then
-            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtButcherValue.Text, Integer)
+            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtButcherValue.Text, Decimal)
         ElseIf cmbButcherPP.SelectedIndex = 2 Then
-            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtButcherValue.Text, Integer)
+            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtButcherValue.Text, Decimal)
         ElseIf cmbButcherPP.SelectedIndex = 3 Then
-            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtButcherValue.Text, Integer)
+            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtButcherValue.Text, Decimal)
         ElseIf cmbButcherPP.SelectedIndex = 4 Then
-            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtButcherValue.Text, Integer)
+            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtButcherValue.Text, Decimal)
         ElseIf cmbButcherPP.SelectedIndex = 5 Then
-            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtButcherValue.Text, Integer)
+            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtButcherValue.Text, Decimal)
         End If
 
         If cmbAlcoholPP.SelectedIndex = 0 Then
-            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtAlcoholValue.Text, Integer)
+            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtAlcoholValue.Text, Decimal)
         ElseIf cmbAlcoholPP.SelectedIndex = 1 Then
-            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtAlcoholValue.Text, Integer)
+            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtAlcoholValue.Text, Decimal)
         ElseIf cmbAlcoholPP.SelectedIndex = 2 Then
-            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtAlcoholValue.Text, Integer)
+            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtAlcoholValue.Text, Decimal)
         ElseIf cmbAlcoholPP.SelectedIndex = 3 Then
-            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtAlcoholValue.Text, Integer)
+            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtAlcoholValue.Text, Decimal)
         ElseIf cmbAlcoholPP.SelectedIndex = 4 Then
-            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtAlcoholValue.Text, Integer)
+            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtAlcoholValue.Text, Decimal)
         ElseIf cmbAlcoholPP.SelectedIndex = 5 Then
-            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtAlcoholValue.Text, Integer)
+            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtAlcoholValue.Text, Decimal)
         End If
 
         If cmbFoodCustOnePP.SelectedIndex = 0 Then
-            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtFoodCustOneValue.Text, Integer)
+            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtFoodCustOneValue.Text, Decimal)
         ElseIf cmbFoodCustOnePP.SelectedIndex = 1 Then
-            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtFoodCustOneValue.Text, Integer)
+            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtFoodCustOneValue.Text, Decimal)
         ElseIf cmbFoodCustOnePP.SelectedIndex = 2 Then
-            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtFoodCustOneValue.Text, Integer)
+            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtFoodCustOneValue.Text, Decimal)
         ElseIf cmbFoodCustOnePP.SelectedIndex = 3 Then
-            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtFoodCustOneValue.Text, Integer)
+            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtFoodCustOneValue.Text, Decimal)
         ElseIf cmbFoodCustOnePP.SelectedIndex = 4 Then
-            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFoodCustOneValue.Text, Integer)
+            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFoodCustOneValue.Text, Decimal)
         ElseIf cmbFoodCustOnePP.SelectedIndex = 5 Then
-            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFoodCustOneValue.Text, Integer)
+            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFoodCustOneValue.Text, Decimal)
         End If
 
         If cmbFoodCustTwoPP.SelectedIndex = 0 Then
-            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtFoodCustTwoValue.Text, Integer)
+            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtFoodCustTwoValue.Text, Decimal)
         ElseIf cmbFoodCustTwoPP.SelectedIndex = 1 Then
-            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtFoodCustTwoValue.Text, Integer)
+            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtFoodCustTwoValue.Text, Decimal)
         ElseIf cmbFoodCustTwoPP.SelectedIndex = 2 Then
-            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtFoodCustTwoValue.Text, Integer)
+            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtFoodCustTwoValue.Text, Decimal)
         ElseIf cmbFoodCustTwoPP.SelectedIndex = 3 Then
-            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtFoodCustTwoValue.Text, Integer)
+            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtFoodCustTwoValue.Text, Decimal)
         ElseIf cmbFoodCustTwoPP.SelectedIndex = 4 Then
-            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFoodCustTwoValue.Text, Integer)
+            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFoodCustTwoValue.Text, Decimal)
         ElseIf cmbFoodCustTwoPP.SelectedIndex = 5 Then
-            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFoodCustTwoValue.Text, Integer)
+            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFoodCustTwoValue.Text, Decimal)
         End If
 
         If cmbFoodCustThreePP.SelectedIndex = 0 Then
-            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtFoodCustThreeValue.Text, Integer)
+            FoodWeeklyTotal = FoodWeeklyTotal + CType(txtFoodCustThreeValue.Text, Decimal)
         ElseIf cmbFoodCustThreePP.SelectedIndex = 1 Then
-            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtFoodCustThreeValue.Text, Integer)
+            FoodFortnightlyTotal = FoodFortnightlyTotal + CType(txtFoodCustThreeValue.Text, Decimal)
         ElseIf cmbFoodCustThreePP.SelectedIndex = 2 Then
-            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtFoodCustThreeValue.Text, Integer)
+            FoodMonthlyTotal = FoodMonthlyTotal + CType(txtFoodCustThreeValue.Text, Decimal)
         ElseIf cmbFoodCustThreePP.SelectedIndex = 3 Then
-            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtFoodCustThreeValue.Text, Integer)
+            FoodQuarterlyTotal = FoodQuarterlyTotal + CType(txtFoodCustThreeValue.Text, Decimal)
         ElseIf cmbFoodCustThreePP.SelectedIndex = 4 Then
-            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFoodCustThreeValue.Text, Integer)
+            FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFoodCustThreeValue.Text, Decimal)
         ElseIf cmbFoodCustThreePP.SelectedIndex = 5 Then
             ' Every text conversion in the method happens above this point, and the first label is
             ' written below it. A bad entry in any box with a period selected therefore throws
             ' before any summary label changes, and all labels keep the values from the previous
             ' run.
-            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFoodCustThreeValue.Text, Integer)
+            FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFoodCustThreeValue.Text, Decimal)
         End If
         '///////////////////////////////////////////////////////////////////////////////////////////
         '///////////////////////////////////////////////////////////////////////////////////////////
