@@ -376,8 +376,14 @@ Partial Public Class Form1
             strLinksFull = Path + "Links.html"
             ' On .NET Framework, Process.Start passes a non-executable file to the Windows shell,
             ' so the page opens in whatever program is registered for .html files. A missing file
-            ' or a missing file association both throw into the Catch below.
-            System.Diagnostics.Process.Start(strLinksFull)
+            ' or a missing file association both throw into the Catch below. Mono on Linux does not
+            ' reach xdg-open by itself, so there the page is handed to xdg-open by name, and a missing
+            ' xdg-open throws.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                System.Diagnostics.Process.Start("xdg-open", """" & strLinksFull & """")
+            Else
+                System.Diagnostics.Process.Start(strLinksFull)
+            End If
         Catch ex As Exception
             MsgBox("An error has occurred while trying open the links page, the copy of Liks.html has been removed from the application folder.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Basic Budget - File read error")
         End Try

@@ -35,8 +35,13 @@ Public Class Form2
             ' AppPath is joined with no separator, so it must end in one: "C:\App\" gives
             ' "C:\App\BasicBudget_Info.pdf".
             strFilePath = strCalcAppPath + "BasicBudget_Info.pdf"
-            ' Opens the PDF with its associated program; a missing file or no handler throws.
-            System.Diagnostics.Process.Start(strFilePath)
+            ' Opens the PDF with its associated program; a missing file or no handler throws. Mono on
+            ' Linux does not reach xdg-open by itself, so there the file is handed to it by name.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                System.Diagnostics.Process.Start("xdg-open", """" & strFilePath & """")
+            Else
+                System.Diagnostics.Process.Start(strFilePath)
+            End If
         Catch ex As Exception
             MsgBox("An error has occurred while trying open the document, either the file is missing or you do not have Adobe Reader installed.", MsgBoxStyle.Critical, "Basic Budget - File read error")
         End Try

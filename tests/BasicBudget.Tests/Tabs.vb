@@ -1,14 +1,15 @@
 ''' <summary>
 ''' The ten category tabs as the program lays them out: each row's amount box, pay-period list
-''' and yearly subtotal label, with the tab's Save and Reset buttons.
+''' and yearly subtotal label, with the tab's Save and Reset buttons and its first custom name.
 ''' </summary>
 Public Class Tab
     Public Save As String
     Public Reset As String
     Public Rows As String()()
+    Public CustomName As String
 
     Public Shared ReadOnly All As New Dictionary(Of String, Tab) From {
-        {"Children", New Tab With {.Save = "btnChildrenSavedata", .Reset = "btnResetChild", .Rows = {
+        {"Children", New Tab With {.Save = "btnChildrenSavedata", .CustomName = "txtChildrenCustomOne", .Reset = "btnResetChild", .Rows = {
             ({"txtChildrenClothingValue", "cboPPClothing", "lblSubTotalsClothing"}),
             ({"txtChildrenChildCareValue", "cboPPChildCare", "lblChildrenChildcareSubTotal"}),
             ({"txtChildrenEduFeeValue", "cboCildrenPPEducationFee", "lblChildrenEduFeeSubTotal"}),
@@ -16,7 +17,7 @@ Public Class Tab
             ({"txtChildrenAllowancesValue", "cboChildrenPPAllowances", "lblChildrenAllowancesSubTotal"}),
             ({"txtChildrenCustomOneValue", "cboChildrenPPCustomOne", "lblChildrenCustomOneSubTotal"}),
             ({"txtChildrenCustomTwoValue", "cboChildrenPPCustomTwo", "lblChildrenCustomTwoSubTotal"})}}},
-        {"Transport", New Tab With {.Save = "btnSaveTransportData", .Reset = "btnResetTransportForm", .Rows = {
+        {"Transport", New Tab With {.Save = "btnSaveTransportData", .CustomName = "txtTransportCatOneName", .Reset = "btnResetTransportForm", .Rows = {
             ({"txtRegistrationValue", "cboRegistrationPP", "lblRegistrationSubTotal"}),
             ({"txtInsurancesValue", "cboInsurancesPP", "lblInsurancesSubTotal"}),
             ({"txtAssociationsValue", "cboAssociationsPP", "lblAssociationsSubTotal"}),
@@ -26,7 +27,7 @@ Public Class Tab
             ({"txtPublicTransportValue", "cboPublicTransportPP", "lblPublicTransportSubTotal"}),
             ({"txtTransportCatOneValue", "cboTransportCatOnePP", "lblTransportCatOneSubTotal"}),
             ({"txtTransportCatTwoValue", "cboTransportCatTwoPP", "lblTransportCatTwoSubTotal"})}}},
-        {"Entertainment", New Tab With {.Save = "btnSaveEnterData", .Reset = "btnResetEntForm", .Rows = {
+        {"Entertainment", New Tab With {.Save = "btnSaveEnterData", .CustomName = "txtEnterCusOneName", .Reset = "btnResetEntForm", .Rows = {
             ({"txtRestaurantsBarsValue", "cboRestaurantsBarsPP", "lblRestaurantsBarsSubTotal"}),
             ({"txtConcertsTheatersValue", "cboConcertsTheatersPP", "lblConcertsTheatersSubTotal"}),
             ({"txtMoviesVideosValue", "cboMoviesVideosPP", "lblMoviesVideosSubTotal"}),
@@ -35,7 +36,7 @@ Public Class Tab
             ({"txtClubsHobbiesValues", "cboClubsHobbiesPP", "lblClubsHobbiesSubTotal"}),
             ({"txtEnterCusOneValue", "cboEnterCusOnePP", "lblEnterCusOneSubTotal"}),
             ({"txtEnterCusTwoValue", "cboEnterCusTwoPP", "lblEnterCusTwoSubTotal"})}}},
-        {"Personal", New Tab With {.Save = "btnSavePersonalData", .Reset = "btnResetPersonalForm", .Rows = {
+        {"Personal", New Tab With {.Save = "btnSavePersonalData", .CustomName = "txtCustomNameOnePers", .Reset = "btnResetPersonalForm", .Rows = {
             ({"txtSelfClothingShoes", "cboSelfClothingShoes", "lblSelfClothingShoes"}),
             ({"txtSelfHairCare", "cboSelfHairCare", "lblSelfHairCar"}),
             ({"txtSelfToiletries", "cboSelfToiletries", "lblSelfToiletrie"}),
@@ -44,7 +45,7 @@ Public Class Tab
             ({"txtPartnerToiletriesCosmetics", "cboPartnerToiletriesCosmetics", "lblPartnerToiletriesCosmetic"}),
             ({"txtCustomOneValuePers", "cboCustomePPOnePers", "lblCustomSubOnePers"}),
             ({"txtCustomTwoValuePers", "cboCustomePPTwoPers", "lblCustomSubTwoPers"})}}},
-        {"Financial", New Tab With {.Save = "btnSaveFinancialData", .Reset = "btnResetFinForm", .Rows = {
+        {"Financial", New Tab With {.Save = "btnSaveFinancialData", .CustomName = "txtFinanCustOneName", .Reset = "btnResetFinForm", .Rows = {
             ({"txtPersonalLoansValue", "cboPersonalLoansPP", "lblPersonalLoansSub"}),
             ({"txtCreditCardsValue", "cboCreditCardsPP", "lblCreditCardsSub"}),
             ({"txtBankFeesAndChargesValue", "cboBankFeesAndChargesPP", "lblBankFeesAndChargesSub"}),
@@ -70,7 +71,7 @@ Public Class Tab
             ({"txtFurnitureOrAppliancesValue", "cmbFurnitureOrAppliancesPP", "lblFurnitureOrAppliancesSub"}),
             ({"txtInsuranceValue", "cmbInsurancePP", "lblInsuranceSub"}),
             ({"txtGardenValue", "cmbGardenPP", "lblGardenSub"})}}},
-        {"Health", New Tab With {.Save = "btnSaveHealthData", .Reset = "btnResetHealthForm", .Rows = {
+        {"Health", New Tab With {.Save = "btnSaveHealthData", .CustomName = "txtHealthCustCatOneName", .Reset = "btnResetHealthForm", .Rows = {
             ({"txtDocValue", "cmbDocPP", "lblDocSub"}),
             ({"txtDentistValue", "cmbDentistPP", "lblDentistSub"}),
             ({"txtOptometristValue", "cmbOptometristPP", "lblOptometristSub"}),
@@ -78,7 +79,7 @@ Public Class Tab
             ({"txtPharmacyValue", "cmbPharmacyPP", "lblPharmacySub"}),
             ({"txtHealthCustCatOneValue", "cmbHealthCustCatOnePP", "lblHealthCustCatOneSub"}),
             ({"txtHealthCustCatTwoValue", "cmbHealthCustCatTwoPP", "lblHealthCustCatTwoSub"})}}},
-        {"Food", New Tab With {.Save = "btnSaveFoodData", .Reset = "btnResetFoodForm", .Rows = {
+        {"Food", New Tab With {.Save = "btnSaveFoodData", .CustomName = "txtFoodCustNameOne", .Reset = "btnResetFoodForm", .Rows = {
             ({"txtSupermarketValue", "cmbSupermarketPP", "lblSupermarketSub"}),
             ({"txtFruitVegetablesValue", "cmbFruitVegetablesPP", "lblFruitVegetablesSub"}),
             ({"txtButcherValue", "cmbButcherPP", "lblButcherSub"}),
@@ -86,7 +87,7 @@ Public Class Tab
             ({"txtFoodCustOneValue", "cmbFoodCustOnePP", "lblFoodCustOneSub"}),
             ({"txtFoodCustTwoValue", "cmbFoodCustTwoPP", "lblFoodCustTwoSub"}),
             ({"txtFoodCustThreeValue", "cmbFoodCustThreePP", "lblFoodCustThreeSub"})}}},
-        {"Other", New Tab With {.Save = "btnSaveOtherData", .Reset = "btnResetOtherForm", .Rows = {
+        {"Other", New Tab With {.Save = "btnSaveOtherData", .CustomName = "txtOtherCustNameOne", .Reset = "btnResetOtherForm", .Rows = {
             ({"txtPetCareValue", "cmbPetCarePP", "lblPetCareSub"}),
             ({"txtSubscriptionsValue", "cmbSubscriptionsPP", "lblSubscriptionsSub"}),
             ({"txtBooksValue", "cmbBooksPP", "lblBooksSub"}),

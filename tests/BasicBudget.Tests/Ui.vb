@@ -22,19 +22,35 @@ Public Module Ui
         Return t
     End Function
 
-    ''' <summary>Runs steps on the UI thread and returns the texts of the message boxes they raised.</summary>
-    Public Function Run(ByVal steps As Action) As List(Of String)
+    ''' <summary>
+    ''' Runs steps on the UI thread and returns the texts of the message boxes they raised. Any
+    ''' other modal window they open is handed once to the dialog steps, then closed.
+    ''' </summary>
+    Public Function Run(ByVal steps As Action, Optional ByVal dialog As Action(Of Form) = Nothing) As List(Of String)
         Dim boxes As New List(Of String)
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEventSlim()
         work.Add(Sub()
+                     Dim seen As New HashSet(Of Form)
                      Dim answer As New System.Windows.Forms.Timer With {.Interval = 50}
-                     AddHandler answer.Tick, Sub() AnswerBoxes(boxes)
+                     AddHandler answer.Tick, Sub()
+                                                 AnswerBoxes(boxes)
+                                                 For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                     If window.Modal AndAlso seen.Add(window) Then
+                                                         Try
+                                                             If dialog IsNot Nothing Then dialog(window)
+                                                         Catch ex As Exception
+                                                             failure = ex
+                                                         End Try
+                                                         window.Close()
+                                                     End If
+                                                 Next
+                                             End Sub
                      answer.Start()
                      Try
                          steps()
                      Catch ex As Exception
-                         failure = ex
+                         If failure Is Nothing Then failure = ex
                      Finally
                          answer.Dispose()
                          done.Set()
@@ -84,6 +100,13 @@ Public Module Ui
         If page IsNot Nothing Then DirectCast(page.Parent, TabControl).SelectedTab = page
         button.PerformClick()
     End Sub
+
+    ''' <summary>Yearly subtotal text for an amount paid in a period, as the program shows it.</summary>
+    Public Function Yearly(ByVal amount As Decimal, ByVal period As String) As String
+        Dim perYear As New Dictionary(Of String, Decimal) From {
+            {"Weekly", 52}, {"Fortnightly", 26}, {"Monthly", 12}, {"Quarterly", 4}, {"6 Monthly", 2}, {"Annually", 1}}
+        Return (amount * perYear(period)).ToString("#,###.00")
+    End Function
 
     Public Function TextOf(ByVal owner As Control, ByVal name As String) As String
         Return Find(Of Control)(owner, name).Text
