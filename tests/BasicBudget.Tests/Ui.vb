@@ -11,6 +11,10 @@ Public Module Ui
     Private ReadOnly uiThread As Thread = StartUiThread()
 
     Private Function StartUiThread() As Thread
+        ' A started program's base folder ends in a separator, and the program joins file names
+        ' straight onto it; the test runner's AppDomain gives the folder without one.
+        Dim setup As AppDomainSetup = DirectCast(GetType(AppDomain).GetProperty("SetupInformationNoCopy", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(AppDomain.CurrentDomain), AppDomainSetup)
+        If Not setup.ApplicationBase.EndsWith(IO.Path.DirectorySeparatorChar) Then setup.ApplicationBase &= IO.Path.DirectorySeparatorChar
         Dim t As New Thread(Sub()
                                 For Each stepToRun As Action In work.GetConsumingEnumerable()
                                     stepToRun()
