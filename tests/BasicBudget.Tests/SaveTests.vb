@@ -5,16 +5,7 @@ Public Class SaveTests
     Private Shared ReadOnly Periods As String() = {"Fortnightly", "Monthly", "Quarterly", "6 Monthly", "Annually", "Weekly"}
 
     <Theory>
-    <InlineData("Children")>
-    <InlineData("Transport")>
-    <InlineData("Entertainment")>
-    <InlineData("Personal")>
-    <InlineData("Financial")>
-    <InlineData("Home")>
-    <InlineData("Health")>
-    <InlineData("Food")>
-    <InlineData("Other")>
-    <InlineData("Income")>
+    <MemberData(NameOf(Tab.Names), MemberType:=GetType(Tab))>
     Public Sub SaveIsReadBackByTheNextStartAndByReset(ByVal tabName As String)
         Dim page As Tab = Tab.All(tabName)
         Dim boxes As List(Of String) = Ui.Run(

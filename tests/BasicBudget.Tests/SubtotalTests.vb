@@ -1,16 +1,7 @@
 ''' <summary>Each row's yearly subtotal as the amount is typed and the pay period changed.</summary>
 Public Class SubtotalTests
     <Theory>
-    <InlineData("Children")>
-    <InlineData("Transport")>
-    <InlineData("Entertainment")>
-    <InlineData("Personal")>
-    <InlineData("Financial")>
-    <InlineData("Home")>
-    <InlineData("Health")>
-    <InlineData("Food")>
-    <InlineData("Other")>
-    <InlineData("Income")>
+    <MemberData(NameOf(Tab.Names), MemberType:=GetType(Tab))>
     Public Sub EveryRowFollowsItsAmountAndPeriod(ByVal tabName As String)
         Dim boxes As List(Of String) = Ui.Run(
             Sub()

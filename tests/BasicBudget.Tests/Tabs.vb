@@ -102,4 +102,11 @@ Public Class Tab
             ({"txtPartInParttimeValue", "cmbFreqPartPart", "lblParttimePartSub"}),
             ({"txtSelfInOvertimeValue", "cmbFreqSelfOver", "lblOvertimeSelfSub"}),
             ({"txtPartInOvertimeValue", "cmbFreqPartOver", "lblOvertimePartSub"})}}}}
+
+    ''' <summary>The tab names, one test case each.</summary>
+    Public Shared ReadOnly Property Names As IEnumerable(Of Object())
+        Get
+            Return All.Keys.Select(Function(name) New Object() {name})
+        End Get
+    End Property
 End Class
