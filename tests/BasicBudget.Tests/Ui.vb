@@ -38,9 +38,11 @@ Public Module Ui
                      Dim seen As New HashSet(Of Form)
                      Dim answer As New System.Windows.Forms.Timer With {.Interval = 50}
                      AddHandler answer.Tick, Sub()
-                                                 AnswerBoxes(boxes)
                                                  For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                                     If window.Modal AndAlso seen.Add(window) Then
+                                                     If window.GetType().Name = "MessageBoxForm" Then
+                                                         If seen.Add(window) Then boxes.Add(CStr(window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(window)))
+                                                         window.Close()
+                                                     ElseIf window.Modal AndAlso seen.Add(window) Then
                                                          Try
                                                              If dialog IsNot Nothing Then dialog(window)
                                                          Catch ex As Exception
@@ -64,15 +66,6 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception("UI steps failed: " & failure.Message, failure)
         Return boxes
     End Function
-
-    Private Sub AnswerBoxes(ByVal boxes As List(Of String))
-        For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If box.GetType().Name = "MessageBoxForm" Then
-                boxes.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                box.Close()
-            End If
-        Next
-    End Sub
 
     ''' <summary>Starts the main window as Sub Main does, with its Load run.</summary>
     Public Function StartForm1() As Form1
