@@ -533,8 +533,12 @@ Public Class Print
 
       doPrintPreview.Document = pdoc
 
+      ' Mono's preview keeps a status-dialog controller it finds on pdoc and leaves its own there,
+      ' so Print and the next preview would go to the wrong place; a plain one keeps them apart.
+      If Environment.OSVersion.Platform = PlatformID.Unix Then pdoc.PrintController = New Printing.StandardPrintController()
       ' The dialog is modal, so this handler returns only after the preview window closes.
       doPrintPreview.ShowDialog()
+      If Environment.OSVersion.Platform = PlatformID.Unix Then pdoc.PrintController = New Printing.StandardPrintController()
     Catch x As Exception
 
       ' Every exception from loading or showing the preview gets this one message and is then

@@ -33,6 +33,47 @@ Public Class ButtonTests
     End Sub
 
     <Fact>
+    Public Sub PrintAfterPreviewSendsOneJobAndTheNextPreviewNone()
+        Dim before As Integer = PrintJobs()
+        Dim afterPrint As Integer
+        Dim drawn As Integer
+        Dim boxes As List(Of String) = Ui.Run(
+            Sub()
+                Dim main As Form1 = StartForm1()
+                ClickOn(main, "btnPrint")
+                main.Dispose()
+            End Sub,
+            Sub(dialog)
+                If TypeOf dialog Is Print Then
+                    AddHandler DirectCast(dialog.GetType().GetProperty("pdoc", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), PrintDocument).EndPrint, Sub() drawn += 1
+                    ClickOn(dialog, "btnPrintPreview")
+                    ClickOn(dialog, "btnPrintDialog")
+                    afterPrint = PrintJobs()
+                    ClickOn(dialog, "btnPrintPreview")
+                ElseIf dialog.AcceptButton IsNot Nothing Then
+                    DirectCast(dialog.AcceptButton, Button).PerformClick()
+                Else
+                    ' The report is drawn once for each preview and once for the print between
+                    ' them, so a preview that a user has seen leaves the count odd.
+                    Settle(Function() drawn Mod 2 = 1)
+                End If
+            End Sub)
+        Assert.Empty(boxes)
+        Assert.Equal(before + 1, afterPrint)
+        Assert.Equal(afterPrint, PrintJobs())
+    End Sub
+
+    ''' <summary>The jobs the printer has taken, done or not, as lpstat lists them.</summary>
+    Private Shared Function PrintJobs() As Integer
+        Dim list As New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using lpstat As Process = Process.Start(list)
+            Dim jobs As String = lpstat.StandardOutput.ReadToEnd()
+            lpstat.WaitForExit()
+            Return jobs.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        End Using
+    End Function
+
+    <Fact>
     Public Sub CalculatorStartsTheCalcBesideTheProgram()
         Dim before As List(Of Integer) = Running("xcalc")
         Dim boxes As List(Of String) = ClickOnMain("btnCalculator")

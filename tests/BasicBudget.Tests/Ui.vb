@@ -43,12 +43,16 @@ Public Module Ui
                                                          If seen.Add(window) Then boxes.Add(CStr(window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(window)))
                                                          window.Close()
                                                      ElseIf window.Modal AndAlso seen.Add(window) Then
-                                                         Try
-                                                             If dialog IsNot Nothing Then dialog(window)
-                                                         Catch ex As Exception
-                                                             failure = ex
-                                                         End Try
-                                                         window.Close()
+                                                         ' Outside the tick, so that the timer goes on answering the windows that the step opens.
+                                                         Dim handOn As Form = window
+                                                         handOn.BeginInvoke(Sub()
+                                                                                Try
+                                                                                    If dialog IsNot Nothing Then dialog(handOn)
+                                                                                Catch ex As Exception
+                                                                                    failure = ex
+                                                                                End Try
+                                                                                handOn.Close()
+                                                                            End Sub)
                                                      End If
                                                  Next
                                              End Sub
