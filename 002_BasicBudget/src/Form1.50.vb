@@ -378,8 +378,9 @@ Partial Public Class Form1
             ' so the page opens in whatever program is registered for .html files. A missing file
             ' or a missing file association both throw into the Catch below. Mono on Linux does not
             ' reach xdg-open by itself, so there the page is handed to xdg-open by name, and a missing
-            ' xdg-open throws.
+            ' xdg-open throws. xdg-open starts whatever the file, so a missing page throws here first.
             If Environment.OSVersion.Platform = PlatformID.Unix Then
+                If Not IO.File.Exists(strLinksFull) Then Throw New IO.FileNotFoundException(Nothing, strLinksFull)
                 System.Diagnostics.Process.Start("xdg-open", """" & strLinksFull & """")
             Else
                 System.Diagnostics.Process.Start(strLinksFull)

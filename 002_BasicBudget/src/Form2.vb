@@ -36,8 +36,10 @@ Public Class Form2
             ' "C:\App\BasicBudget_Info.pdf".
             strFilePath = strCalcAppPath + "BasicBudget_Info.pdf"
             ' Opens the PDF with its associated program; a missing file or no handler throws. Mono on
-            ' Linux does not reach xdg-open by itself, so there the file is handed to it by name.
+            ' Linux does not reach xdg-open by itself, so there the file is handed to it by name; it
+            ' starts whatever the file, so a missing file throws here first.
             If Environment.OSVersion.Platform = PlatformID.Unix Then
+                If Not IO.File.Exists(strFilePath) Then Throw New IO.FileNotFoundException(Nothing, strFilePath)
                 System.Diagnostics.Process.Start("xdg-open", """" & strFilePath & """")
             Else
                 System.Diagnostics.Process.Start(strFilePath)

@@ -138,6 +138,30 @@ Public Class ButtonTests
     End Sub
 
     <Fact>
+    Public Sub GoOnlineAndDocumentationShowTheirErrorWhenTheFileIsGone()
+        Dim links As String = Path.Combine(Folder, "Links.html")
+        Dim guide As String = Path.Combine(Folder, "BasicBudget_Info.pdf")
+        File.Move(links, links & ".away")
+        File.Move(guide, guide & ".away")
+        Dim boxes As List(Of String)
+        Try
+            boxes = Ui.Run(Sub()
+                               Dim main As Form1 = StartForm1()
+                               ClickOn(main, "btnGoOnline")
+                               ClickOn(main, "btnAbout")
+                               main.Dispose()
+                           End Sub,
+                           Sub(dialog) If TypeOf dialog Is Form2 Then ClickOn(dialog, "btnDoc"))
+        Finally
+            File.Move(links & ".away", links)
+            File.Move(guide & ".away", guide)
+        End Try
+        Assert.Equal(2, boxes.Count)
+        Assert.StartsWith("An error has occurred while trying open the links page", boxes(0))
+        Assert.StartsWith("An error has occurred while trying open the document", boxes(1))
+    End Sub
+
+    <Fact>
     Public Sub ToTaskbarHidesToTheTrayAndOpenRestores()
         Dim boxes As List(Of String) = Ui.Run(
             Sub()
