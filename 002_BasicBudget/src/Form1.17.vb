@@ -18,7 +18,24 @@ Partial Public Class Form1
         ' is running. Matching is by executable name only. A copy started from a renamed file is
         ' not counted, and any other program with the same file name is. This check runs before
         ' the splash and tray icon exist, so nothing is left open when it exits.
-        If (Diagnostics.Process.GetProcessesByName(System.IO.Path.GetFileNameWithoutExtension(sAppName)).Length > 1) Then
+        Dim iCopies As Integer = 0
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono names every program it runs but this one after itself (mono-sgen), so here the
+            ' copies are the processes whose command line names this module's file. A child of this
+            ' process, which shows that command line until its own program starts, is left out.
+            Dim sChildOfThis As String = vbLf & "PPid:" & vbTab & Diagnostics.Process.GetCurrentProcess.Id & vbLf
+            For Each oProcess As Diagnostics.Process In Diagnostics.Process.GetProcesses()
+                Try
+                    If Array.Exists(IO.File.ReadAllText("/proc/" & oProcess.Id & "/cmdline").Split(ChrW(0)), Function(sArg) IO.Path.GetFileName(sArg) = sAppName) AndAlso
+                        Not IO.File.ReadAllText("/proc/" & oProcess.Id & "/status").Contains(sChildOfThis) Then iCopies += 1
+                Catch ex As IO.IOException
+                    ' That process has ended since the list was taken.
+                End Try
+            Next
+        Else
+            iCopies = Diagnostics.Process.GetProcessesByName(System.IO.Path.GetFileNameWithoutExtension(sAppName)).Length
+        End If
+        If (iCopies > 1) Then
             sLoadMsg = "Only one instance of Basic Budget can be run at a time."
             ' After the message box is dismissed, End stops the process at once. FormClosing,
             ' FormClosed and Dispose code does not run.

@@ -23,4 +23,34 @@ Public Class StartTests
             End Sub)
         Assert.Empty(boxes)
     End Sub
+
+    <Fact>
+    Public Sub ASecondCopyIsRefusedAndTheFirstRunsOn()
+        Dim program As String = """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BasicBudget.exe") & """"
+        Dim first As Process = Process.Start("mono", program)
+        Dim second As Process = Nothing
+        Try
+            Assert.NotEqual("", Xdotool("search --sync --onlyvisible --name ""^Basic Budget$"""))
+            second = Process.Start("mono", program)
+            Dim box As String = Xdotool("search --sync --onlyvisible --name ""^Basic Budget - Application error$""")
+            Assert.NotEqual("", box)
+            Xdotool("windowactivate --sync " & box.Split(CChar(vbLf))(0) & " key Return")
+            Assert.True(second.WaitForExit(30000))
+            Assert.False(first.HasExited)
+        Finally
+            For Each copy As Process In {first, second}
+                If copy IsNot Nothing AndAlso Not copy.HasExited Then copy.Kill()
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>Runs xdotool, for at most a minute, and returns what it printed.</summary>
+    Private Shared Function Xdotool(ByVal arguments As String) As String
+        Dim run As New ProcessStartInfo("timeout", "60 xdotool " & arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using tool As Process = Process.Start(run)
+            Dim output As String = tool.StandardOutput.ReadToEnd()
+            tool.WaitForExit()
+            Return output.Trim()
+        End Using
+    End Function
 End Class
