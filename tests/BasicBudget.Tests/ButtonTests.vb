@@ -65,12 +65,7 @@ Public Class ButtonTests
 
     ''' <summary>The jobs the printer has taken, done or not, as lpstat lists them.</summary>
     Private Shared Function PrintJobs() As Integer
-        Dim list As New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using lpstat As Process = Process.Start(list)
-            Dim jobs As String = lpstat.StandardOutput.ReadToEnd()
-            lpstat.WaitForExit()
-            Return jobs.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
-        End Using
+        Return OutputOf("lpstat", "-W all -o").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
     End Function
 
     <Fact>
@@ -186,12 +181,7 @@ Public Class ButtonTests
 
     ''' <summary>Whether the main window shows on the screen, as xdotool sees it.</summary>
     Private Shared Function OnScreen() As Boolean
-        Dim search As New ProcessStartInfo("xdotool", "search --onlyvisible --name ""^Basic Budget$""") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using xdotool As Process = Process.Start(search)
-            Dim windows As String = xdotool.StandardOutput.ReadToEnd()
-            xdotool.WaitForExit()
-            Return windows.Trim() <> ""
-        End Using
+        Return OutputOf("xdotool", "search --onlyvisible --name ""^Basic Budget$""") <> ""
     End Function
 
     ''' <summary>Lets the window manager act on a window, for up to three seconds.</summary>

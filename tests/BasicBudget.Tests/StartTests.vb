@@ -46,11 +46,6 @@ Public Class StartTests
 
     ''' <summary>Runs xdotool, for at most a minute, and returns what it printed.</summary>
     Private Shared Function Xdotool(ByVal arguments As String) As String
-        Dim run As New ProcessStartInfo("timeout", "60 xdotool " & arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using tool As Process = Process.Start(run)
-            Dim output As String = tool.StandardOutput.ReadToEnd()
-            tool.WaitForExit()
-            Return output.Trim()
-        End Using
+        Return OutputOf("timeout", "60 xdotool " & arguments)
     End Function
 End Class

@@ -109,6 +109,16 @@ Public Module Ui
         Return (amount * perYear(period)).ToString("#,###.00")
     End Function
 
+    ''' <summary>Runs a program to its end and returns what it printed, trimmed.</summary>
+    Public Function OutputOf(ByVal program As String, ByVal arguments As String) As String
+        Dim run As New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using started As Process = Process.Start(run)
+            Dim output As String = started.StandardOutput.ReadToEnd()
+            started.WaitForExit()
+            Return output.Trim()
+        End Using
+    End Function
+
     Public Function TextOf(ByVal owner As Control, ByVal name As String) As String
         Return Find(Of Control)(owner, name).Text
     End Function
