@@ -30,6 +30,10 @@ Public Class DataAccesslayer
         Return Replace(value, "'", "''")
     End Function
 
+    Private Function SqlNumber(ByVal value As Decimal) As String
+        Return value.ToString(System.Globalization.CultureInfo.InvariantCulture)
+    End Function
+
 
 #Region "populate data fuctions"
 
@@ -64,6 +68,7 @@ Public Class DataAccesslayer
                                " HomeRenovationsPayPeriod, HomeRenovationsSubTotal, HomeFurnitureOrAppliancesValue, HomeFurnitureOrAppliancesPayPeriod, HomeFurnitureOrAppliancesSubTotal," & _
                                " HomeInsuranceValue, HomeInsurancePayPeriod, HomeInsuranceSubTotal, HomeGardenValue, HomeGardenPayPeriod, HomeGardenSubTotal, HomeDate FROM tblHome where HomeID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
 
@@ -145,8 +150,10 @@ Public Class DataAccesslayer
 
         ' The reader is closed before its connection. Every load opens a fresh connection and
         ' shares nothing with the other methods, so the loads can be called in any order.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return HomeDataHash
 
@@ -180,6 +187,7 @@ Public Class DataAccesslayer
                                "FinanPartnerInsuranceValue, FinanPartnerInsurancePayPeriod, FinanPartnerInsuranceSubTotal, FinanCustOneName, FinanCustOneValue, FinanCustOnePayPeriod, " & _
                                "FinanCustOneSubTotal, FinanCustTwoName, FinanCustTwoValue, FinanCustTwoPayPeriod, FinanCustTwoSubTotal, FinanDate FROM tblFinancial where FinanID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' Returns at most the keys of one row. A duplicate FinanID 1 row would make the Add calls
@@ -233,8 +241,10 @@ Public Class DataAccesslayer
 
         ' Closing the reader first, then the connection, releases the database file after every
         ' load.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicFinancialHash
 
@@ -271,6 +281,7 @@ Public Class DataAccesslayer
                                "PersonalToiletriesPartnerSubTotal, PersonalCustCatOneName, PersonalCustCatOneValue, PersonalCustCatOnePayPeriod, PersonalCustCatOneSubTotal, " & _
                                "PersonalCustCatTwoName, PersonalCustCatTwoValue, PersonalCustCatTwoPayPeriod, PersonalCustCatTwoSubTotal, PersonalDate FROM tblPersonal where PersonalID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' With no matching row the loop is skipped and the caller gets an empty Hashtable, not an
@@ -319,8 +330,10 @@ Public Class DataAccesslayer
         End While
 
         ' The reader must be closed before the connection it runs on.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicPersonalHash
 
@@ -354,6 +367,7 @@ Public Class DataAccesslayer
                                " EntCustomCatOneValue, EntCustomCatOnePayPeriod, EntCustomCatOneSubTotal, EntCustomCatTwoName, EntCustomCatTwoValue, EntCustomCatTwoPayPeriod, " & _
                                "EntCustomCatTwoSubTotal, EntDate FROM tblEntertainment where EntID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' A second matching row would make the Add calls throw on the repeated keys.
@@ -401,8 +415,10 @@ Public Class DataAccesslayer
         End While
 
         ' The connection is per call, so a failed load does not affect later ones.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicEntertainmentHash
 
@@ -433,6 +449,7 @@ Public Class DataAccesslayer
                                "SportsPayPeriod, SportsSubTotal, AllowancesValue, AllowancesPayPeriod, AllowancesSubTotal, ChildCustCatOneName, ChildCustCatOneValue, " & _
                                "ChildCustCatOnePayPeriod, ChildCustCatOneSubTotal, ChildCustCatTwoName, ChildCustCatTwoValue, ChildCustCatTwoPayPeriod, ChildCustCatTwoSubTotal, ChildDate FROM tblChildren where ChildID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' An empty table yields an empty Hashtable. Callers reading a key then get Nothing.
@@ -475,8 +492,10 @@ Public Class DataAccesslayer
         End While
 
         ' The reader is closed before the connection.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicChildrenHash
 
@@ -514,6 +533,7 @@ Public Class DataAccesslayer
                                       "TransportPublicSubTotal, TransportCustCatOneName, TransportCustCatOneValue, TransportCustCatOnePayPeriod, " & _
                                       "TransportCustCatOneSubTotal, TransportCustCatTwoName, TransportCustCatTwoValue, TransportCustCatTwoPayPeriod, TransportCustCatTwoSubTotal, TransportDate FROM tblTransport where TransportID = 1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' A second matching row would throw on the first repeated key.
@@ -569,8 +589,10 @@ Public Class DataAccesslayer
         End While
 
         ' The connection is opened and closed within this call only.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicTransportHash
 
@@ -603,6 +625,7 @@ Public Class DataAccesslayer
                                "HealthCustCatOnePayPeriod, HealthCustCatOneSubTotal, HealthCustCatTwoName, HealthCustCatTwoValue, HealthCustCatTwoPayPeriod, " & _
                                "HealthCustCatTwoSubTotal, HealthDate FROM tblHealth where HealthID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' At most one row is expected; a repeated row makes Hashtable.Add throw.
@@ -647,8 +670,10 @@ Public Class DataAccesslayer
         End While
 
         ' The reader is closed before the connection.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicHealthHash
 
@@ -683,6 +708,7 @@ Public Class DataAccesslayer
                               "FoodCustCatTwoSubTotal, FoodCustCatThreeName, FoodCustCatThreeValue, FoodCustCatThreePayPeriod, FoodCustCatThreeSubTotal, FoodDate " & _
                               "FROM tblFood where FoodID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' An empty result leaves the Hashtable empty. A duplicate row throws on the repeated keys.
@@ -726,8 +752,10 @@ Public Class DataAccesslayer
         End While
 
         ' The reader is closed before the connection.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicFoodHash
 
@@ -761,6 +789,7 @@ Public Class DataAccesslayer
                               "OtherExpensesCustCatOnePayPeriod, OtherExpensesCustCatOneSubTotal, OtherExpensesCustCatTwoName, OtherExpensesCustCatTwoValue, OtherExpensesCustCatTwoPayPeriod, " & _
                               "OtherExpensesCustCatTwoSubTotal, OtherExpensesDate FROM tblother where OtherExpensesID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' Returns one row's keys at most. Any repeated key raises an ArgumentException from
@@ -803,8 +832,10 @@ Public Class DataAccesslayer
         End While
 
         ' The reader is closed before the connection.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicOtherHash
 
@@ -839,6 +870,7 @@ Public Class DataAccesslayer
                           "IncomeNetSalaryOrWagesOvertimePartnerPayPeriod, IncomeNetSalaryOrWagesOvertimePartnerSubTotal, CombinedFullTimeSub, CombinedPartTimeSub, " & _
                           "CombinedOverTimeSub, AnnualIncomeTotal, IncomeDate FROM tblIncome where IncomeID=1", conn)
 
+        Try
         rdr = cmd.ExecuteReader()
 
         ' With no IncomeID 1 row the result is an empty Hashtable.
@@ -884,8 +916,10 @@ Public Class DataAccesslayer
         End While
 
         ' The reader is closed before the connection.
-        rdr.Close()
-        conn.Close()
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            conn.Close()
+        End Try
 
         Return publicIncomeHash
 
@@ -949,50 +983,54 @@ Public Class DataAccesslayer
         ' text with only its date part, so no time appears in the literal. The statement only
         ' updates the row with HomeID 1 and never inserts, so that row must already exist. An
         ' update that matches no row changes nothing and raises no error here.
-        strSQL = "Update tblHome set HomeMortgageOrRentValue = " & HomeMortgageOrRentValue & ", HomeMortgageOrRentPayPeriod = '" & EscapeText(HomeMortgageOrRentPP) & _
-                                         "', HomeMortgageOrRentSubTotal = " & HomeMortgageOrRentSub & _
-                                         ", HomeCouncilRatesValue = " & CouncilRatesValue & ", HomeCouncilRatesPayPeriod = '" & EscapeText(CouncilRatesPP) & _
-                                         "', HomeCouncilRatesSubTotal = " & CouncilRatesSub & _
-                                         ", HomeWaterValue = " & WaterValue & ", HomeWaterPayPeriod = '" & EscapeText(WaterPP) & _
-                                         "', HomeWaterSubTotal = " & WaterSub & _
-                                         ", HomeSewageValue = " & SewageValue & ", HomeSewagePayPeriod = '" & EscapeText(SewagePP) & _
-                                         "', HomeSewageSubTotal = " & SewageSub & _
-                                         ", HomeRefuseValue = " & RefuseValue & ", HomeRefusePayPeriod = '" & EscapeText(RefusePP) & _
-                                         "', HomeRefuseSubTotal = " & RefuseSub & _
-                                         ", HomeElectricityValue = " & ElectricityValue & ", HomeElectricityPayPeriod = '" & EscapeText(ElectricityPP) & _
-                                         "', HomeElectricitySubTotal = " & ElectricitySub & _
-                                         ", HomeGasValue = " & GasValue & ", HomeGasPayPeriod = '" & EscapeText(GasPP) & _
-                                         "', HomeGasSubTotal = " & GasSub & _
-                                         ", HomeHomePhoneValue = " & HomePhoneValue & ", HomeHomePhonePayPeriod = '" & EscapeText(HomePhonePP) & _
-                                         "', HomeHomePhoneSubTotal = " & HomePhoneSub & _
-                                         ", HomeMobilePhoneValue = " & MobilePhoneValue & ", HomeMobilePhonePayPeriod = '" & EscapeText(MobilePhonePP) & _
-                                         "', HomeMobilePhoneSubTotal = " & MobilePhoneSub & _
-                                         ", HomeMobilePhonePartnerValue = " & MobilePhonePartnerValue & ", HomeMobilePhonePartnerPayPeriod = '" & EscapeText(MobilePhonePartnerPP) & _
-                                         "', HomeMobilePhonePartnerSubTotal = " & MobilePhonePartnerSub & _
-                                         ", HomeBodyCorpOrMaintenanceValue = " & BodyCorpValue & ", HomeBodyCorpOrMaintenancePayPeriod = '" & EscapeText(BodyCorpPP) & _
-                                         "', HomeBodyCorpOrMaintenanceSubTotal = " & BodyCorpSub & _
-                                         ", HomeRenovationsValue = " & RenovationsValue & ", HomeRenovationsPayPeriod = '" & EscapeText(RenovationsPP) & _
-                                         "', HomeRenovationsSubTotal = " & RenovationsSub & _
-                                         ", HomeFurnitureOrAppliancesValue = " & FurnitureOrAppliancesValue & ", HomeFurnitureOrAppliancesPayPeriod = '" & EscapeText(FurnitureOrAppliancesPP) & _
-                                         "', HomeFurnitureOrAppliancesSubTotal = " & FurnitureOrAppliancesSub & _
-                                         ", HomeInsuranceValue = " & InsuranceValue & ", HomeInsurancePayPeriod = '" & EscapeText(InsurancePP) & _
-                                         "', HomeInsuranceSubTotal = " & InsuranceSub & _
-                                         ", HomeGardenValue = " & GardenValue & ", HomeGardenPayPeriod = '" & EscapeText(GardenPP) & _
-                                         "', HomeGardenSubTotal = " & GardenSub & _
+        strSQL = "Update tblHome set HomeMortgageOrRentValue = " & SqlNumber(HomeMortgageOrRentValue) & ", HomeMortgageOrRentPayPeriod = '" & EscapeText(HomeMortgageOrRentPP) & _
+                                         "', HomeMortgageOrRentSubTotal = " & SqlNumber(HomeMortgageOrRentSub) & _
+                                         ", HomeCouncilRatesValue = " & SqlNumber(CouncilRatesValue) & ", HomeCouncilRatesPayPeriod = '" & EscapeText(CouncilRatesPP) & _
+                                         "', HomeCouncilRatesSubTotal = " & SqlNumber(CouncilRatesSub) & _
+                                         ", HomeWaterValue = " & SqlNumber(WaterValue) & ", HomeWaterPayPeriod = '" & EscapeText(WaterPP) & _
+                                         "', HomeWaterSubTotal = " & SqlNumber(WaterSub) & _
+                                         ", HomeSewageValue = " & SqlNumber(SewageValue) & ", HomeSewagePayPeriod = '" & EscapeText(SewagePP) & _
+                                         "', HomeSewageSubTotal = " & SqlNumber(SewageSub) & _
+                                         ", HomeRefuseValue = " & SqlNumber(RefuseValue) & ", HomeRefusePayPeriod = '" & EscapeText(RefusePP) & _
+                                         "', HomeRefuseSubTotal = " & SqlNumber(RefuseSub) & _
+                                         ", HomeElectricityValue = " & SqlNumber(ElectricityValue) & ", HomeElectricityPayPeriod = '" & EscapeText(ElectricityPP) & _
+                                         "', HomeElectricitySubTotal = " & SqlNumber(ElectricitySub) & _
+                                         ", HomeGasValue = " & SqlNumber(GasValue) & ", HomeGasPayPeriod = '" & EscapeText(GasPP) & _
+                                         "', HomeGasSubTotal = " & SqlNumber(GasSub) & _
+                                         ", HomeHomePhoneValue = " & SqlNumber(HomePhoneValue) & ", HomeHomePhonePayPeriod = '" & EscapeText(HomePhonePP) & _
+                                         "', HomeHomePhoneSubTotal = " & SqlNumber(HomePhoneSub) & _
+                                         ", HomeMobilePhoneValue = " & SqlNumber(MobilePhoneValue) & ", HomeMobilePhonePayPeriod = '" & EscapeText(MobilePhonePP) & _
+                                         "', HomeMobilePhoneSubTotal = " & SqlNumber(MobilePhoneSub) & _
+                                         ", HomeMobilePhonePartnerValue = " & SqlNumber(MobilePhonePartnerValue) & ", HomeMobilePhonePartnerPayPeriod = '" & EscapeText(MobilePhonePartnerPP) & _
+                                         "', HomeMobilePhonePartnerSubTotal = " & SqlNumber(MobilePhonePartnerSub) & _
+                                         ", HomeBodyCorpOrMaintenanceValue = " & SqlNumber(BodyCorpValue) & ", HomeBodyCorpOrMaintenancePayPeriod = '" & EscapeText(BodyCorpPP) & _
+                                         "', HomeBodyCorpOrMaintenanceSubTotal = " & SqlNumber(BodyCorpSub) & _
+                                         ", HomeRenovationsValue = " & SqlNumber(RenovationsValue) & ", HomeRenovationsPayPeriod = '" & EscapeText(RenovationsPP) & _
+                                         "', HomeRenovationsSubTotal = " & SqlNumber(RenovationsSub) & _
+                                         ", HomeFurnitureOrAppliancesValue = " & SqlNumber(FurnitureOrAppliancesValue) & ", HomeFurnitureOrAppliancesPayPeriod = '" & EscapeText(FurnitureOrAppliancesPP) & _
+                                         "', HomeFurnitureOrAppliancesSubTotal = " & SqlNumber(FurnitureOrAppliancesSub) & _
+                                         ", HomeInsuranceValue = " & SqlNumber(InsuranceValue) & ", HomeInsurancePayPeriod = '" & EscapeText(InsurancePP) & _
+                                         "', HomeInsuranceSubTotal = " & SqlNumber(InsuranceSub) & _
+                                         ", HomeGardenValue = " & SqlNumber(GardenValue) & ", HomeGardenPayPeriod = '" & EscapeText(GardenPP) & _
+                                         "', HomeGardenSubTotal = " & SqlNumber(GardenSub) & _
                                          ", HomeDate = '" & saveDate & "' where HomeID = 1"
 
         ' The command is built first and the connection opened only after, so the connection is
         ' held just for the single ExecuteNonQuery.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            ' Each save uses its own connection and a single statement. Saving several categories is
+            ' therefore not one unit: if a later save throws, the categories saved before it stay
+            ' written.
+            conn.Close()
+        End Try
 
-        ' Each save uses its own connection and a single statement. Saving several categories is
-        ' therefore not one unit: if a later save throws, the categories saved before it stay
-        ' written.
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1037,35 +1075,39 @@ Public Class DataAccesslayer
         ' Names and pay periods pass through EscapeText, because a quote in them would otherwise
         ' end the SQL literal early. Only the row with FinanID 1 is updated. If it is missing,
         ' nothing is written and no error is raised here.
-        strSQL = "Update tblFinancial set FinanPersonalLoansValue = " & PersonalLoansValue & ", FinanPersonalLoansPayPeriod = '" & EscapeText(PersonalLoansPP) & _
-                                             "', FinanPersonalLoansSubTotal = " & PersonalLoansSub & _
-                                             ", FinanCreditCardsValue = " & CreditCardsValue & ", FinanCreditCardsPayPeriod = '" & EscapeText(CreditCardsPP) & _
-                                             "', FinanCreditCardsSubTotal = " & CreditCardsSub & _
-                                             ", FinanBankFeesAndChargesValue = " & BankFeesAndChargesValue & ", FinanBankFeesAndChargesPayPeriod = '" & EscapeText(BankFeesAndChargesPP) & _
-                                             "', FinanBankFeesAndChargesSubTotal = " & BankFeesAndChargesSub & _
-                                             ", FinanSelfTaxValue = " & SelfTaxValue & ", FinanSelfTaxPayPeriod = '" & EscapeText(SelfTaxPP) & _
-                                             "', FinanSelfTaxSubTotal = " & SelfTaxSub & _
-                                             ", FinanSelfInsuranceValue = " & SelfInsuranceValue & ", FinanSelfInsurancePayPeriod = '" & EscapeText(SelfInsurancePP) & _
-                                             "', FinanSelfInsuranceSubTotal = " & SelfInsuranceSub & _
-                                             ", FinanPartnerTaxValue = " & PartnerTaxValue & ", FinanPartnerTaxPayPeriod = '" & EscapeText(PartnerTaxPP) & _
-                                             "', FinanPartnerTaxSubTotal = " & PartnerTaxSub & _
-                                             ", FinanPartnerInsuranceValue = " & PartnerInsuranceValue & ", FinanPartnerInsurancePayPeriod = '" & EscapeText(PartnerInsurancePP) & _
-                                             "', FinanPartnerInsuranceSubTotal = " & PartnerInsuranceSub & _
-                                             ", FinanCustOneName = '" & EscapeText(FinanCustOneName) & "', FinanCustOneValue = " & FinanCustOneValue & ", FinanCustOnePayPeriod = '" & EscapeText(FinanCustOnePP) & _
-                                             "', FinanCustOneSubTotal = " & FinanCustOneSub & _
-                                             ", FinanCustTwoName = '" & EscapeText(FinanCustTwoName) & "', FinanCustTwoValue = " & FinanCustTwoValue & ", FinanCustTwoPayPeriod = '" & EscapeText(FinanCustTwoPP) & _
-                                             "', FinanCustTwoSubTotal = " & FinanCustTwoSub & _
+        strSQL = "Update tblFinancial set FinanPersonalLoansValue = " & SqlNumber(PersonalLoansValue) & ", FinanPersonalLoansPayPeriod = '" & EscapeText(PersonalLoansPP) & _
+                                             "', FinanPersonalLoansSubTotal = " & SqlNumber(PersonalLoansSub) & _
+                                             ", FinanCreditCardsValue = " & SqlNumber(CreditCardsValue) & ", FinanCreditCardsPayPeriod = '" & EscapeText(CreditCardsPP) & _
+                                             "', FinanCreditCardsSubTotal = " & SqlNumber(CreditCardsSub) & _
+                                             ", FinanBankFeesAndChargesValue = " & SqlNumber(BankFeesAndChargesValue) & ", FinanBankFeesAndChargesPayPeriod = '" & EscapeText(BankFeesAndChargesPP) & _
+                                             "', FinanBankFeesAndChargesSubTotal = " & SqlNumber(BankFeesAndChargesSub) & _
+                                             ", FinanSelfTaxValue = " & SqlNumber(SelfTaxValue) & ", FinanSelfTaxPayPeriod = '" & EscapeText(SelfTaxPP) & _
+                                             "', FinanSelfTaxSubTotal = " & SqlNumber(SelfTaxSub) & _
+                                             ", FinanSelfInsuranceValue = " & SqlNumber(SelfInsuranceValue) & ", FinanSelfInsurancePayPeriod = '" & EscapeText(SelfInsurancePP) & _
+                                             "', FinanSelfInsuranceSubTotal = " & SqlNumber(SelfInsuranceSub) & _
+                                             ", FinanPartnerTaxValue = " & SqlNumber(PartnerTaxValue) & ", FinanPartnerTaxPayPeriod = '" & EscapeText(PartnerTaxPP) & _
+                                             "', FinanPartnerTaxSubTotal = " & SqlNumber(PartnerTaxSub) & _
+                                             ", FinanPartnerInsuranceValue = " & SqlNumber(PartnerInsuranceValue) & ", FinanPartnerInsurancePayPeriod = '" & EscapeText(PartnerInsurancePP) & _
+                                             "', FinanPartnerInsuranceSubTotal = " & SqlNumber(PartnerInsuranceSub) & _
+                                             ", FinanCustOneName = '" & EscapeText(FinanCustOneName) & "', FinanCustOneValue = " & SqlNumber(FinanCustOneValue) & ", FinanCustOnePayPeriod = '" & EscapeText(FinanCustOnePP) & _
+                                             "', FinanCustOneSubTotal = " & SqlNumber(FinanCustOneSub) & _
+                                             ", FinanCustTwoName = '" & EscapeText(FinanCustTwoName) & "', FinanCustTwoValue = " & SqlNumber(FinanCustTwoValue) & ", FinanCustTwoPayPeriod = '" & EscapeText(FinanCustTwoPP) & _
+                                             "', FinanCustTwoSubTotal = " & SqlNumber(FinanCustTwoSub) & _
                                              ", FinanDate = '" & saveDate & "' where FinanID = 1"
 
         ' The connection opens only once the statement text is complete.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            ' This save commits on its own, independent of the other categories.
+            conn.Close()
+        End Try
 
-        ' This save commits on its own, independent of the other categories.
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1111,35 +1153,39 @@ Public Class DataAccesslayer
 
         ' Each custom name is written before its value, pay period and subtotal, and all three
         ' free-text kinds go through EscapeText. Only the row with PersonalID 1 is touched.
-        strSQL = "Update tblPersonal set  PersonalClothingAndShoesSelfValue = " & SelfClothingShoesValue & ", PersonalClothingAndShoesSelfPayPeriod = '" & EscapeText(pPSelfClothingShoes) & _
-                                "',PersonalClothingAndShoesSelfSubTotal = " & SelfClothingShoesValueSub & _
-                                ", PersonalClothingAndShoesPartnerValue = " & PartnerClothingShoesValue & ", PersonalClothingAndShoesPartnerPayPeriod = '" & EscapeText(pPPartnerClothingShoes) & _
-                                "', PersonalClothingAndShoesPartnerSubTotal = " & PartnerClothingShoeValueSub & _
-                                ", PersonalHairCareSelfValue = " & SelfHairCareValue & ", PersonalHairCareSelfPayPeriod = '" & EscapeText(pPSelfHairCare) & _
-                                "', PersonalHairCareSelfSubTotal = " & SelfHairCarValueSub & _
-                                ", PersonalHairCarePartnerValue = " & PartnerHairCareValue & ", PersonalHairCarePartnerPayPeriod = '" & EscapeText(pPPartnerHairCare) & _
-                                "', PersonalHairCarePartnerSubTotal = " & PartnerHairCarValueSub & _
-                                ", PersonalToiletriesSelfValue = " & SelfToiletriesValue & ", PersonalToiletriesSelfPayPeriod = '" & EscapeText(pPSelfToiletries) & _
-                                "', PersonalToiletriesSelfSubTotal = " & SelfToiletrieValueSub & _
-                                ", PersonalToiletriesPartnerValue = " & PartnerToiletriesCosmeticsValue & ", PersonalToiletriesPartnerPayPeriod = '" & EscapeText(pPPartnerToiletriesCosmetics) & _
-                                "', PersonalToiletriesPartnerSubTotal = " & PartnerToiletriesCosmeticValueSub & _
+        strSQL = "Update tblPersonal set  PersonalClothingAndShoesSelfValue = " & SqlNumber(SelfClothingShoesValue) & ", PersonalClothingAndShoesSelfPayPeriod = '" & EscapeText(pPSelfClothingShoes) & _
+                                "',PersonalClothingAndShoesSelfSubTotal = " & SqlNumber(SelfClothingShoesValueSub) & _
+                                ", PersonalClothingAndShoesPartnerValue = " & SqlNumber(PartnerClothingShoesValue) & ", PersonalClothingAndShoesPartnerPayPeriod = '" & EscapeText(pPPartnerClothingShoes) & _
+                                "', PersonalClothingAndShoesPartnerSubTotal = " & SqlNumber(PartnerClothingShoeValueSub) & _
+                                ", PersonalHairCareSelfValue = " & SqlNumber(SelfHairCareValue) & ", PersonalHairCareSelfPayPeriod = '" & EscapeText(pPSelfHairCare) & _
+                                "', PersonalHairCareSelfSubTotal = " & SqlNumber(SelfHairCarValueSub) & _
+                                ", PersonalHairCarePartnerValue = " & SqlNumber(PartnerHairCareValue) & ", PersonalHairCarePartnerPayPeriod = '" & EscapeText(pPPartnerHairCare) & _
+                                "', PersonalHairCarePartnerSubTotal = " & SqlNumber(PartnerHairCarValueSub) & _
+                                ", PersonalToiletriesSelfValue = " & SqlNumber(SelfToiletriesValue) & ", PersonalToiletriesSelfPayPeriod = '" & EscapeText(pPSelfToiletries) & _
+                                "', PersonalToiletriesSelfSubTotal = " & SqlNumber(SelfToiletrieValueSub) & _
+                                ", PersonalToiletriesPartnerValue = " & SqlNumber(PartnerToiletriesCosmeticsValue) & ", PersonalToiletriesPartnerPayPeriod = '" & EscapeText(pPPartnerToiletriesCosmetics) & _
+                                "', PersonalToiletriesPartnerSubTotal = " & SqlNumber(PartnerToiletriesCosmeticValueSub) & _
                                 ", PersonalCustCatOneName = '" & EscapeText(persCustomOneName) & _
-                                "', PersonalCustCatOneValue = " & CustomOneValuePersValue & ", PersonalCustCatOnePayPeriod = '" & EscapeText(pPCustomePPOnePers) & _
-                                "', PersonalCustCatOneSubTotal = " & CustomSubOnePersValueSub & _
+                                "', PersonalCustCatOneValue = " & SqlNumber(CustomOneValuePersValue) & ", PersonalCustCatOnePayPeriod = '" & EscapeText(pPCustomePPOnePers) & _
+                                "', PersonalCustCatOneSubTotal = " & SqlNumber(CustomSubOnePersValueSub) & _
                                 ", PersonalCustCatTwoName = '" & EscapeText(persCustomTwoName) & _
-                                "', PersonalCustCatTwoValue = " & CustomTwoValuePersValue & ", PersonalCustCatTwoPayPeriod = '" & EscapeText(pPCustomePPTwoPers) & _
-                                "', PersonalCustCatTwoSubTotal = " & CustomSubTwoPersValueSub & _
+                                "', PersonalCustCatTwoValue = " & SqlNumber(CustomTwoValuePersValue) & ", PersonalCustCatTwoPayPeriod = '" & EscapeText(pPCustomePPTwoPers) & _
+                                "', PersonalCustCatTwoSubTotal = " & SqlNumber(CustomSubTwoPersValueSub) & _
                                 ", PersonalDate = '" & saveDate & "' where PersonalID = 1"
 
         ' The command is created before opening, so the connection stays open only for the update
         ' itself.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
 
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1177,32 +1223,36 @@ Public Class DataAccesslayer
 
         ' Pay periods and custom names are quoted and escaped, and amounts are written as numbers.
         ' The update is limited to EntID 1 and inserts nothing.
-        strSQL = "Update tblEntertainment set RestaurantsAndBarsValue=" & RestaurantsBarsValue & ", RestaurantsAndBarsPayPeriod='" & EscapeText(pPRestaurantsBars) & _
-                                                      "', RestaurantsAndBarsSubTotal=" & RestaurantsBarsSubTotal & _
-                                                      ", ConcertsAndTheatersValue=" & ConcertsTheatersValue & ", ConcertsAndTheatersPayPeriod='" & EscapeText(pPConcertsTheaters) & _
-                                                      "', ConcertsAndTheatersSubTotal=" & ConcertsTheatersSubTotal & _
-                                                      ", MoviesAndVideosValue=" & MoviesVideosValue & ", MoviesAndVideosPayPeriod='" & EscapeText(pPMoviesVideos) & _
-                                                      "', MoviesAndVideosSubTotal=" & MoviesVideosSubTotal & _
-                                                      ", CDAndDVDValue=" & CDsDVDsValues & ", CDAndDVDPayPeriod='" & EscapeText(pPCDsDVDs) & _
-                                                      "', CDAndDVDSubTotal=" & CDsDVDsSubTotal & _
-                                                      ", SportsFitnessValue=" & SportsFitnessValues & ", SportsFitnessPayPeriod='" & EscapeText(pPSportsFitness) & _
-                                                      "', SportsFitnessSubTotal=" & SportsFitnessSubTotal & _
-                                                      ", ClubsHobbiesValue=" & ClubsHobbiesValues & ", ClubsHobbiesPayPeriod='" & EscapeText(pPClubsHobbies) & _
-                                                      "', ClubsHobbiesSubTotal=" & ClubsHobbiesSubTotal & _
-                                                      ", EntCustomCatOneName='" & EscapeText(EnterCusOneName) & "', EntCustomCatOneValue=" & EnterCusOneValue & ", EntCustomCatOnePayPeriod='" & EscapeText(pPEnterCusOne) & _
-                                                      "', EntCustomCatOneSubTotal=" & EnterCusOneSubTotal & _
-                                                      ", EntCustomCatTwoName='" & EscapeText(EnterCusTwoName) & "', EntCustomCatTwoValue='" & EnterCusTwoValue & "', EntCustomCatTwoPayPeriod='" & EscapeText(pPEnterCusTwo) & _
-                                                      "', EntCustomCatTwoSubTotal=" & EnterCusTwoSubTotal & _
+        strSQL = "Update tblEntertainment set RestaurantsAndBarsValue=" & SqlNumber(RestaurantsBarsValue) & ", RestaurantsAndBarsPayPeriod='" & EscapeText(pPRestaurantsBars) & _
+                                                      "', RestaurantsAndBarsSubTotal=" & SqlNumber(RestaurantsBarsSubTotal) & _
+                                                      ", ConcertsAndTheatersValue=" & SqlNumber(ConcertsTheatersValue) & ", ConcertsAndTheatersPayPeriod='" & EscapeText(pPConcertsTheaters) & _
+                                                      "', ConcertsAndTheatersSubTotal=" & SqlNumber(ConcertsTheatersSubTotal) & _
+                                                      ", MoviesAndVideosValue=" & SqlNumber(MoviesVideosValue) & ", MoviesAndVideosPayPeriod='" & EscapeText(pPMoviesVideos) & _
+                                                      "', MoviesAndVideosSubTotal=" & SqlNumber(MoviesVideosSubTotal) & _
+                                                      ", CDAndDVDValue=" & SqlNumber(CDsDVDsValues) & ", CDAndDVDPayPeriod='" & EscapeText(pPCDsDVDs) & _
+                                                      "', CDAndDVDSubTotal=" & SqlNumber(CDsDVDsSubTotal) & _
+                                                      ", SportsFitnessValue=" & SqlNumber(SportsFitnessValues) & ", SportsFitnessPayPeriod='" & EscapeText(pPSportsFitness) & _
+                                                      "', SportsFitnessSubTotal=" & SqlNumber(SportsFitnessSubTotal) & _
+                                                      ", ClubsHobbiesValue=" & SqlNumber(ClubsHobbiesValues) & ", ClubsHobbiesPayPeriod='" & EscapeText(pPClubsHobbies) & _
+                                                      "', ClubsHobbiesSubTotal=" & SqlNumber(ClubsHobbiesSubTotal) & _
+                                                      ", EntCustomCatOneName='" & EscapeText(EnterCusOneName) & "', EntCustomCatOneValue=" & SqlNumber(EnterCusOneValue) & ", EntCustomCatOnePayPeriod='" & EscapeText(pPEnterCusOne) & _
+                                                      "', EntCustomCatOneSubTotal=" & SqlNumber(EnterCusOneSubTotal) & _
+                                                      ", EntCustomCatTwoName='" & EscapeText(EnterCusTwoName) & "', EntCustomCatTwoValue='" & SqlNumber(EnterCusTwoValue) & "', EntCustomCatTwoPayPeriod='" & EscapeText(pPEnterCusTwo) & _
+                                                      "', EntCustomCatTwoSubTotal=" & SqlNumber(EnterCusTwoSubTotal) & _
                                                       ", EntDate='" & saveDate & "' where EntID = 1"
 
         ' The connection is opened just before the update and closed right after it.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
 
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1242,23 +1292,27 @@ Public Class DataAccesslayer
         ' columns take the arguments childrenClothsValue, childCareValue, childEducationValue,
         ' childSportsValue and childAllowanceValue. The ...Value columns take the children...Value
         ' arguments. Go by this mapping, not by the parameter names, when passing subtotals in.
-        strSQL = "Update tblChildren set ClothValue=" & childrenClothingValue & ", ClothPayPeriod='" & EscapeText(pPClothing) & "', ClothSubTotal=" & childrenClothsValue & _
-                                      ", CareValue=" & childrenChildCareValue & ", CarePayPeriod='" & EscapeText(pPChildCare) & "', CareSubTotal=" & childCareValue & _
-                                      ", EducValue=" & childrenEduFeeValue & ", EducPayPeriod='" & EscapeText(pPEducationFee) & "', EducSubTotal=" & childEducationValue & _
-                                      ", SportsValue=" & childrenSportValue & ", SportsPayPeriod='" & EscapeText(pPSport) & "', SportsSubTotal=" & childSportsValue & _
-                                      ", AllowancesValue=" & childrenAllowancesValue & ", AllowancesPayPeriod='" & EscapeText(pPAllowances) & "', AllowancesSubTotal=" & childAllowanceValue & _
-                                      ", ChildCustCatOneName='" & EscapeText(childCustomOneName) & "', ChildCustCatOneValue=" & childrenCustomOneValue & ", ChildCustCatOnePayPeriod='" & EscapeText(pPCustomOne) & "', ChildCustCatOneSubTotal=" & ChildrenCustomOneSubTotal & _
-                                      ", ChildCustCatTwoName='" & EscapeText(childCustomTwoName) & "', ChildCustCatTwoValue=" & childrenCustomTwoValue & ", ChildCustCatTwoPayPeriod='" & EscapeText(pPCustomTwo) & "', ChildCustCatTwoSubTotal=" & ChildrenCustomTwoSubTotal & _
+        strSQL = "Update tblChildren set ClothValue=" & SqlNumber(childrenClothingValue) & ", ClothPayPeriod='" & EscapeText(pPClothing) & "', ClothSubTotal=" & SqlNumber(childrenClothsValue) & _
+                                      ", CareValue=" & SqlNumber(childrenChildCareValue) & ", CarePayPeriod='" & EscapeText(pPChildCare) & "', CareSubTotal=" & SqlNumber(childCareValue) & _
+                                      ", EducValue=" & SqlNumber(childrenEduFeeValue) & ", EducPayPeriod='" & EscapeText(pPEducationFee) & "', EducSubTotal=" & SqlNumber(childEducationValue) & _
+                                      ", SportsValue=" & SqlNumber(childrenSportValue) & ", SportsPayPeriod='" & EscapeText(pPSport) & "', SportsSubTotal=" & SqlNumber(childSportsValue) & _
+                                      ", AllowancesValue=" & SqlNumber(childrenAllowancesValue) & ", AllowancesPayPeriod='" & EscapeText(pPAllowances) & "', AllowancesSubTotal=" & SqlNumber(childAllowanceValue) & _
+                                      ", ChildCustCatOneName='" & EscapeText(childCustomOneName) & "', ChildCustCatOneValue=" & SqlNumber(childrenCustomOneValue) & ", ChildCustCatOnePayPeriod='" & EscapeText(pPCustomOne) & "', ChildCustCatOneSubTotal=" & SqlNumber(ChildrenCustomOneSubTotal) & _
+                                      ", ChildCustCatTwoName='" & EscapeText(childCustomTwoName) & "', ChildCustCatTwoValue=" & SqlNumber(childrenCustomTwoValue) & ", ChildCustCatTwoPayPeriod='" & EscapeText(pPCustomTwo) & "', ChildCustCatTwoSubTotal=" & SqlNumber(ChildrenCustomTwoSubTotal) & _
                                       ", ChildDate='" & saveDate & "' where ChildID=1"
 
         ' The connection is kept open only for the single update.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
 
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1299,25 +1353,29 @@ Public Class DataAccesslayer
         ' The SET list starts with the associations line, although AssociationsValue is the third
         ' parameter. Column order inside SET does not matter, but arguments are positional, so
         ' callers follow the parameter list, not this statement.
-        strSQL = "Update tblTransport set TransportAssociationsValue=" & AssociationsValue & " ,TransportpPAssociations='" & EscapeText(pPAssociations) & "', TransportAssociationsSubTotal=" & AssociationsSubTotal & _
-                          ", TransportRegistrationValue=" & RegistrationValue & ", TransportRegistrationPayPeriod='" & EscapeText(pPRegistration) & "', TransportRegistrationSubTotal=" & RegistrationSubTotal & _
-                          ", TransportInsuranceValue=" & InsurancesValue & ", TransportInsurancePayPeriod='" & EscapeText(pPInsurances) & "', TransportInsuranceSubTotal=" & InsurancesSubTotal & _
-                          ", TransportMaintenanceValue=" & MaintenanceValue & ", TransportMaintenancePayPeriod='" & EscapeText(pPMaintenance) & "', TransportMaintenanceSubTotal=" & MaintenanceSubTotal & _
-                          ", TransportPetrolAndOilValue=" & PetrolOilValue & ", TransportPetrolAndOilPayPeriod='" & EscapeText(pPPetrolOil) & "', TransportPetrolAndOilSubTotal=" & PetrolOilSubTotal & _
-                          ", TransportRepaymentsValue=" & RepaymentsValue & ", TransportRepaymentsPayPeriods='" & EscapeText(pPRepayments) & "', TransportRepaymentsSubTotal=" & RepaymentsSubTotal & _
-                          ", TransportPublicValue=" & PublicTransportValue & ", TransportPublicPayPeriod='" & EscapeText(pPPublicTransport) & "', TransportPublicSubTotal=" & PublicTransportSubTotal & _
-                          ", TransportCustCatOneName='" & EscapeText(TransportCatOneName) & "', TransportCustCatOneValue=" & transportCustomOneValue & ", TransportCustCatOnePayPeriod='" & EscapeText(pPTransportCatOne) & "', TransportCustCatOneSubTotal=" & TransportCatOneSubTotal & _
-                          ", TransportCustCatTwoName='" & EscapeText(TransportCatTwoName) & "', TransportCustCatTwoValue=" & transportCustomTwoValue & ", TransportCustCatTwoPayPeriod='" & EscapeText(pPTransportCatTwo) & "', TransportCustCatTwoSubTotal=" & TransportCatTwoSubTotal & _
+        strSQL = "Update tblTransport set TransportAssociationsValue=" & SqlNumber(AssociationsValue) & " ,TransportpPAssociations='" & EscapeText(pPAssociations) & "', TransportAssociationsSubTotal=" & SqlNumber(AssociationsSubTotal) & _
+                          ", TransportRegistrationValue=" & SqlNumber(RegistrationValue) & ", TransportRegistrationPayPeriod='" & EscapeText(pPRegistration) & "', TransportRegistrationSubTotal=" & SqlNumber(RegistrationSubTotal) & _
+                          ", TransportInsuranceValue=" & SqlNumber(InsurancesValue) & ", TransportInsurancePayPeriod='" & EscapeText(pPInsurances) & "', TransportInsuranceSubTotal=" & SqlNumber(InsurancesSubTotal) & _
+                          ", TransportMaintenanceValue=" & SqlNumber(MaintenanceValue) & ", TransportMaintenancePayPeriod='" & EscapeText(pPMaintenance) & "', TransportMaintenanceSubTotal=" & SqlNumber(MaintenanceSubTotal) & _
+                          ", TransportPetrolAndOilValue=" & SqlNumber(PetrolOilValue) & ", TransportPetrolAndOilPayPeriod='" & EscapeText(pPPetrolOil) & "', TransportPetrolAndOilSubTotal=" & SqlNumber(PetrolOilSubTotal) & _
+                          ", TransportRepaymentsValue=" & SqlNumber(RepaymentsValue) & ", TransportRepaymentsPayPeriods='" & EscapeText(pPRepayments) & "', TransportRepaymentsSubTotal=" & SqlNumber(RepaymentsSubTotal) & _
+                          ", TransportPublicValue=" & SqlNumber(PublicTransportValue) & ", TransportPublicPayPeriod='" & EscapeText(pPPublicTransport) & "', TransportPublicSubTotal=" & SqlNumber(PublicTransportSubTotal) & _
+                          ", TransportCustCatOneName='" & EscapeText(TransportCatOneName) & "', TransportCustCatOneValue=" & SqlNumber(transportCustomOneValue) & ", TransportCustCatOnePayPeriod='" & EscapeText(pPTransportCatOne) & "', TransportCustCatOneSubTotal=" & SqlNumber(TransportCatOneSubTotal) & _
+                          ", TransportCustCatTwoName='" & EscapeText(TransportCatTwoName) & "', TransportCustCatTwoValue=" & SqlNumber(transportCustomTwoValue) & ", TransportCustCatTwoPayPeriod='" & EscapeText(pPTransportCatTwo) & "', TransportCustCatTwoSubTotal=" & SqlNumber(TransportCatTwoSubTotal) & _
                           ", TransportDate='" & saveDate & "' where TransportID = 1"
 
         ' The connection is opened after the statement is built and closed after it runs.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
 
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1352,23 +1410,27 @@ Public Class DataAccesslayer
 
         ' Each custom name goes in quoted and escaped ahead of its amount columns. Only HealthID 1
         ' is updated, and a missing row is left missing.
-        strSQL = "Update tblHealth set HealthDoctorValue = " & docValue & ", HealthDoctorPayPeriod = '" & EscapeText(docPP) & "', HealthDoctorSubTotal = " & docSub & _
-                                        ", HealthDentistValue = " & dentistValue & ", HealthDentistPayPeriod = '" & EscapeText(dentistPP) & "', HealthDentistSubTotal = " & dentistSub & _
-                                        ", HealthOptometristValue = " & optometristValue & ", HealthOptometristPayPeriod = '" & EscapeText(optometristPP) & "', HealthOptometristSubTotal = " & optometristSub & _
-                                        ", HealthSpecialistValue = " & specialistValue & ", HealthSpecialistPayPeriod = '" & EscapeText(specialistPP) & "', HealthSpecialistSubTotal = " & specialistSub & _
-                                        ", HealthPharmacyValue = " & pharmacyValue & ", HealthPharmacyPayPeriod = '" & EscapeText(pharmacyPP) & "', HealthPharmacySubTotal = " & pharmacySub & _
-                                        ", HealthCustCatOneName = '" & EscapeText(healthCustCatOneName) & "', HealthCustCatOneValue = " & healthCustCatOneValue & ", HealthCustCatOnePayPeriod = '" & EscapeText(healthCustCatOnePP) & "', HealthCustCatOneSubTotal = " & healthCustCatOneSub & _
-                                        ", HealthCustCatTwoName = '" & EscapeText(healthCustCatTwoName) & "', HealthCustCatTwoValue = " & healthCustCatTwoValue & ", HealthCustCatTwoPayPeriod = '" & EscapeText(healthCustCatTwoPP) & "', HealthCustCatTwoSubTotal = " & healthCustCatTwoSub & _
+        strSQL = "Update tblHealth set HealthDoctorValue = " & SqlNumber(docValue) & ", HealthDoctorPayPeriod = '" & EscapeText(docPP) & "', HealthDoctorSubTotal = " & SqlNumber(docSub) & _
+                                        ", HealthDentistValue = " & SqlNumber(dentistValue) & ", HealthDentistPayPeriod = '" & EscapeText(dentistPP) & "', HealthDentistSubTotal = " & SqlNumber(dentistSub) & _
+                                        ", HealthOptometristValue = " & SqlNumber(optometristValue) & ", HealthOptometristPayPeriod = '" & EscapeText(optometristPP) & "', HealthOptometristSubTotal = " & SqlNumber(optometristSub) & _
+                                        ", HealthSpecialistValue = " & SqlNumber(specialistValue) & ", HealthSpecialistPayPeriod = '" & EscapeText(specialistPP) & "', HealthSpecialistSubTotal = " & SqlNumber(specialistSub) & _
+                                        ", HealthPharmacyValue = " & SqlNumber(pharmacyValue) & ", HealthPharmacyPayPeriod = '" & EscapeText(pharmacyPP) & "', HealthPharmacySubTotal = " & SqlNumber(pharmacySub) & _
+                                        ", HealthCustCatOneName = '" & EscapeText(healthCustCatOneName) & "', HealthCustCatOneValue = " & SqlNumber(healthCustCatOneValue) & ", HealthCustCatOnePayPeriod = '" & EscapeText(healthCustCatOnePP) & "', HealthCustCatOneSubTotal = " & SqlNumber(healthCustCatOneSub) & _
+                                        ", HealthCustCatTwoName = '" & EscapeText(healthCustCatTwoName) & "', HealthCustCatTwoValue = " & SqlNumber(healthCustCatTwoValue) & ", HealthCustCatTwoPayPeriod = '" & EscapeText(healthCustCatTwoPP) & "', HealthCustCatTwoSubTotal = " & SqlNumber(healthCustCatTwoSub) & _
                                         ", HealthDate = '" & saveDate & "' where HealthID=1"
 
         ' The connection is opened only for the single update.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
 
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1407,23 +1469,27 @@ Public Class DataAccesslayer
 
         ' Text goes through EscapeText and numbers stay unquoted. The update is confined to FoodID
         ' 1.
-        strSQL = "Update tblFood set FoodSuperMarketsValue = " & FoodSuperMarketsValue & ", FoodSuperMarketsPayPeriod = '" & EscapeText(FoodSuperMarketsPayPeriod) & "', FoodSuperMarketsSubTotal = " & FoodSuperMarketsSubTotal & _
-                 ", FoodFruitAndVegValue = " & FoodFruitAndVegValue & ", FoodFruitAndVegPayPeriod = '" & EscapeText(FoodFruitAndVegPayPeriod) & "', FoodFruitAndVegSubTotal = " & FoodFruitAndVegSubTotal & _
-                 ", FoodButcherValue = " & FoodButcherValue & ", FoodButcherPayPeriod = '" & EscapeText(FoodButcherPayPeriod) & "', FoodButcherSubTotal = " & FoodButcherSubTotal & _
-                 ", FoodAlcoholValue = " & FoodAlcoholValue & ", FoodAlcoholPayPeriod = '" & EscapeText(FoodAlcoholPayPeriod) & "', FoodAlcoholSubTotal = " & FoodAlcoholSubTotal & _
-                 ", FoodCustCatOneName = '" & EscapeText(FoodCustCatOneName) & "', FoodCustCatOneValue = " & FoodCustCatOneValue & ", FoodCustCatOnePayPeriod = '" & EscapeText(FoodCustCatOnePayPeriod) & "', FoodCustCatOneSubTotal = " & FoodCustCatOneSubTotal & _
-                 ", FoodCustCatTwoName = '" & EscapeText(FoodCustCatTwoName) & "', FoodCustCatTwoValue = " & FoodCustCatTwoValue & ", FoodCustCatTwoPayPeriod = '" & EscapeText(FoodCustCatTwoPayPeriod) & "', FoodCustCatTwoSubTotal = " & FoodCustCatTwoSubTotal & _
-                 ", FoodCustCatThreeName = '" & EscapeText(FoodCustCatThreeName) & "', FoodCustCatThreeValue = " & FoodCustCatThreeValue & ", FoodCustCatThreePayPeriod = '" & EscapeText(FoodCustCatThreePayPeriod) & "', FoodCustCatThreeSubTotal = " & FoodCustCatThreeSubTotal & _
+        strSQL = "Update tblFood set FoodSuperMarketsValue = " & SqlNumber(FoodSuperMarketsValue) & ", FoodSuperMarketsPayPeriod = '" & EscapeText(FoodSuperMarketsPayPeriod) & "', FoodSuperMarketsSubTotal = " & SqlNumber(FoodSuperMarketsSubTotal) & _
+                 ", FoodFruitAndVegValue = " & SqlNumber(FoodFruitAndVegValue) & ", FoodFruitAndVegPayPeriod = '" & EscapeText(FoodFruitAndVegPayPeriod) & "', FoodFruitAndVegSubTotal = " & SqlNumber(FoodFruitAndVegSubTotal) & _
+                 ", FoodButcherValue = " & SqlNumber(FoodButcherValue) & ", FoodButcherPayPeriod = '" & EscapeText(FoodButcherPayPeriod) & "', FoodButcherSubTotal = " & SqlNumber(FoodButcherSubTotal) & _
+                 ", FoodAlcoholValue = " & SqlNumber(FoodAlcoholValue) & ", FoodAlcoholPayPeriod = '" & EscapeText(FoodAlcoholPayPeriod) & "', FoodAlcoholSubTotal = " & SqlNumber(FoodAlcoholSubTotal) & _
+                 ", FoodCustCatOneName = '" & EscapeText(FoodCustCatOneName) & "', FoodCustCatOneValue = " & SqlNumber(FoodCustCatOneValue) & ", FoodCustCatOnePayPeriod = '" & EscapeText(FoodCustCatOnePayPeriod) & "', FoodCustCatOneSubTotal = " & SqlNumber(FoodCustCatOneSubTotal) & _
+                 ", FoodCustCatTwoName = '" & EscapeText(FoodCustCatTwoName) & "', FoodCustCatTwoValue = " & SqlNumber(FoodCustCatTwoValue) & ", FoodCustCatTwoPayPeriod = '" & EscapeText(FoodCustCatTwoPayPeriod) & "', FoodCustCatTwoSubTotal = " & SqlNumber(FoodCustCatTwoSubTotal) & _
+                 ", FoodCustCatThreeName = '" & EscapeText(FoodCustCatThreeName) & "', FoodCustCatThreeValue = " & SqlNumber(FoodCustCatThreeValue) & ", FoodCustCatThreePayPeriod = '" & EscapeText(FoodCustCatThreePayPeriod) & "', FoodCustCatThreeSubTotal = " & SqlNumber(FoodCustCatThreeSubTotal) & _
                  ", FoodDate = '" & saveDate & "' where FoodID=1"
 
         ' The connection is held only for this one statement.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
 
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1462,23 +1528,27 @@ Public Class DataAccesslayer
 
         ' Only the row with OtherExpensesID 1 is updated. Free text is escaped, and amounts are
         ' written as numbers.
-        strSQL = "Update tblOther set OtherExpensesPetCareValue = " & OtherExpensesPetCareValue & ", OtherExpensesPetCarePayPeriod = '" & EscapeText(OtherExpensesPetCarePayPeriod) & "', OtherExpensesPetCareSubTotal = " & OtherExpensesPetCareSubTotal & _
-                 ", OtherExpensesSubscriptionAndNewspapersValue = " & OtherExpensesSubscriptionAndNewspapersValue & ", OtherExpensesSubscriptionAndNewspapersPayPeriod = '" & EscapeText(OtherExpensesSubscriptionAndNewspapersPayPeriod) & "', OtherExpensesSubscriptionAndNewspapersSubTotal = " & OtherExpensesSubscriptionAndNewspapersSubTotal & _
-                 ", OtherExpensesBooksValue = " & OtherExpensesBooksValue & ", OtherExpensesBooksPayPeriod = '" & EscapeText(OtherExpensesBooksPayPeriod) & "', OtherExpensesBooksSubTotal = " & OtherExpensesBooksSubTotal & _
-                 ", OtherExpensesGiftsValue = " & OtherExpensesGiftsValue & ", OtherExpensesGiftsPayPeriod = '" & EscapeText(OtherExpensesGiftsPayPeriod) & "', OtherExpensesGiftsSubTotal = " & OtherExpensesGiftsSubTotal & _
-                 ", OtherExpensesDonationsValue = " & OtherExpensesDonationsValue & ", OtherExpensesDonationsPayPeriod = '" & EscapeText(OtherExpensesDonationsPayPeriod) & "', OtherExpensesDonationsSubTotal = " & OtherExpensesDonationsSubTotal & _
-                 ", OtherExpensesCustCatOneName = '" & EscapeText(OtherExpensesCustCatOneName) & "', OtherExpensesCustCatOneValue = " & OtherExpensesCustCatOneValue & ", OtherExpensesCustCatOnePayPeriod = '" & EscapeText(OtherExpensesCustCatOnePayPeriod) & "', OtherExpensesCustCatOneSubTotal = " & OtherExpensesCustCatOneSubTotal & _
-                 ", OtherExpensesCustCatTwoName = '" & EscapeText(OtherExpensesCustCatTwoName) & "', OtherExpensesCustCatTwoValue = " & OtherExpensesCustCatTwoValue & ", OtherExpensesCustCatTwoPayPeriod = '" & EscapeText(OtherExpensesCustCatTwoPayPeriod) & "', OtherExpensesCustCatTwoSubTotal = " & OtherExpensesCustCatTwoSubTotal & _
+        strSQL = "Update tblOther set OtherExpensesPetCareValue = " & SqlNumber(OtherExpensesPetCareValue) & ", OtherExpensesPetCarePayPeriod = '" & EscapeText(OtherExpensesPetCarePayPeriod) & "', OtherExpensesPetCareSubTotal = " & SqlNumber(OtherExpensesPetCareSubTotal) & _
+                 ", OtherExpensesSubscriptionAndNewspapersValue = " & SqlNumber(OtherExpensesSubscriptionAndNewspapersValue) & ", OtherExpensesSubscriptionAndNewspapersPayPeriod = '" & EscapeText(OtherExpensesSubscriptionAndNewspapersPayPeriod) & "', OtherExpensesSubscriptionAndNewspapersSubTotal = " & SqlNumber(OtherExpensesSubscriptionAndNewspapersSubTotal) & _
+                 ", OtherExpensesBooksValue = " & SqlNumber(OtherExpensesBooksValue) & ", OtherExpensesBooksPayPeriod = '" & EscapeText(OtherExpensesBooksPayPeriod) & "', OtherExpensesBooksSubTotal = " & SqlNumber(OtherExpensesBooksSubTotal) & _
+                 ", OtherExpensesGiftsValue = " & SqlNumber(OtherExpensesGiftsValue) & ", OtherExpensesGiftsPayPeriod = '" & EscapeText(OtherExpensesGiftsPayPeriod) & "', OtherExpensesGiftsSubTotal = " & SqlNumber(OtherExpensesGiftsSubTotal) & _
+                 ", OtherExpensesDonationsValue = " & SqlNumber(OtherExpensesDonationsValue) & ", OtherExpensesDonationsPayPeriod = '" & EscapeText(OtherExpensesDonationsPayPeriod) & "', OtherExpensesDonationsSubTotal = " & SqlNumber(OtherExpensesDonationsSubTotal) & _
+                 ", OtherExpensesCustCatOneName = '" & EscapeText(OtherExpensesCustCatOneName) & "', OtherExpensesCustCatOneValue = " & SqlNumber(OtherExpensesCustCatOneValue) & ", OtherExpensesCustCatOnePayPeriod = '" & EscapeText(OtherExpensesCustCatOnePayPeriod) & "', OtherExpensesCustCatOneSubTotal = " & SqlNumber(OtherExpensesCustCatOneSubTotal) & _
+                 ", OtherExpensesCustCatTwoName = '" & EscapeText(OtherExpensesCustCatTwoName) & "', OtherExpensesCustCatTwoValue = " & SqlNumber(OtherExpensesCustCatTwoValue) & ", OtherExpensesCustCatTwoPayPeriod = '" & EscapeText(OtherExpensesCustCatTwoPayPeriod) & "', OtherExpensesCustCatTwoSubTotal = " & SqlNumber(OtherExpensesCustCatTwoSubTotal) & _
                  ", OtherExpensesDate = '" & saveDate & "' where OtherExpensesID=1"
 
         ' Opening after building keeps the connection open only for the update.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
 
-        conn.Close()
+        Return True
 
     End Function
 #End Region
@@ -1518,22 +1588,26 @@ Public Class DataAccesslayer
 
         ' The four totals are written as plain numbers next to the date stamp. Only IncomeID 1 is
         ' updated.
-        strSQL = "Update tblIncome set IncomeNetSalaryOrWagesFullSelfValue = " & IncomeNetSalaryOrWagesFullSelfValue & ", IncomeNetSalaryOrWagesFullSelfPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesFullSelfPayPeriod) & "', IncomeNetSalaryOrWagesFullSelfSubTotal = " & IncomeNetSalaryOrWagesFullSelfSubTotal & _
-                 ", IncomeNetSalaryOrWagesFullPartnerValue = " & IncomeNetSalaryOrWagesFullPartnerValue & ", IncomeNetSalaryOrWagesFullPartnerPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesFullPartnerPayPeriod) & "', IncomeNetSalaryOrWagesFullPartnerSubTotal = " & IncomeNetSalaryOrWagesFullPartnerSubTotal & _
-                 ", IncomeNetSalaryOrWagesPartSelfValue = " & IncomeNetSalaryOrWagesPartSelfValue & ", IncomeNetSalaryOrWagesPartSelfPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesPartSelfPayPeriod) & "', IncomeNetSalaryOrWagesPartSelfSubTotal = " & IncomeNetSalaryOrWagesPartSelfSubTotal & _
-                 ", IncomeNetSalaryOrWagesPartPartnerValue = " & IncomeNetSalaryOrWagesPartPartnerValue & ", IncomeNetSalaryOrWagesPartPartnerPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesPartPartnerPayPeriod) & "', IncomeNetSalaryOrWagesPartPartnerSubTotal = " & IncomeNetSalaryOrWagesPartPartnerSubTotal & _
-                 ", IncomeNetSalaryOrWagesOvertimeSelfValue = " & IncomeNetSalaryOrWagesOvertimeSelfValue & ", IncomeNetSalaryOrWagesOvertimeSelfPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesOvertimeSelfPayPeriod) & "', IncomeNetSalaryOrWagesOvertimeSelfSubTotal = " & IncomeNetSalaryOrWagesOvertimeSelfSubTotal & _
-                 ", IncomeNetSalaryOrWagesOvertimePartnerValue = " & IncomeNetSalaryOrWagesOvertimePartnerValue & ", IncomeNetSalaryOrWagesOvertimePartnerPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesOvertimePartnerPayPeriod) & "', IncomeNetSalaryOrWagesOvertimePartnerSubTotal = " & IncomeNetSalaryOrWagesOvertimePartnerSubTotal & _
-                 ", CombinedFullTimeSub = " & CombinedFullTimeSub & ", CombinedPartTimeSub = " & CombinedPartTimeSub & ", CombinedOverTimeSub = " & CombinedOverTimeSub & ", AnnualIncomeTotal = " & AnnualIncomeTotal & ", IncomeDate = '" & saveDate & "' where IncomeID=1"
+        strSQL = "Update tblIncome set IncomeNetSalaryOrWagesFullSelfValue = " & SqlNumber(IncomeNetSalaryOrWagesFullSelfValue) & ", IncomeNetSalaryOrWagesFullSelfPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesFullSelfPayPeriod) & "', IncomeNetSalaryOrWagesFullSelfSubTotal = " & SqlNumber(IncomeNetSalaryOrWagesFullSelfSubTotal) & _
+                 ", IncomeNetSalaryOrWagesFullPartnerValue = " & SqlNumber(IncomeNetSalaryOrWagesFullPartnerValue) & ", IncomeNetSalaryOrWagesFullPartnerPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesFullPartnerPayPeriod) & "', IncomeNetSalaryOrWagesFullPartnerSubTotal = " & SqlNumber(IncomeNetSalaryOrWagesFullPartnerSubTotal) & _
+                 ", IncomeNetSalaryOrWagesPartSelfValue = " & SqlNumber(IncomeNetSalaryOrWagesPartSelfValue) & ", IncomeNetSalaryOrWagesPartSelfPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesPartSelfPayPeriod) & "', IncomeNetSalaryOrWagesPartSelfSubTotal = " & SqlNumber(IncomeNetSalaryOrWagesPartSelfSubTotal) & _
+                 ", IncomeNetSalaryOrWagesPartPartnerValue = " & SqlNumber(IncomeNetSalaryOrWagesPartPartnerValue) & ", IncomeNetSalaryOrWagesPartPartnerPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesPartPartnerPayPeriod) & "', IncomeNetSalaryOrWagesPartPartnerSubTotal = " & SqlNumber(IncomeNetSalaryOrWagesPartPartnerSubTotal) & _
+                 ", IncomeNetSalaryOrWagesOvertimeSelfValue = " & SqlNumber(IncomeNetSalaryOrWagesOvertimeSelfValue) & ", IncomeNetSalaryOrWagesOvertimeSelfPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesOvertimeSelfPayPeriod) & "', IncomeNetSalaryOrWagesOvertimeSelfSubTotal = " & SqlNumber(IncomeNetSalaryOrWagesOvertimeSelfSubTotal) & _
+                 ", IncomeNetSalaryOrWagesOvertimePartnerValue = " & SqlNumber(IncomeNetSalaryOrWagesOvertimePartnerValue) & ", IncomeNetSalaryOrWagesOvertimePartnerPayPeriod = '" & EscapeText(IncomeNetSalaryOrWagesOvertimePartnerPayPeriod) & "', IncomeNetSalaryOrWagesOvertimePartnerSubTotal = " & SqlNumber(IncomeNetSalaryOrWagesOvertimePartnerSubTotal) & _
+                 ", CombinedFullTimeSub = " & SqlNumber(CombinedFullTimeSub) & ", CombinedPartTimeSub = " & SqlNumber(CombinedPartTimeSub) & ", CombinedOverTimeSub = " & SqlNumber(CombinedOverTimeSub) & ", AnnualIncomeTotal = " & SqlNumber(AnnualIncomeTotal) & ", IncomeDate = '" & saveDate & "' where IncomeID=1"
 
         ' The connection is opened only for this one update.
         cmd = New OleDbCommand(strSQL, conn)
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        cmd.ExecuteNonQuery()
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
 
-        conn.Close()
+        Return True
 
     End Function
 #End Region
