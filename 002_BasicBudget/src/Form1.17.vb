@@ -804,9 +804,9 @@ Partial Public Class Form1
         StartUp.Close()
 
         'now check if anything went wrong during initialization
-        If childDB And carDB And entertainmentDB And homeDB And _
-        healthDB And foodDB And otherDB And incomeDB And persDB And finDB Then
-            ' This message appears only when all ten flags in the condition above are True. And on
+        If childDB Or carDB Or entertainmentDB Or homeDB Or _
+        healthDB Or foodDB Or otherDB Or incomeDB Or persDB Or finDB Then
+            ' This message appears when any of the ten flags in the condition above is True. Or on
             ' Boolean values evaluates every operand. After the box is dismissed, End stops the
             ' process at once, and no closing events of the main form run.
             MsgBox("A connection to the database could not be made, the application cannot load.", MsgBoxStyle.Critical, "Basic Budget - Database error")
