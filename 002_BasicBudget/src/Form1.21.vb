@@ -320,6 +320,7 @@ Partial Public Class Form1
             cboCustomePPTwoPers.SelectedIndex = 0
 
         End If
+        Return True
     End Function
 
 End Class
