@@ -176,8 +176,8 @@ Partial Public Class Form1
 
         Catch ex As Exception
             MsgBox("An error has occurred while trying to load the data for the financial tab", MsgBoxStyle.Critical, "Basic Budget - Database error")
-            ' Marks that the financial tab failed to load. The message box above is the only other
-            ' sign of the failure.
+            ' Marks that the financial tab failed to load. The message box above and the False
+            ' return are the other signs of the failure.
             finDB = True
             ' Jumping past the combo setup after a failed load leaves every combo on whatever it
             ' showed before, rather than forcing it to Weekly.
@@ -344,6 +344,8 @@ Partial Public Class Form1
         ElseIf finCustTwoppStr = "" Then
             cboFinanCustTwoPP.SelectedIndex = 0
         End If
+
+        Return True
 
 exitFinancialTab:
     End Function
