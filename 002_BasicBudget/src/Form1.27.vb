@@ -290,6 +290,7 @@ VoidSection:
             MsgBox("Please supply a value for children's clothing", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblSubTotalsClothing.Text = "0.00"
             txtChildrenClothingValue.Focus()
+            txtChildrenClothingValue.SelectAll()
             Exit Sub
         End If
         If IsNumeric(txtChildrenClothingValue.Text) = False Then
@@ -342,6 +343,7 @@ VoidSection:
             MsgBox("Please supply a value for child care", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblChildrenChildcareSubTotal.Text = "0.00"
             txtChildrenChildCareValue.Focus()
+            txtChildrenChildCareValue.SelectAll()
             Exit Sub
         End If
         ' On non-numeric text the subtotal label keeps its previous value.
