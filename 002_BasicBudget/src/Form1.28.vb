@@ -16,14 +16,16 @@ Partial Public Class Form1
             ' what makes the label read "0.00".
             lblChildrenEduFeeSubTotal.Text = "0.00"
             txtChildrenEduFeeValue.Focus()
+            txtChildrenEduFeeValue.SelectAll()
         ElseIf Not IsNumeric(txtChildrenEduFeeValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtChildrenEduFeeValue.Focus()
         Else
+            Try
             Dim Fee As Decimal
             ' IsNumeric accepts text that fits a Double, such as "1E30", which is beyond Decimal's
             ' range. CDec throws OverflowException there. The multiplications below can also
-            ' overflow for values near Decimal.MaxValue.
+            ' overflow for values near Decimal.MaxValue. The Catch below reports both.
             Fee = CDec(txtChildrenEduFeeValue.Text)
             ' The combo text must match one of these six strings exactly. With no period chosen or
             ' any other text, no branch runs and the label keeps its old value.
@@ -54,6 +56,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenEduFeeSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenEduFeeValue.Focus()
+            End Try
         End If
     End Sub
 
