@@ -86,6 +86,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for clubs and hobbies", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblClubsHobbiesSubTotal.Text = "0.00"
             txtClubsHobbiesValues.Focus()
+            txtClubsHobbiesValues.SelectAll()
             Exit Sub
         End If
         ' A leading minus sign passes this check, so a negative amount gives a negative subtotal.
