@@ -86,6 +86,7 @@ Partial Public Class Form1
             ' Focus goes back to the box after the message closes, so the amount can be typed
             ' again.
             txtPartnerToiletriesCosmetics.Focus()
+            txtPartnerToiletriesCosmetics.SelectAll()
             Exit Sub
         End If
         If IsNumeric(txtPartnerToiletriesCosmetics.Text) = False Then
