@@ -19,6 +19,7 @@ Partial Public Class Form1
             lblCreditCardsSub.Text = "0.00"
             ' Focus goes back to this box so the next keys correct this entry.
             txtCreditCardsValue.Focus()
+            txtCreditCardsValue.SelectAll()
         ElseIf Not IsNumeric(txtCreditCardsValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtCreditCardsValue.Focus()
@@ -110,6 +111,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for bank fees and charges", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblBankFeesAndChargesSub.Text = "0.00"
             txtBankFeesAndChargesValue.Focus()
+            txtBankFeesAndChargesValue.SelectAll()
         ElseIf Not IsNumeric(txtBankFeesAndChargesValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtBankFeesAndChargesValue.Focus()
@@ -189,6 +191,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for self tax", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblSelfTaxSub.Text = "0.00"
             txtSelfTaxValue.Focus()
+            txtSelfTaxValue.SelectAll()
         ElseIf Not IsNumeric(txtSelfTaxValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtSelfTaxValue.Focus()
@@ -266,6 +269,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for self insurance", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblSelfInsuranceSub.Text = "0.00"
             txtSelfInsuranceValue.Focus()
+            txtSelfInsuranceValue.SelectAll()
         ElseIf Not IsNumeric(txtSelfInsuranceValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtSelfInsuranceValue.Focus()
@@ -343,6 +347,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for partner tax", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblPartnerTaxSub.Text = "0.00"
             txtPartnerTaxValue.Focus()
+            txtPartnerTaxValue.SelectAll()
         ElseIf Not IsNumeric(txtPartnerTaxValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartnerTaxValue.Focus()
