@@ -19,6 +19,7 @@ Partial Public Class Form1
             ' Written directly rather than formatted, because "#,###.00" renders zero as ".00".
             lblOvertimeSelfSub.Text = "0.00"
             txtSelfInOvertimeValue.Focus()
+            txtSelfInOvertimeValue.SelectAll()
             
             lblCombinedOverTimeSub.Text = "Recalculate"
             lblAnnualIncomeTotal.Text = ""
@@ -647,6 +648,7 @@ Partial Public Class Form1
 	Private Sub btnSaveIncomeData_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveIncomeData.Click
         
 		
+		Try
 		Dim tmpSelfFullDBtext As Decimal
 		tmpSelfFullDBtext = txtSelfInFullValue.Text
         
@@ -743,7 +745,6 @@ Partial Public Class Form1
 		tmpIncomeCapturedDateDBtext = lblIncomeCaptureDate.Text
 		
 		
-		Try
 			Dim myData As New DataAccessLayer.DataAccesslayer
 			' Arguments come in groups of amount, frequency and yearly subtotal, in this order:
 			' self full time, partner full time, self part time, partner part time, self overtime,
@@ -752,6 +753,9 @@ Partial Public Class Form1
 			' saveIncomeData's parameter list.
 			myData.saveIncomeData(tmpSelfFullDBtext, tmpSelfFullTimeCombCriteriaDBtext, tmpSelfFullCombinedValueDBtext, tmpPartInFullDBtext, tmpPartInFullTimeCombCriteriaDBtext, tmpPartInFullCombinedValueDBtext, tmpSelfParttimeDBtext, tmpSelfPartTimeCombCriteriaDBtext, tmpSelfPartCombinedValueDBtext, tmpPartInParttimeDBtext, tmpPartInPartTimeCombCriteriaDBtext, tmpPartInPartCombinedValueDBtext, tmpSelfInOvertimeDBtext, tmpSelfOverTimeCombCriteriaDBtext, tmpSelfOverCombinedValueDBtext, tmpPartInOvertimeDBtext, tmpPartInOverTimeCombCriteriaDBtext, tmpPartInOverCombinedValueDBtext, tmpFullTimeCombinedDBtext, tmpPartTimeCombinedDBtext, tmpOverTimeCombinedDBtext, tmpTotalAnnualIncomeValueDBtext)
 			
+		Catch ex As InvalidCastException
+			MsgBox("Please enter a valid amount in every value box", 48, "Basic Budget - Form error")
+			Exit Sub
 		Catch ex As Exception
 			' Any exception from creating the data layer or from the save ends here with one
 			' generic message. The success message and the tab refresh below run only when the
