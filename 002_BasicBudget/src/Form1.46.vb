@@ -9,9 +9,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnSaveOtherData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveOtherData.Click
 
+        Try
         ' Every value text box and subtotal label read here must hold text that CDec can parse
-        ' under the current culture. An empty or non-numeric entry throws before the Try below, so
-        ' it never reaches the database-error message.
+        ' under the current culture. An empty or non-numeric entry throws inside this Try and is
+        ' reported by the invalid-amount message below.
         Dim PetCareValue As Decimal = CDec(txtPetCareValue.Text)
         ' The payment period is the combo's text as displayed, with no check. With nothing
         ' selected or typed, an empty string is passed.
@@ -49,7 +50,6 @@ Partial Public Class Form1
         ' Only an exactly empty name is replaced. A name made of spaces is passed unchanged.
         If OtherCustOneName = "" Then OtherCustOneName = "No data"
         If OtherCustTwoName = "" Then OtherCustTwoName = "No data"
-        Try
             ' The data layer is created inside the Try, so a failure while constructing it gets
             ' the same message as a failed save.
             Dim OtherData As New DataAccessLayer.DataAccesslayer
@@ -57,6 +57,9 @@ Partial Public Class Form1
             BooksValue, BooksPP, BooksSub, GiftsValue, GiftsPP, GiftsSub, DonationsValue, _
             DonationsPP, DonationsSub, OtherCustOneName, OtherCustOneValue, OtherCustOnePP, _
             OtherCustOneSub, OtherCustTwoName, OtherCustTwoValue, OtherCustTwoPP, OtherCustTwoSub)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             ' Any exception from the data layer lands here, whatever its cause, and its details
             ' are not shown. Exit Sub skips the reset, so the entered figures stay on screen for
@@ -77,6 +80,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnSaveFoodData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveFoodData.Click
 
+        Try
         Dim SupermarketValue As Decimal = CDec(txtSupermarketValue.Text)
         Dim SupermarketPP As String = cmbSupermarketPP.Text
         Dim SupermarketSub As Decimal = CDec(lblSupermarketSub.Text)
@@ -113,13 +117,15 @@ Partial Public Class Form1
         If FoodCustOneName = "" Then FoodCustOneName = "No data"
         If FoodCustTwoName = "" Then FoodCustTwoName = "No data"
         If FoodCustThreeName = "" Then FoodCustThreeName = "No data"
-        Try
             Dim FoodData As New DataAccessLayer.DataAccesslayer
             FoodData.saveFoodData(SupermarketValue, SupermarketPP, SupermarketSub, FruitVegetablesValue, _
             FruitVegetablesPP, FruitVegetablesSub, ButcherValue, ButcherPP, ButcherSub, AlcoholValue, _
             AlcoholPP, AlcoholSub, FoodCustOneName, FoodCustOneValue, FoodCustOnePP, FoodCustOneSub, _
             FoodCustTwoName, FoodCustTwoValue, FoodCustTwoPP, FoodCustTwoSub, FoodCustThreeName, _
             FoodCustThreeValue, FoodCustThreePP, FoodCustThreeSub)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             MsgBox("An error has occurred while trying to save data", MsgBoxStyle.Critical, "Basic Budget - Database error")
             Exit Sub
@@ -136,6 +142,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnSaveHealthData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveHealthData.Click
 
+        Try
 
         Dim DocValue As Decimal = CDec(txtDocValue.Text)
         Dim DocPP As String = cmbDocPP.Text
@@ -168,7 +175,6 @@ Partial Public Class Form1
         Dim OptionalCustCatTwoSub As Decimal = CDec(lblHealthCustCatTwoSub.Text)
         If OptionalCustCatOneName = "" Then OptionalCustCatOneName = "No data"
         If OptionalCustCatTwoName = "" Then OptionalCustCatTwoName = "No data"
-        Try
             Dim HealthData As New DataAccessLayer.DataAccesslayer
             ' Arguments are grouped by kind: all values, then all periods, then all subtotals,
             ' then the custom names and custom subtotals. The other handlers pass each item's
@@ -176,6 +182,9 @@ Partial Public Class Form1
             ' often share a type, so a swapped pair still compiles under Option Strict and quietly
             ' passes the wrong figure.
             HealthData.saveHealthData(DocValue, DentistValue, OptometristValue, SpecialistValue, PharmacyValue, OptionalCustCatOneValue, OptionalCustCatTwoValue, DocPP, DentistPP, OptometristPP, SpecialistPP, PharmacyPP, OptionalCustCatOnePP, OptionalCustCatTwoPP, DocSub, DentistSub, OptometristSub, SpecialistSub, PharmacySub, OptionalCustCatOneName, OptionalCustCatTwoName, OptionalCustCatOneSub, OptionalCustCatTwoSub)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             MsgBox("An error has occurred while trying to save data", MsgBoxStyle.Critical, "Basic Budget - Database error")
             Exit Sub
@@ -192,6 +201,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnSaveHomeData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveHomeData.Click
 
+        Try
         Dim HomeMortgageOrRentValue As Decimal = CDec(txtHomeMortgageOrRentValue.Text)
         Dim HomeMortgageOrRentPP As String = cmbHomeMortgageOrRentPP.Text
         Dim HomeMortgageOrRentSub As Decimal = CDec(lblHomeMortgageOrRentSub.Text)
@@ -251,7 +261,6 @@ Partial Public Class Form1
         Dim GardenValue As Decimal = CDec(txtGardenValue.Text)
         Dim GardenPP As String = cmbGardenPP.Text
         Dim GardenSub As Decimal = CDec(lblGardenSub.Text)
-        Try
             Dim HomeData As New DataAccessLayer.DataAccesslayer
             HomeData.saveHomeData(HomeMortgageOrRentValue, HomeMortgageOrRentPP, HomeMortgageOrRentSub, _
              CouncilRatesValue, CouncilRatesPP, CouncilRatesSub, WaterValue, WaterPP, WaterSub, SewageValue, _
@@ -262,6 +271,9 @@ Partial Public Class Form1
                   RenovationsValue, RenovationsPP, RenovationsSub, FurnitureOrAppliancesValue, _
                   FurnitureOrAppliancesPP, FurnitureOrAppliancesSub, InsuranceValue, InsurancePP, _
                    InsuranceSub, GardenValue, GardenPP, GardenSub)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             MsgBox("An error has occurred while trying to save data", MsgBoxStyle.Critical, "Basic Budget - Database error")
             Exit Sub
@@ -277,6 +289,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnSaveFinancialData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveFinancialData.Click
 
+        Try
         Dim PersonalLoansValue As Decimal = CDec(txtPersonalLoansValue.Text)
         Dim PersonalLoansPP As String = cboPersonalLoansPP.Text
         Dim PersonalLoansSub As Decimal = CDec(lblPersonalLoansSub.Text)
@@ -317,7 +330,6 @@ Partial Public Class Form1
         Dim FinanCustTwoPP As String = cboFinanCustTwoPP.Text
         Dim FinanCustTwoSub As Decimal = CDec(lblFinanCustTwoSub.Text)
         If FinanCustTwoName = "" Then FinanCustTwoName = "No data"
-        Try
             Dim FinancialData As New DataAccessLayer.DataAccesslayer
             FinancialData.saveFinancialData(PersonalLoansValue, PersonalLoansPP, PersonalLoansSub, _
              CreditCardsValue, CreditCardsPP, CreditCardsSub, BankFeesAndChargesValue, _
@@ -326,6 +338,9 @@ Partial Public Class Form1
              PartnerTaxPP, PartnerTaxSub, PartnerInsuranceValue, PartnerInsurancePP, _
              PartnerInsuranceSub, FinanCustOneName, FinanCustOneValue, FinanCustOnePP, FinanCustOneSub, _
              FinanCustTwoName, FinanCustTwoValue, FinanCustTwoPP, FinanCustTwoSub)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             MsgBox("An error has occurred while trying to save data", MsgBoxStyle.Critical, "Basic Budget - Database error")
             Exit Sub
@@ -343,6 +358,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnChildrenSavedata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChildrenSavedata.Click
 
+        Try
         Dim ClothingValue As Decimal = CDec(txtChildrenClothingValue.Text)
         Dim ClothingPP As String = cboPPClothing.Text
         Dim ClothingSub As Decimal = CDec(lblSubTotalsClothing.Text)
@@ -376,7 +392,6 @@ Partial Public Class Form1
         If CusOneName = "" Then CusOneName = "No data"
         If CuseTwoName = "" Then CuseTwoName = "No data"
 
-        Try
             Dim ChildrenData As New DataAccessLayer.DataAccesslayer
             ' Values, periods and subtotals go in groups, followed by each custom name with its
             ' value. The two custom values therefore appear twice in this list, and both positions
@@ -385,6 +400,9 @@ Partial Public Class Form1
             AllowancesValue, CusOneValue, CusTwoValue, ClothingPP, ChildCarePP, EduFeePP, SportPP, _
             AllowancesPP, CusOnePP, CusTwoPP, ClothingSub, ChildCareSub, EduFeeSub, SportSub, _
             AllowancesSub, CusOneName, CusOneValue, CuseTwoName, CusTwoValue, CusOneSub, CusTwoSub)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             MsgBox("An error has occurred while trying to save data", MsgBoxStyle.Critical, "Basic Budget - Database error")
             Exit Sub
@@ -400,6 +418,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnSaveTransportData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveTransportData.Click
 
+        Try
         Dim RegistrationValue As Decimal = CDec(txtRegistrationValue.Text)
         Dim RegistrationPP As String = cboRegistrationPP.Text
         Dim RegistrationSub As Decimal = CDec(lblRegistrationSubTotal.Text)
@@ -439,12 +458,14 @@ Partial Public Class Form1
         Dim TransportCatTwoSub As Decimal = CDec(lblTransportCatTwoSubTotal.Text)
         If TransportCatOneName = "" Then TransportCatOneName = "No data"
         If TransportCatTwoName = "" Then TransportCatTwoName = "No data"
-        Try
             Dim TransportData As New DataAccessLayer.DataAccesslayer
             ' Like the health call, this passes values, periods and subtotals as separate groups,
             ' then each custom name followed by its subtotal. The order must track saveCarData's
             ' parameter list, because same-typed swaps compile.
             TransportData.saveCarData(RegistrationValue, InsurancesValue, AssociationsValue, MaintenanceValue, PetrolOilValue, RepaymentsValue, PublicTransportValue, TransportCatOneValue, TransportCatTwoValue, RegistrationPP, InsurancesPP, AssociationsPP, MaintenancePP, PetrolOilPP, RepaymentsPP, PublicTransportPP, TransportCatOnePP, TransportCatTwoPP, RegistrationSub, InsurancesSub, AssociationsSub, MaintenanceSub, PetrolOilSub, RepaymentsSub, PublicTransportSub, TransportCatOneName, TransportCatOneSub, TransportCatTwoName, TransportCatTwoSub)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             MsgBox("An error has occurred while trying to save data", MsgBoxStyle.Critical, "Basic Budget - Database error")
             Exit Sub
