@@ -13,13 +13,14 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Reads every entertainment amount, period and subtotal from the tab and saves them as one
-    ''' record. CDec raises an exception for blank or non-numeric text, and these reads come
-    ''' before the Try, so that exception is not turned into the database-error message.
+    ''' record. CDec raises an exception for blank or non-numeric text; these reads run inside
+    ''' the Try, and that exception gets its own message rather than the database-error message.
     ''' Subtotal labels are parsed with the current culture, so text like "1,234.50" converts
     ''' back to 1234.50.
     ''' </summary>
     Private Sub btnSaveEnterData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveEnterData.Click
 
+        Try
         ' Save entertainment tab data - Values
         Dim dblRBAmount As Decimal = CDec(Me.txtRestaurantsBarsValue.Text)
         Dim dblCTAmount As Decimal = CDec(Me.txtConcertsTheatersValue.Text)
@@ -67,7 +68,6 @@ Partial Public Class Form1
             strCustomTwoName = "No data"
         End If
 
-        Try
             ' Save entertainment budget data
             Dim dalEnterData As New DataAccessLayer.DataAccesslayer
             ' Arguments are positional and many share a type, so the order must match
@@ -75,6 +75,9 @@ Partial Public Class Form1
             ' two custom names. A swapped pair of Decimals or Strings still compiles and
             ' stores data in the wrong columns.
             dalEnterData.saveEnterData(dblRBAmount, dblCTAmount, dblMVAmount, dblCDsDVDsAmount, dblSFAmount, dblCHAmount, dblEnterCusOneValue, dblEnterCusTwoValue, strRestBarsPer, strConcTheatPer, strMoviesVideoPer, strCDsDVDsPer, strSportsFitnessPer, strClubsHobbiesPer, strEnterCusOnePer, strEnterCusTwoPer, DblRBASub, DblCTSub, DblMVSub, DblCDvsDVDsSub, DblSFSub, DblCHSub, DblEnterCusOneSub, DblEnterCusTwoSub, strCustomOneName, strCustomTwoName)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             ' Exit Sub skips the success message and the form reset, so the user's entries
             ' stay on the tab and can be saved again.
@@ -100,11 +103,12 @@ Partial Public Class Form1
     ''' <summary>
     ''' Reads the personal-care amounts, periods and subtotals for self, partner and two custom
     ''' rows and saves them with the capture date. As on the entertainment tab, every text box
-    ''' and subtotal label must hold numeric text before Save is pressed, because the CDec calls
-    ''' run outside the Try.
+    ''' and subtotal label should hold numeric text before Save is pressed; blank or non-numeric
+    ''' text is reported with a message instead of being saved.
     ''' </summary>
     Private Sub btnSavePersonalData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePersonalData.Click
 
+        Try
         ' Save personal tab data - Values
         Dim dblSelfClothingShoesValue As Decimal = CDec(Me.txtSelfClothingShoes.Text)
         Dim dblSelfHairCareValue As Decimal = CDec(Me.txtSelfHairCare.Text)
@@ -157,12 +161,14 @@ Partial Public Class Form1
         Dim ucd As String = Me.lblPersonalCaptureDte.Text
 
         ' Write the personal tab data to the database.
-        Try
             Dim dalPerData As New DataAccessLayer.DataAccesslayer
             ' Same positional layout as the entertainment save, with the capture-date label
             ' text (ucd) as an extra final argument. Keep amounts, periods, subtotals and
             ' names in the order savePersonalData declares.
             dalPerData.savePersonalData(dblSelfClothingShoesValue, dblSelfHairCareValue, dblSelfToiletriesValue, dblPartClothingShoesValue, dblPartHairCareValue, dblPartToiletriesValue, dblCustomOneValue, dblCustomTwoValue, strSelfClothingShoesPer, strSelfHairCarePer, strSelfToiletriesPer, strPartClothingShoesPer, strPartHairCarePer, strPartToiletriesPer, strCustomOnePer, strCustomTwoPer, dblSelfClothingShoesSpent, dblSelfHairCareSpent, dblSelfToiletriesSpent, dblPartClothingShoesSpent, dblPartHairCareSpent, dblPartToiletriesSpent, dblCustomOneSpent, dblCustomTwoSpent, strCustomNameOne, strCustomNameTwo, ucd)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Exit Sub
         Catch ex As Exception
             ' Leaving here keeps the typed values on the form and leaves the summary tab
             ' unchanged.
