@@ -477,6 +477,7 @@ Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.Even
     ' Modal: this handler waits here until the preview closes. The main screen cannot be edited
     ' meanwhile, so the strings passed in cannot go out of step with it while the preview is open.
     PrintIt.ShowDialog()
+    PrintIt.Dispose()
 
 End Sub
 
