@@ -474,6 +474,13 @@ Public Class Print
   ''' </summary>
   Private WithEvents pdoc As New Printing.PrintDocument
 
+  ' Set when pdoc starts a new run, so the first PrintPage call begins at the start of the text.
+  Private blnNewJob As Boolean
+
+  Private Sub pdoc_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles pdoc.BeginPrint
+    blnNewJob = True
+  End Sub
+
 
 #End Region
 
@@ -498,6 +505,7 @@ Public Class Print
     Dim applicationPath As String = dalTempMethod.AppPath()
 
     Dim appicon As String = ""
+    Dim myIcon As Icon = Nothing
 
     appicon = applicationPath & "BB.ico"
 
@@ -515,7 +523,7 @@ Public Class Print
         ' The Icon constructor throws when the file is missing or is not an icon. The inner Try
         ' keeps that exception away from the outer Catch. The preview still opens, with its
         ' default icon, instead of showing the printer error message.
-        Dim myIcon As Icon = New Icon(appicon)
+        myIcon = New Icon(appicon)
 
         doPrintPreview.Icon = myIcon
 
@@ -545,6 +553,11 @@ Public Class Print
       ' discarded; the printing form stays open.
       MessageBox.Show("An error occurred while trying to load the document for Print Preview. Make sure you currently have access to a printer. A printer must be connected and accessible for Printing to work.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+    Finally
+
+      doPrintPreview.Dispose()
+      If myIcon IsNot Nothing Then myIcon.Dispose()
+
     End Try
   End Sub
 
@@ -567,7 +580,11 @@ Public Class Print
     If doPrint.ShowDialog() = DialogResult.OK Then
 
       ' Print raises PrintPage once per page until HasMorePages is False, then returns.
-      pdoc.Print()
+      Try
+        pdoc.Print()
+      Catch x As Exception
+        MessageBox.Show("An error occurred while trying to print the document. Make sure you currently have access to a printer. A printer must be connected and accessible for Printing to work.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+      End Try
 
     End If
 
@@ -1354,9 +1371,9 @@ Public Class Print
                         vbTab & "Gas Period: " & Me.cmbGasPP & vbCrLf & _
                         vbTab & "Gas Subtotal: " & Me.lblGasSub & vbCrLf & _
                         vbTab & vbCrLf & _
-                        vbTab & "Home Value: " & Me.txtHomePhoneValue & vbCrLf & _
-                        vbTab & "Home Period: " & Me.cmbHomePhonePP & vbCrLf & _
-                        vbTab & "Home Subtotal: " & Me.lblHomePhoneSub & vbCrLf & _
+                        vbTab & "Home Phone Value: " & Me.txtHomePhoneValue & vbCrLf & _
+                        vbTab & "Home Phone Period: " & Me.cmbHomePhonePP & vbCrLf & _
+                        vbTab & "Home Phone Subtotal: " & Me.lblHomePhoneSub & vbCrLf & _
                         vbTab & vbCrLf & _
                         vbTab & "Mobile Phone Value: " & Me.txtMobilePhoneValue & vbCrLf & _
                         vbTab & "Mobile Phone Period: " & Me.cmbMobilePhonePP & vbCrLf & _
@@ -1541,9 +1558,14 @@ Public Class Print
     ' A Static local keeps its value between PrintPage calls. In an instance method it belongs to
     ' this form instance, so it carries the offset from one page to the next within a job. It
     ' counts the characters of txtPrintData.Text already drawn, counting from zero. It goes back
-    ' to 0 only on the branch that ends the document. Print Preview and Print Dialog share pdoc
-    ' and this counter, so every run starts where the last finished run left it, which is 0.
+    ' to 0 on the branch that ends the document and on the first page of each run. Print Preview
+    ' and Print Dialog share pdoc and this counter, so every run starts at 0, even after a run
+    ' that was cancelled or stopped partway.
     Static intCurrentChar As Integer
+    If blnNewJob Then
+      intCurrentChar = 0
+      blnNewJob = False
+    End If
 
 
     Dim strText As String
@@ -1628,6 +1650,9 @@ Public Class Print
       intCurrentChar = 0
 
     End If
+
+    printFont.Dispose()
+    strFmt.Dispose()
 
 
   End Sub
