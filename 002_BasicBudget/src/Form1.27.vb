@@ -245,6 +245,7 @@ VoidSection:
             Exit Sub
         End If
         Dim Value As Decimal
+        Try
         Value = CDec(txtChildrenClothingValue.Text)
         ' Yearly multipliers are Weekly 52, Fortnightly 26, Monthly 12, Quarterly 4, 6 Monthly 2
         ' and Annually 1. For example, 25 fortnightly gives 650, shown as "650.00". If no
@@ -276,6 +277,10 @@ VoidSection:
             Val6 = Value * 1
             lblSubTotalsClothing.Text = Format(Val6, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtChildrenClothingValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -299,6 +304,7 @@ VoidSection:
             Exit Sub
         End If
         Dim Value As Decimal
+        Try
         Value = CDec(txtChildrenClothingValue.Text)
         ' Same multipliers as the frequency handler above. For example, 10 weekly gives 520.00.
         If cboPPClothing.Text = "Weekly" Then
@@ -326,6 +332,10 @@ VoidSection:
             Val6 = Value * 1
             lblSubTotalsClothing.Text = Format(Val6, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtChildrenClothingValue.Focus()
+        End Try
     End Sub
 #End Region
 
@@ -353,6 +363,7 @@ VoidSection:
             Exit Sub
         End If
         Dim Value As Decimal
+        Try
         Value = CDec(txtChildrenChildCareValue.Text)
         ' Same yearly multipliers as the clothing converter. For example, 300 monthly gives
         ' 3,600.00.
@@ -381,6 +392,10 @@ VoidSection:
             Val6 = Value * 1
             lblChildrenChildcareSubTotal.Text = Format(Val6, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtChildrenChildCareValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -397,6 +412,7 @@ VoidSection:
             Exit Sub
         End If
         Dim Value As Decimal
+        Try
         Value = CDec(txtChildrenChildCareValue.Text)
         ' Uses the newly selected frequency. For example, 100 quarterly gives 400.00.
         If cboPPChildCare.Text = "Weekly" Then
@@ -424,6 +440,10 @@ VoidSection:
             Val6 = Value * 1
             lblChildrenChildcareSubTotal.Text = Format(Val6, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtChildrenChildCareValue.Focus()
+        End Try
     End Sub
 #End Region
 

@@ -80,6 +80,7 @@ Partial Public Class Form1
             txtChildrenEduFeeValue.Focus()
         Else
             Dim Fee As Decimal
+            Try
             Fee = CDec(txtChildrenEduFeeValue.Text)
             ' Same exact-match rule as the text handler. An unmatched period leaves the label
             ' unchanged.
@@ -108,6 +109,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenEduFeeSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenEduFeeValue.Focus()
+            End Try
 
         End If
     End Sub
@@ -126,6 +131,7 @@ Partial Public Class Form1
             txtChildrenSportValue.Focus()
         Else
             Dim Fee As Decimal
+            Try
             ' CDec can throw for numeric text beyond Decimal's range.
             Fee = CDec(txtChildrenSportValue.Text)
             If cboChildrenPPSport.Text = "Weekly" Then
@@ -154,6 +160,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenSportsSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenSportValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -171,6 +181,7 @@ Partial Public Class Form1
             txtChildrenSportValue.Focus()
         Else
             Dim Fee As Decimal
+            Try
             Fee = CDec(txtChildrenSportValue.Text)
             If cboChildrenPPSport.Text = "Weekly" Then
                 Dim Total As Decimal
@@ -197,6 +208,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenSportsSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenSportValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -214,6 +229,7 @@ Partial Public Class Form1
             txtChildrenAllowancesValue.Focus()
         Else
             Dim Fee As Decimal
+            Try
             ' CDec can throw for numeric text beyond Decimal's range.
             Fee = CDec(txtChildrenAllowancesValue.Text)
             If cboChildrenPPAllowances.Text = "Weekly" Then
@@ -242,6 +258,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenAllowancesSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenAllowancesValue.Focus()
+            End Try
 
         End If
     End Sub
@@ -260,6 +280,7 @@ Partial Public Class Form1
             txtChildrenAllowancesValue.Focus()
         Else
             Dim Fee As Decimal
+            Try
             Fee = CDec(txtChildrenAllowancesValue.Text)
             If cboChildrenPPAllowances.Text = "Weekly" Then
                 Dim Total As Decimal
@@ -286,6 +307,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenAllowancesSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenAllowancesValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -303,6 +328,7 @@ Partial Public Class Form1
             txtChildrenCustomOneValue.Focus()
         Else
             Dim Fee As Decimal
+            Try
             ' CDec can throw for numeric text beyond Decimal's range.
             Fee = CDec(txtChildrenCustomOneValue.Text)
             If cboChildrenPPCustomOne.Text = "Weekly" Then
@@ -331,6 +357,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenCustomOneSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenCustomOneValue.Focus()
+            End Try
 
         End If
     End Sub
@@ -349,6 +379,7 @@ Partial Public Class Form1
             txtChildrenCustomOneValue.Focus()
         Else
             Dim Fee As Decimal
+            Try
             Fee = CDec(txtChildrenCustomOneValue.Text)
             If cboChildrenPPCustomOne.Text = "Weekly" Then
                 Dim Total As Decimal
@@ -375,6 +406,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenCustomOneSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenCustomOneValue.Focus()
+            End Try
 
         End If
     End Sub
@@ -393,6 +428,7 @@ Partial Public Class Form1
             txtChildrenCustomTwoValue.Focus()
         Else
             Dim Fee As Decimal
+            Try
             ' CDec can throw for numeric text beyond Decimal's range.
             Fee = CDec(txtChildrenCustomTwoValue.Text)
             If cboChildrenPPCustomTwo.Text = "Weekly" Then
@@ -421,6 +457,10 @@ Partial Public Class Form1
                 Total = Fee * Annually
                 lblChildrenCustomTwoSubTotal.Text = (Format(Total, "#,###.00")).ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenCustomTwoValue.Focus()
+            End Try
 
         End If
     End Sub

@@ -24,6 +24,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtChildrenCustomTwoValue.Focus()
         Else
+            Try
             ' This conversion is reached only after IsNumeric has passed. A negative entry such as
             ' "-10" passes too and gives a negative subtotal.
             Dim iChildrenOneValue As Decimal = CDec(txtChildrenCustomTwoValue.Text)
@@ -32,7 +33,7 @@ Partial Public Class Form1
             ' whatever it showed before.
             If cboChildrenPPCustomTwo.Text = "Weekly" Then
                 ' Decimal multiplication raises OverflowException if the product exceeds
-                ' Decimal.MaxValue. Nothing in this handler catches it.
+                ' Decimal.MaxValue. The Catch below reports it.
                 Dim iSubTotal As Decimal = iChildrenOneValue * Weekly
                 ' The "#,###.00" pattern has no leading zero, so an amount under 1 shows as ".50"
                 ' and zero shows as ".00". The KeyUp handlers instead write "0.00" when they reset
@@ -59,6 +60,10 @@ Partial Public Class Form1
             Else
                 'No option or has another entry
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtChildrenCustomTwoValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -75,6 +80,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtRestaurantsBarsValue.Focus()
         Else
+            Try
             Dim iRestaurantsBarsValue As Decimal = CDec(txtRestaurantsBarsValue.Text)
             If cboRestaurantsBarsPP.Text = "Weekly" Then
                 Dim iSubTotal As Decimal = iRestaurantsBarsValue * Weekly
@@ -97,6 +103,10 @@ Partial Public Class Form1
             Else
                 'No option or has another entry
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtRestaurantsBarsValue.Focus()
+            End Try
 
         End If
     End Sub
@@ -122,6 +132,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtRestaurantsBarsValue.Focus()
             Else
+                Try
                 Dim iRestaurantsBarsValue As Decimal = CDec(txtRestaurantsBarsValue.Text)
                 If cboRestaurantsBarsPP.Text = "Weekly" Then
                     Dim iSubTotal As Decimal = iRestaurantsBarsValue * Weekly
@@ -144,6 +155,10 @@ Partial Public Class Form1
                 Else
                     'No option or has another entry
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtRestaurantsBarsValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -160,6 +175,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtConcertsTheatersValue.Focus()
         Else
+            Try
             Dim iConcertsTheatersValue As Decimal = CDec(txtConcertsTheatersValue.Text)
             If cboConcertsTheatersPP.Text = "Weekly" Then
                 Dim iSubTotal As Decimal = iConcertsTheatersValue * Weekly
@@ -182,6 +198,10 @@ Partial Public Class Form1
             Else
                 'No option or has another entry
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtConcertsTheatersValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -200,6 +220,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtConcertsTheatersValue.Focus()
             Else
+                Try
                 Dim iConcertsTheatersValue As Decimal = CDec(txtConcertsTheatersValue.Text)
                 If cboConcertsTheatersPP.Text = "Weekly" Then
                     Dim iSubTotal As Decimal = iConcertsTheatersValue * Weekly
@@ -222,6 +243,10 @@ Partial Public Class Form1
                 Else
                     'No option or has another entry
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtConcertsTheatersValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -238,6 +263,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtMoviesVideosValue.Focus()
         Else
+            Try
             Dim iMoviesVideosValue As Decimal = CDec(txtMoviesVideosValue.Text)
             If cboMoviesVideosPP.Text = "Weekly" Then
                 Dim iSubTotal As Decimal = iMoviesVideosValue * Weekly
@@ -260,6 +286,10 @@ Partial Public Class Form1
             Else
                 'No option or has another entry
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtMoviesVideosValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -278,6 +308,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtMoviesVideosValue.Focus()
             Else
+                Try
                 Dim iMoviesVideosValue As Decimal = CDec(txtMoviesVideosValue.Text)
                 If cboMoviesVideosPP.Text = "Weekly" Then
                     Dim iSubTotal As Decimal = iMoviesVideosValue * Weekly
@@ -300,6 +331,10 @@ Partial Public Class Form1
                 Else
                     'No option or has another entry
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtMoviesVideosValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -316,6 +351,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtCDsDVDsValues.Focus()
         Else
+            Try
             Dim iCDsDVDsValues As Decimal = CDec(txtCDsDVDsValues.Text)
             If cboCDsDVDsPP.Text = "Weekly" Then
                 Dim iSubTotal As Decimal = iCDsDVDsValues * Weekly
@@ -338,6 +374,10 @@ Partial Public Class Form1
             Else
                 'No option or has another entry
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtCDsDVDsValues.Focus()
+            End Try
         End If
     End Sub
 
@@ -356,6 +396,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtCDsDVDsValues.Focus()
             Else
+                Try
                 Dim iCDsDVDsValues As Decimal = CDec(txtCDsDVDsValues.Text)
                 If cboCDsDVDsPP.Text = "Weekly" Then
                     Dim iSubTotal As Decimal = iCDsDVDsValues * Weekly
@@ -378,6 +419,10 @@ Partial Public Class Form1
                 Else
                     'No option or has another entry
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtCDsDVDsValues.Focus()
+                End Try
             End If
         End If
     End Sub

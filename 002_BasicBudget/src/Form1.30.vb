@@ -35,6 +35,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         ' CDec is reached only after IsNumeric has accepted the text, so a non-numeric entry ends
         ' in a message rather than a conversion error.
         decValue = CDec(txtClubsHobbiesValues.Text)
@@ -71,6 +72,10 @@ Partial Public Class Form1
             decResult = decValue * Annually
             lblClubsHobbiesSubTotal.Text = Format(decResult, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtClubsHobbiesValues.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -99,6 +104,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         decValue = CDec(txtClubsHobbiesValues.Text)
         ' While no period is chosen none of these branches match, so typing an amount alone shows
         ' no subtotal.
@@ -121,6 +127,10 @@ Partial Public Class Form1
             decResult = decValue * Annually
             lblClubsHobbiesSubTotal.Text = Format(decResult, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtClubsHobbiesValues.Focus()
+        End Try
     End Sub
 #End Region
 
@@ -144,6 +154,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         decValue = CDec(txtEnterCusOneValue.Text)
         If cboEnterCusOnePP.Text = "Weekly" Then
             decResult = decValue * Weekly
@@ -169,6 +180,10 @@ Partial Public Class Form1
             decResult = decValue * Annually
             lblEnterCusOneSubTotal.Text = Format(decResult, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtEnterCusOneValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -193,6 +208,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         decValue = CDec(txtEnterCusOneValue.Text)
         If cboEnterCusOnePP.Text = "Weekly" Then
             decResult = decValue * Weekly
@@ -213,6 +229,10 @@ Partial Public Class Form1
             decResult = decValue * Annually
             lblEnterCusOneSubTotal.Text = Format(decResult, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtEnterCusOneValue.Focus()
+        End Try
     End Sub
 #End Region
 
@@ -234,6 +254,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         decValue = CDec(txtEnterCusTwoValue.Text)
         If cboEnterCusTwoPP.Text = "Weekly" Then
             decResult = decValue * Weekly
@@ -259,6 +280,10 @@ Partial Public Class Form1
             decResult = decValue * Annually
             lblEnterCusTwoSubTotal.Text = Format(decResult, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtEnterCusTwoValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -283,6 +308,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         decValue = CDec(txtEnterCusTwoValue.Text)
         If cboEnterCusTwoPP.Text = "Weekly" Then
             decResult = decValue * Weekly
@@ -303,6 +329,10 @@ Partial Public Class Form1
             decResult = decValue * Annually
             lblEnterCusTwoSubTotal.Text = Format(decResult, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtEnterCusTwoValue.Focus()
+        End Try
     End Sub
 #End Region
 
@@ -326,6 +356,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         decValue = CDec(txtRegistrationValue.Text)
         If cboRegistrationPP.Text = "Weekly" Then
             decResult = decValue * Weekly
@@ -351,6 +382,10 @@ Partial Public Class Form1
             decResult = decValue * Annually
             lblRegistrationSubTotal.Text = Format(decResult, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtRegistrationValue.Focus()
+        End Try
     End Sub
 #End Region
 
@@ -372,6 +407,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         decValue = CDec(txtSportsFitnessValues.Text)
         If cboSportsFitnessPP.Text = "Weekly" Then
             decResult = decValue * Weekly
@@ -397,6 +433,10 @@ Partial Public Class Form1
             decResult = decValue * Annually
             lblSportsFitnessSubTotal.Text = Format(decResult, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSportsFitnessValues.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -421,6 +461,7 @@ Partial Public Class Form1
         Dim decValue As Decimal
         Dim decResult As Decimal
 
+        Try
         decValue = CDec(txtSportsFitnessValues.Text)
         If cboSportsFitnessPP.Text = "Weekly" Then
             decResult = decValue * Weekly
@@ -442,6 +483,10 @@ Partial Public Class Form1
             lblSportsFitnessSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSportsFitnessValues.Focus()
+        End Try
     End Sub
 #End Region
 

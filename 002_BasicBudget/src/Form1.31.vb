@@ -31,6 +31,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' IsNumeric has already passed, so CDec gets numeric text here. An amount near the Decimal
         ' limit can still overflow on the multiply below, for example anything above about
         ' Decimal.MaxValue / 52 in the weekly branch.
@@ -59,6 +60,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtRegistrationValue.Focus()
+        End Try
     End Sub
     ''' <summary>
     ''' Recomputes the insurance subtotal when the period changes. It repeats the factors in
@@ -80,6 +85,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim total As Decimal = CDec(txtInsurancesValue.Text)
         Dim subTotal As Decimal
         If cboInsurancesPP.Text = "Weekly" Then
@@ -101,6 +107,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblInsurancesSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtInsurancesValue.Focus()
+        End Try
     End Sub
     ''' <summary>
     ''' Runs on every key release in the insurance box. It uses the same period rules as
@@ -124,6 +134,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim total As Decimal = CDec(txtInsurancesValue.Text)
         Dim subTotal As Decimal
         If cboInsurancesPP.Text = "Weekly" Then
@@ -145,6 +156,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblInsurancesSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtInsurancesValue.Focus()
+        End Try
     End Sub
     ''' <summary>
     ''' Same rules as the insurance period handler: a blank value silently becomes "0", and the
@@ -161,6 +176,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim total As Decimal = CDec(txtAssociationsValue.Text)
         Dim subTotal As Decimal
         If cboAssociationsPP.Text = "Weekly" Then
@@ -182,6 +198,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblAssociationsSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtAssociationsValue.Focus()
+        End Try
     End Sub
     ''' <summary>
     ''' Associations counterpart of the insurance KeyUp handler. A blank box gives "0.00" with a
@@ -202,6 +222,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim total As Decimal = CDec(txtAssociationsValue.Text)
         Dim subTotal As Decimal
         If cboAssociationsPP.Text = "Weekly" Then
@@ -223,6 +244,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblAssociationsSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtAssociationsValue.Focus()
+        End Try
     End Sub
     ''' <summary>
     ''' Same rules as the insurance period handler, here for maintenance. The factors must match
@@ -239,6 +264,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim total As Decimal = CDec(txtMaintenanceValue.Text)
         Dim subTotal As Decimal
         If cboMaintenancePP.Text = "Weekly" Then
@@ -260,6 +286,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblMaintenanceSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtMaintenanceValue.Focus()
+        End Try
     End Sub
     ''' <summary>
     ''' Maintenance counterpart of the insurance KeyUp handler, with the same blank and non-numeric
@@ -280,6 +310,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim total As Decimal = CDec(txtMaintenanceValue.Text)
         Dim subTotal As Decimal
         If cboMaintenancePP.Text = "Weekly" Then
@@ -301,6 +332,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblMaintenanceSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtMaintenanceValue.Focus()
+        End Try
     End Sub
     ''' <summary>
     ''' Same rules as the insurance period handler, here for petrol and oil. The factors must match
@@ -317,6 +352,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim total As Decimal = CDec(txtPetrolOilValue.Text)
         Dim subTotal As Decimal
         If cboPetrolOilPP.Text = "Weekly" Then
@@ -338,6 +374,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblPetrolOilSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtPetrolOilValue.Focus()
+        End Try
     End Sub
     ''' <summary>
     ''' Petrol and oil counterpart of the insurance KeyUp handler, with the same blank and
@@ -358,6 +398,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim total As Decimal = CDec(txtPetrolOilValue.Text)
         Dim subTotal As Decimal
         If cboPetrolOilPP.Text = "Weekly" Then
@@ -379,6 +420,10 @@ Partial Public Class Form1
             subTotal = total * Annually
             lblPetrolOilSubTotal.Text = Format(subTotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", vbCritical, "Basic Budget - General form error")
+            txtPetrolOilValue.Focus()
+        End Try
     End Sub
 
 #End Region

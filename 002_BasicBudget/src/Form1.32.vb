@@ -19,6 +19,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim rpv As Decimal
+            Try
             ' Reached only after IsNumeric has accepted the text, so the implicit
             ' string-to-Decimal conversion works on a numeric entry.
             rpv = txtRepaymentsValue.Text
@@ -55,6 +56,10 @@ Partial Public Class Form1
                 intActual = rpv * Annually
                 lblRepaymentsSubTotal.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtRepaymentsValue.Focus()
+            End Try
         End If
     End Sub
     ''' <summary>
@@ -82,6 +87,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim rpv As Decimal
+            Try
             rpv = txtRepaymentsValue.Text
             If cboRepaymentsPP.Text = "Weekly" Then
                 Dim intActual As Decimal
@@ -108,6 +114,10 @@ Partial Public Class Form1
                 intActual = rpv * Annually
                 lblRepaymentsSubTotal.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtRepaymentsValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -125,6 +135,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim ptv As Decimal
+            Try
             ptv = txtPublicTransportValue.Text
             If cboPublicTransportPP.Text = "Weekly" Then
                 Dim intActual As Decimal
@@ -151,6 +162,10 @@ Partial Public Class Form1
                 intActual = ptv * Annually
                 lblPublicTransportSubTotal.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtPublicTransportValue.Focus()
+            End Try
         End If
     End Sub
     ''' <summary>
@@ -172,6 +187,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim ptv As Decimal
+            Try
             ptv = txtPublicTransportValue.Text
             If cboPublicTransportPP.Text = "Weekly" Then
                 Dim intActual As Decimal
@@ -198,6 +214,10 @@ Partial Public Class Form1
                 intActual = ptv * Annually
                 lblPublicTransportSubTotal.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtPublicTransportValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -213,6 +233,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim tovalue As Decimal
+            Try
             tovalue = txtTransportCatOneValue.Text
             If cboTransportCatOnePP.Text = "Weekly" Then
                 Dim intActual As Decimal
@@ -239,6 +260,10 @@ Partial Public Class Form1
                 intActual = tovalue * Annually
                 lblTransportCatOneSubTotal.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtTransportCatOneValue.Focus()
+            End Try
         End If
     End Sub
     ''' <summary>
@@ -259,6 +284,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim tovalue As Decimal
+            Try
             tovalue = txtTransportCatOneValue.Text
             If cboTransportCatOnePP.Text = "Weekly" Then
                 Dim intActual As Decimal
@@ -285,6 +311,10 @@ Partial Public Class Form1
                 intActual = tovalue * Annually
                 lblTransportCatOneSubTotal.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtTransportCatOneValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -300,6 +330,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim tovalue As Decimal
+            Try
             tovalue = txtTransportCatTwoValue.Text
             If cboTransportCatTwoPP.Text = "Weekly" Then
                 Dim intActual As Decimal
@@ -326,6 +357,10 @@ Partial Public Class Form1
                 intActual = tovalue * Annually
                 lblTransportCatTwoSubTotal.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtTransportCatTwoValue.Focus()
+            End Try
         End If
     End Sub
     ''' <summary>
@@ -346,6 +381,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim tovalue As Decimal
+            Try
             tovalue = txtTransportCatTwoValue.Text
             If cboTransportCatTwoPP.Text = "Weekly" Then
                 Dim intActual As Decimal
@@ -372,6 +408,10 @@ Partial Public Class Form1
                 intActual = tovalue * Annually
                 lblTransportCatTwoSubTotal.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtTransportCatTwoValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -389,6 +429,7 @@ Partial Public Class Form1
             Exit Sub
         Else
             Dim tovalue As Decimal
+            Try
             tovalue = txtSelfClothingShoes.Text
             If cboSelfClothingShoes.Text = "Weekly" Then
                 Dim intActual As Decimal
@@ -415,6 +456,10 @@ Partial Public Class Form1
                 intActual = tovalue * Annually
                 lblSelfClothingShoes.Text = Format(intActual, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtSelfClothingShoes.Focus()
+            End Try
         End If
     End Sub
 

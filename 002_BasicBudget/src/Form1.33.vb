@@ -38,6 +38,7 @@ Partial Public Class Form1
 
         If IsNumeric(txtSelfClothingShoes.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtSelfClothingShoes.Text, Decimal)
 
             ' The combo text must equal one of these item strings exactly. If it matches none,
@@ -83,6 +84,10 @@ Partial Public Class Form1
                 lblSelfClothingShoes.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtSelfClothingShoes.Focus()
+            End Try
 
         Else
 
@@ -110,6 +115,7 @@ Partial Public Class Form1
         ' previous total and raises the error below.
         If IsNumeric(txtSelfHairCare.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtSelfHairCare.Text, Decimal)
 
             If cboSelfHairCare.Text = "Weekly" Then
@@ -149,6 +155,10 @@ Partial Public Class Form1
                 lblSelfHairCar.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtSelfHairCare.Focus()
+            End Try
 
         Else
 
@@ -183,6 +193,7 @@ Partial Public Class Form1
 
         If IsNumeric(txtSelfHairCare.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtSelfHairCare.Text, Decimal)
 
             If cboSelfHairCare.Text = "Weekly" Then
@@ -222,6 +233,10 @@ Partial Public Class Form1
                 lblSelfHairCar.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtSelfHairCare.Focus()
+            End Try
 
         Else
 
@@ -248,6 +263,7 @@ Partial Public Class Form1
 
         If IsNumeric(txtSelfToiletries.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtSelfToiletries.Text, Decimal)
 
             If cboSelfToiletries.Text = "Weekly" Then
@@ -287,6 +303,10 @@ Partial Public Class Form1
                 lblSelfToiletrie.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtSelfToiletries.Focus()
+            End Try
 
         Else
 
@@ -320,6 +340,7 @@ Partial Public Class Form1
 
         If IsNumeric(txtSelfToiletries.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtSelfToiletries.Text, Decimal)
 
             If cboSelfToiletries.Text = "Weekly" Then
@@ -359,6 +380,10 @@ Partial Public Class Form1
                 lblSelfToiletrie.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtSelfToiletries.Focus()
+            End Try
 
         Else
 
@@ -384,6 +409,7 @@ Partial Public Class Form1
 
         If IsNumeric(txtPartnerClothingShoes.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtPartnerClothingShoes.Text, Decimal)
 
             If cboPartnerClothingShoes.Text = "Weekly" Then
@@ -423,6 +449,10 @@ Partial Public Class Form1
                 lblPartnerClothingShoe.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtPartnerClothingShoes.Focus()
+            End Try
 
         Else
 
@@ -456,6 +486,7 @@ Partial Public Class Form1
 
         If IsNumeric(txtPartnerClothingShoes.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtPartnerClothingShoes.Text, Decimal)
 
             If cboPartnerClothingShoes.Text = "Weekly" Then
@@ -495,6 +526,10 @@ Partial Public Class Form1
                 lblPartnerClothingShoe.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtPartnerClothingShoes.Focus()
+            End Try
 
         Else
 
@@ -520,6 +555,7 @@ Partial Public Class Form1
 
         If IsNumeric(txtPartnerHairCare.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtPartnerHairCare.Text, Decimal)
 
             If cboPartnerHairCare.Text = "Weekly" Then
@@ -559,6 +595,10 @@ Partial Public Class Form1
                 lblPartnerHairCar.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtPartnerHairCare.Focus()
+            End Try
 
         Else
 
@@ -592,6 +632,7 @@ Partial Public Class Form1
 
         If IsNumeric(txtPartnerHairCare.Text) Then
 
+            Try
             Dim tempvar As Decimal = CType(txtPartnerHairCare.Text, Decimal)
 
             If cboPartnerHairCare.Text = "Weekly" Then
@@ -632,6 +673,10 @@ Partial Public Class Form1
                 lblPartnerHairCar.Text = Format(temp5, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtPartnerHairCare.Focus()
+            End Try
 
         Else
 

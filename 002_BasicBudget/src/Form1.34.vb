@@ -34,9 +34,14 @@ Partial Public Class Form1
             txtPartnerToiletriesCosmetics.Focus()
             Exit Sub
         Else
+            Try
             ' This is an implicit conversion from the text. It runs only on text that IsNumeric
             ' accepted, and the current culture decides the decimal and group separators.
             PerValue = txtPartnerToiletriesCosmetics.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtPartnerToiletriesCosmetics.Focus()
+            End Try
         End If
 
         ' The match is against the combo's text, so the item captions must equal these strings
@@ -94,9 +99,14 @@ Partial Public Class Form1
             txtPartnerToiletriesCosmetics.Focus()
             Exit Sub
         Else
+            Try
             ' The value is read only after the empty and numeric checks, so PerValue is never
             ' assigned from empty text.
             PerValue = txtPartnerToiletriesCosmetics.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtPartnerToiletriesCosmetics.Focus()
+            End Try
         End If
 
         If cboPartnerToiletriesCosmetics.Text = "Weekly" Then
@@ -137,7 +147,12 @@ Partial Public Class Form1
             txtCustomOneValuePers.Focus()
             Exit Sub
         Else
+            Try
             PerValue = txtCustomOneValuePers.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtCustomOneValuePers.Focus()
+            End Try
         End If
 
         If cboCustomePPOnePers.Text = "Weekly" Then
@@ -182,7 +197,12 @@ Partial Public Class Form1
             txtCustomOneValuePers.Focus()
             Exit Sub
         Else
+            Try
             PerValue = txtCustomOneValuePers.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtCustomOneValuePers.Focus()
+            End Try
         End If
 
         If cboCustomePPOnePers.Text = "Weekly" Then
@@ -221,7 +241,12 @@ Partial Public Class Form1
             txtCustomTwoValuePers.Focus()
             Exit Sub
         Else
+            Try
             PerValue = txtCustomTwoValuePers.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtCustomTwoValuePers.Focus()
+            End Try
         End If
 
         If cboCustomePPTwoPers.Text = "Weekly" Then
@@ -265,7 +290,12 @@ Partial Public Class Form1
             txtCustomTwoValuePers.Focus()
             Exit Sub
         Else
+            Try
             PerValue = txtCustomTwoValuePers.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtCustomTwoValuePers.Focus()
+            End Try
         End If
         ' Any caption other than the six listed leaves lblCustomSubTwoPers unchanged.
         If cboCustomePPTwoPers.Text = "Weekly" Then
@@ -304,7 +334,12 @@ Partial Public Class Form1
             txtPersonalLoansValue.Focus()
             Exit Sub
         Else
+            Try
             PerValue = txtPersonalLoansValue.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtPersonalLoansValue.Focus()
+            End Try
         End If
 
         If cboPersonalLoansPP.Text = "Weekly" Then
@@ -348,7 +383,12 @@ Partial Public Class Form1
             txtPersonalLoansValue.Focus()
             Exit Sub
         Else
+            Try
             PerValue = txtPersonalLoansValue.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtPersonalLoansValue.Focus()
+            End Try
         End If
 
         If cboPersonalLoansPP.Text = "Weekly" Then
@@ -388,9 +428,14 @@ Partial Public Class Form1
             txtCreditCardsValue.Focus()
             Exit Sub
         Else
+            Try
             ' This conversion is reached only after IsNumeric accepted the text, so non-numeric
             ' input never gets this far.
             PerValue = txtCreditCardsValue.Text
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                txtCreditCardsValue.Focus()
+            End Try
         End If
 
         ' Each branch writes only lblCreditCardsSub, so totals for the other items do not change

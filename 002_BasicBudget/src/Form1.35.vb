@@ -24,6 +24,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtCreditCardsValue.Focus()
         Else
+            Try
             ' IsNumeric and CDec both read the text under the current culture, so "1,200.50"
             ' passes the check and converts to 1200.50 where the comma is the group separator.
             Dim PerPeriodValue As Decimal = CDec(txtCreditCardsValue.Text)
@@ -55,6 +56,10 @@ Partial Public Class Form1
                 Dim AR As Decimal = PerPeriodValue * Annually
                 lblCreditCardsSub.Text = Format(AR, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtCreditCardsValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -77,6 +82,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim PerPeriodValue As Decimal = CDec(txtBankFeesAndChargesValue.Text)
 
         If cboBankFeesAndChargesPP.Text = "Weekly" Then
@@ -98,6 +104,10 @@ Partial Public Class Form1
             Dim AR As Decimal = PerPeriodValue * Annually
             lblBankFeesAndChargesSub.Text = Format(AR, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtBankFeesAndChargesValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -116,6 +126,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtBankFeesAndChargesValue.Focus()
         Else
+            Try
             Dim PerPeriodValue As Decimal = CDec(txtBankFeesAndChargesValue.Text)
 
             ' This period table repeats the one in the SelectedIndexChanged handler, so a change
@@ -140,6 +151,10 @@ Partial Public Class Form1
                 Dim AR As Decimal = PerPeriodValue * Annually
                 lblBankFeesAndChargesSub.Text = Format(AR, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtBankFeesAndChargesValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -158,6 +173,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim PerPeriodValue As Decimal = CDec(txtSelfTaxValue.Text)
 
         If cboSelfTaxPP.Text = "Weekly" Then
@@ -179,6 +195,10 @@ Partial Public Class Form1
             Dim AR As Decimal = PerPeriodValue * Annually
             lblSelfTaxSub.Text = Format(AR, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSelfTaxValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -196,6 +216,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtSelfTaxValue.Focus()
         Else
+            Try
             Dim PerPeriodValue As Decimal = CDec(txtSelfTaxValue.Text)
 
             If cboSelfTaxPP.Text = "Weekly" Then
@@ -217,6 +238,10 @@ Partial Public Class Form1
                 Dim AR As Decimal = PerPeriodValue * Annually
                 lblSelfTaxSub.Text = Format(AR, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtSelfTaxValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -235,6 +260,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim PerPeriodValue As Decimal = CDec(txtSelfInsuranceValue.Text)
 
         If cboSelfInsurancePP.Text = "Weekly" Then
@@ -256,6 +282,10 @@ Partial Public Class Form1
             Dim AR As Decimal = PerPeriodValue * Annually
             lblSelfInsuranceSub.Text = Format(AR, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSelfInsuranceValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -274,6 +304,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtSelfInsuranceValue.Focus()
         Else
+            Try
             Dim PerPeriodValue As Decimal = CDec(txtSelfInsuranceValue.Text)
 
             If cboSelfInsurancePP.Text = "Weekly" Then
@@ -295,6 +326,10 @@ Partial Public Class Form1
                 Dim AR As Decimal = PerPeriodValue * Annually
                 lblSelfInsuranceSub.Text = Format(AR, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtSelfInsuranceValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -313,6 +348,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim PerPeriodValue As Decimal = CDec(txtPartnerTaxValue.Text)
 
         If cboPartnerTaxPP.Text = "Weekly" Then
@@ -334,6 +370,10 @@ Partial Public Class Form1
             Dim AR As Decimal = PerPeriodValue * Annually
             lblPartnerTaxSub.Text = Format(AR, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtPartnerTaxValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -352,6 +392,7 @@ Partial Public Class Form1
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartnerTaxValue.Focus()
         Else
+            Try
             Dim PerPeriodValue As Decimal = CDec(txtPartnerTaxValue.Text)
 
             If cboPartnerTaxPP.Text = "Weekly" Then
@@ -373,6 +414,10 @@ Partial Public Class Form1
                 Dim AR As Decimal = PerPeriodValue * Annually
                 lblPartnerTaxSub.Text = Format(AR, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtPartnerTaxValue.Focus()
+            End Try
         End If
     End Sub
 

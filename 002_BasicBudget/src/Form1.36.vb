@@ -36,6 +36,7 @@ Partial Public Class Form1
         End If
 
         Dim PartnerInsuranceValue As Decimal
+        Try
         ' This is an implicit conversion, so it reads the text with the current culture's decimal
         ' and group separators, the same rules IsNumeric applies.
         PartnerInsuranceValue = txtPartnerInsuranceValue.Text
@@ -85,6 +86,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtPartnerInsuranceValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -114,6 +119,7 @@ Partial Public Class Form1
         End If
 
         Dim PartnerInsuranceValue As Decimal
+        Try
         PartnerInsuranceValue = txtPartnerInsuranceValue.Text
 
         If cboPartnerInsurancePP.Text = "Weekly" Then
@@ -151,6 +157,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtPartnerInsuranceValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -171,6 +181,7 @@ Partial Public Class Form1
         End If
 
         Dim FinanCustOneValue As Decimal
+        Try
         FinanCustOneValue = txtFinanCustOneValue.Text
 
         If cboFinanCustOnePP.Text = "Weekly" Then
@@ -210,6 +221,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtFinanCustOneValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -234,6 +249,7 @@ Partial Public Class Form1
         End If
 
         Dim FinanCustOneValue As Decimal
+        Try
         FinanCustOneValue = txtFinanCustOneValue.Text
 
         If cboFinanCustOnePP.Text = "Weekly" Then
@@ -271,6 +287,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtFinanCustOneValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -288,6 +308,7 @@ Partial Public Class Form1
         End If
 
         Dim FinanCustTwoValue As Decimal
+        Try
         ' Both IsNumeric and this implicit conversion accept grouped input such as "1,200", so
         ' that amount entered monthly gives "14,400.00".
         FinanCustTwoValue = txtFinanCustTwoValue.Text
@@ -327,6 +348,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtFinanCustTwoValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -352,6 +377,7 @@ Partial Public Class Form1
         End If
 
         Dim FinanCustTwoValue As Decimal
+        Try
         FinanCustTwoValue = txtFinanCustTwoValue.Text
 
         If cboFinanCustTwoPP.Text = "Weekly" Then
@@ -389,6 +415,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtFinanCustTwoValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -406,6 +436,7 @@ Partial Public Class Form1
         End If
 
         Dim DocValue As Decimal
+        Try
         DocValue = txtDocValue.Text
 
         ' Only the six listed texts produce a result, and each branch writes lblDocSub exactly
@@ -446,6 +477,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtDocValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -471,6 +506,7 @@ Partial Public Class Form1
         End If
 
         Dim DocValue As Decimal
+        Try
         DocValue = txtDocValue.Text
 
         If cmbDocPP.Text = "Weekly" Then
@@ -508,6 +544,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtDocValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -527,6 +567,7 @@ Partial Public Class Form1
         End If
 
         Dim DentistValue As Decimal
+        Try
         DentistValue = txtDentistValue.Text
 
         If cmbDentistPP.Text = "Weekly" Then
@@ -565,6 +606,10 @@ Partial Public Class Form1
                 End If
             End If
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtDentistValue.Focus()
+        End Try
     End Sub
 
 End Class

@@ -39,6 +39,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' IsNumeric and CType both follow the current culture's number format, so text that passes
         ' the check converts the same way.
         DentistValue = CType(Me.txtDentistValue.Text, Decimal)
@@ -87,6 +88,10 @@ Partial Public Class Form1
             lblDentistSub.Text = Format(Therapy1, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtDentistValue.Focus()
+        End Try
 
     End Sub
 
@@ -115,6 +120,7 @@ Partial Public Class Form1
 
         End If
 
+        Try
         OpticianValue = CType(Me.txtOptometristValue.Text, Decimal)
 
         If cmbOptometristPP.Text = "Weekly" Then
@@ -154,6 +160,10 @@ Partial Public Class Form1
             lblOptometristSub.Text = Format(Therapy1, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtOptometristValue.Focus()
+        End Try
 
     End Sub
 
@@ -182,6 +192,7 @@ Partial Public Class Form1
 
         End If
 
+        Try
         OpticianValue = CType(Me.txtOptometristValue.Text, Decimal)
 
         If cmbOptometristPP.Text = "Weekly" Then
@@ -221,6 +232,10 @@ Partial Public Class Form1
             lblOptometristSub.Text = Format(Therapy1, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtOptometristValue.Focus()
+        End Try
 
     End Sub
 
@@ -244,6 +259,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         SpecialistValue = CType(Me.txtSpecialistValue.Text, Decimal)
 
         If cmbSpecialistPP.Text = "Weekly" Then
@@ -283,6 +299,10 @@ Partial Public Class Form1
             lblSpecialistSub.Text = Format(Therapy1Result, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSpecialistValue.Focus()
+        End Try
 
     End Sub
 
@@ -308,6 +328,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         SpecialistValue = CType(Me.txtSpecialistValue.Text, Decimal)
 
         If cmbSpecialistPP.Text = "Weekly" Then
@@ -347,6 +368,10 @@ Partial Public Class Form1
             lblSpecialistSub.Text = Format(Therapy1Result, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSpecialistValue.Focus()
+        End Try
 
     End Sub
 
@@ -370,6 +395,7 @@ Partial Public Class Form1
 
         End If
 
+        Try
         PharmacyValue = CType(Me.txtPharmacyValue.Text, Decimal)
 
         If cmbPharmacyPP.Text = "Weekly" Then
@@ -409,6 +435,10 @@ Partial Public Class Form1
             lblPharmacySub.Text = Format(Therapy1Result, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtPharmacyValue.Focus()
+        End Try
 
     End Sub
 
@@ -437,6 +467,7 @@ Partial Public Class Form1
 
         End If
 
+        Try
         PharmacyValue = CType(Me.txtPharmacyValue.Text, Decimal)
 
         If cmbPharmacyPP.Text = "Weekly" Then
@@ -476,6 +507,10 @@ Partial Public Class Form1
             lblPharmacySub.Text = Format(Therapy1Result, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtPharmacyValue.Focus()
+        End Try
 
     End Sub
 
@@ -498,6 +533,7 @@ Partial Public Class Form1
 
         End If
 
+        Try
         HealthCustCatOneValue = CType(Me.txtHealthCustCatOneValue.Text, Decimal)
 
         If cmbHealthCustCatOnePP.Text = "Weekly" Then
@@ -537,6 +573,10 @@ Partial Public Class Form1
             lblHealthCustCatOneSub.Text = Format(Therapy1Result, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtHealthCustCatOneValue.Focus()
+        End Try
 
     End Sub
 
@@ -565,6 +605,7 @@ Partial Public Class Form1
 
         End If
 
+        Try
         HealthCustCatOneValue = CType(Me.txtHealthCustCatOneValue.Text, Decimal)
 
         If cmbHealthCustCatOnePP.Text = "Weekly" Then
@@ -604,6 +645,10 @@ Partial Public Class Form1
             lblHealthCustCatOneSub.Text = Format(Therapy1Result, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtHealthCustCatOneValue.Focus()
+        End Try
 
     End Sub
 End Class

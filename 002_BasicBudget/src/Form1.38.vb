@@ -31,6 +31,7 @@ Partial Public Class Form1
             Dim dec1 As Decimal
             Dim dec2 As Decimal
 
+            Try
             dec1 = CDec(txtHealthCustCatTwoValue.Text)
 
             ' Exact match on the combo text. If no period is chosen, or the text matches none of
@@ -71,6 +72,10 @@ Partial Public Class Form1
                 lblHealthCustCatTwoSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtHealthCustCatTwoValue.Focus()
+            End Try
 
         End If
 
@@ -99,6 +104,7 @@ Partial Public Class Form1
             Dim dec1 As Decimal 'Stores the value
             Dim dec2 As Decimal 'Stores the answer
 
+            Try
             dec1 = CDec(txtHealthCustCatTwoValue.Text)
 
             If cmbHealthCustCatTwoPP.Text = "Weekly" Then
@@ -132,6 +138,10 @@ Partial Public Class Form1
                 lblHealthCustCatTwoSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtHealthCustCatTwoValue.Focus()
+            End Try
 
         End If
 
@@ -159,6 +169,7 @@ Partial Public Class Form1
             Dim dec1 As Decimal
             Dim dec2 As Decimal
 
+            Try
             ' With the empty case filled in above, this only runs on text IsNumeric accepted.
             dec1 = CDec(txtHomeMortgageOrRentValue.Text)
 
@@ -193,6 +204,10 @@ Partial Public Class Form1
                 lblHomeMortgageOrRentSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtHomeMortgageOrRentValue.Focus()
+            End Try
 
         End If
 
@@ -221,6 +236,7 @@ Partial Public Class Form1
             Dim dec2 As Decimal 'Stores the answer
             Dim str As String
 
+            Try
             ' The text is read once into str, so the value converted is the one that was checked.
             str = txtHomeMortgageOrRentValue.Text
             dec1 = CDec(str)
@@ -256,6 +272,10 @@ Partial Public Class Form1
                 lblHomeMortgageOrRentSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtHomeMortgageOrRentValue.Focus()
+            End Try
 
         End If
 
@@ -280,6 +300,7 @@ Partial Public Class Form1
             Dim dec1 As Decimal
             Dim dec2 As Decimal
 
+            Try
             dec1 = CDec(txtCouncilRatesValue.Text)
 
             If cmbCouncilRatesPP.Text = "Weekly" Then
@@ -313,6 +334,10 @@ Partial Public Class Form1
                 lblCouncilRatesSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtCouncilRatesValue.Focus()
+            End Try
 
         End If
 
@@ -340,6 +365,7 @@ Partial Public Class Form1
             Dim dec2 As Decimal 'Stores the answer
             Dim str As String
 
+            Try
             str = txtCouncilRatesValue.Text
             dec1 = CDec(str)
 
@@ -374,6 +400,10 @@ Partial Public Class Form1
                 lblCouncilRatesSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtCouncilRatesValue.Focus()
+            End Try
 
         End If
 
@@ -398,6 +428,7 @@ Partial Public Class Form1
             Dim dec1 As Decimal
             Dim dec2 As Decimal
 
+            Try
             dec1 = CDec(txtWaterValue.Text)
 
             If cmbWaterPP.Text = "Weekly" Then
@@ -431,6 +462,10 @@ Partial Public Class Form1
                 lblWaterSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtWaterValue.Focus()
+            End Try
 
         End If
 
@@ -457,6 +492,7 @@ Partial Public Class Form1
             Dim dec2 As Decimal 'Stores the answer
             Dim str As String
 
+            Try
             str = txtWaterValue.Text
             dec1 = CDec(str)
 
@@ -491,6 +527,10 @@ Partial Public Class Form1
                 lblWaterSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtWaterValue.Focus()
+            End Try
 
         End If
 
@@ -515,6 +555,7 @@ Partial Public Class Form1
             Dim dec1 As Decimal
             Dim dec2 As Decimal
 
+            Try
             dec1 = CDec(txtSewageValue.Text)
 
             ' As in the other sections, "6 Monthly" multiplies by 2, and any other text leaves
@@ -550,6 +591,10 @@ Partial Public Class Form1
                 lblSewageSub.Text = Format(dec2, "#,###.00").ToString
 
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtSewageValue.Focus()
+            End Try
 
         End If
 

@@ -31,6 +31,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtSewageValue.Text)
 
@@ -38,8 +39,8 @@ Partial Public Class Form1
         ' Calculate and display subtotal P/W
         If cmbSewagePP.Text = "Weekly" Then
             ' 52 weekly payments make a year, so 30 a week gives 1,560.00. Decimal.Multiply throws
-            ' OverflowException if the product passes Decimal.MaxValue, and nothing in this
-            ' handler catches it.
+            ' OverflowException if the product passes Decimal.MaxValue, and the Catch below
+            ' reports it.
             Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
             ' Format "#,###.00" always shows two decimals and groups thousands, but # adds no
             ' leading zero, so 1234.5 shows as 1,234.50 and 0.5 shows as .50.
@@ -71,6 +72,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblSewageSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSewageValue.Focus()
+        End Try
         ' ##### End of Sewage event line item ####
     End Sub
 
@@ -98,6 +103,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtRefuseValue.Text)
 
@@ -127,6 +133,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblRefuseSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtRefuseValue.Focus()
+        End Try
         ' ### End of Refuse event line item ###
     End Sub
 
@@ -151,6 +161,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtRefuseValue.Text)
 
@@ -180,6 +191,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblRefuseSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtRefuseValue.Focus()
+        End Try
         ' ### End of refuse line item ###
     End Sub
 
@@ -201,6 +216,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtElectricityValue.Text)
 
@@ -230,6 +246,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblElectricitySub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtElectricityValue.Focus()
+        End Try
         ' ### End of electricity line item ###
     End Sub
 
@@ -254,6 +274,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtElectricityValue.Text)
 
@@ -283,6 +304,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblElectricitySub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtElectricityValue.Focus()
+        End Try
         ' ### End of electricity line item ###
     End Sub
 
@@ -303,6 +328,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtGasValue.Text)
 
@@ -332,6 +358,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblGasSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtGasValue.Focus()
+        End Try
         ' ### End of gas line item ###
     End Sub
 
@@ -355,6 +385,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtGasValue.Text)
 
@@ -384,6 +415,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblGasSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtGasValue.Focus()
+        End Try
         ' ### End of gas line item ###
     End Sub
 
@@ -405,6 +440,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtHomePhoneValue.Text)
 
@@ -434,6 +470,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblHomePhoneSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtHomePhoneValue.Focus()
+        End Try
         ' ### End of home phone line item ###
     End Sub
 
@@ -457,6 +497,7 @@ Partial Public Class Form1
             txtHomePhoneValue.Focus()
             Exit Sub
         End If
+        Try
         ' ### End of check for numbers ###
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtHomePhoneValue.Text)
@@ -487,6 +528,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblHomePhoneSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtHomePhoneValue.Focus()
+        End Try
         ' ### End of home phone line item ###
     End Sub
 
@@ -510,6 +555,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' convert the string amount to numerals
         Dim dblDeduction As Decimal = CDec(txtMobilePhoneValue.Text)
 
@@ -541,6 +587,10 @@ Partial Public Class Form1
             Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
             lblMobilePhoneSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtMobilePhoneValue.Focus()
+        End Try
         ' ### End of Mobile phone line item ###
     End Sub
 

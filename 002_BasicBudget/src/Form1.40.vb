@@ -46,6 +46,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' Decimal keeps cents exact through the multiplication, e.g. 19.99 * 52 = 1039.48 with no
         ' rounding drift.
         amount = CDec(txtMobilePhoneValue.Text)
@@ -77,6 +78,10 @@ Partial Public Class Form1
             annualAmount = amount * year
             lblMobilePhoneSub.Text = Format(annualAmount, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtMobilePhoneValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -111,6 +116,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         amount1 = CDec(txtMobilePhonePartnerValue.Text)
 
         If cmbMobilePhonePartnerPP.Text = "Weekly" Then
@@ -132,6 +138,10 @@ Partial Public Class Form1
             annualAmount1 = amount1 * year
             lblMobilePhonePartnerSub.Text = Format(annualAmount1, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtMobilePhonePartnerValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -168,6 +178,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         amount1 = CDec(txtMobilePhonePartnerValue.Text)
 
         If cmbMobilePhonePartnerPP.Text = "Weekly" Then
@@ -189,6 +200,10 @@ Partial Public Class Form1
             annualAmount1 = amount1 * year
             lblMobilePhonePartnerSub.Text = Format(annualAmount1, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtMobilePhonePartnerValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -220,6 +235,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         amount2 = CDec(txtBodyCorpValue.Text)
 
         If cmbBodyCorpPP.Text = "Weekly" Then
@@ -241,6 +257,10 @@ Partial Public Class Form1
             annualAmount2 = amount2 * year
             lblBodyCorpSub.Text = Format(annualAmount2, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtBodyCorpValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -277,6 +297,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         amount2 = CDec(txtBodyCorpValue.Text)
 
         If cmbBodyCorpPP.Text = "Weekly" Then
@@ -298,6 +319,10 @@ Partial Public Class Form1
             annualAmount2 = amount2 * year
             lblBodyCorpSub.Text = Format(annualAmount2, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtBodyCorpValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -329,6 +354,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         amount3 = CDec(txtRenovationsValue.Text)
 
         If cmbRenovationsPP.Text = "Weekly" Then
@@ -350,6 +376,10 @@ Partial Public Class Form1
             annualAmount3 = amount3 * year
             lblRenovationsSub.Text = Format(annualAmount3, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtRenovationsValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -384,6 +414,7 @@ Partial Public Class Form1
             txtRenovationsValue.Focus()
             Exit Sub
         End If
+        Try
         amount3 = CDec(txtRenovationsValue.Text)
 
         If cmbRenovationsPP.Text = "Weekly" Then
@@ -405,6 +436,10 @@ Partial Public Class Form1
             annualAmount3 = amount3 * year
             lblRenovationsSub.Text = Format(annualAmount3, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtRenovationsValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -435,6 +470,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         amount4 = CDec(txtFurnitureOrAppliancesValue.Text)
 
         If cmbFurnitureOrAppliancesPP.Text = "Weekly" Then
@@ -456,6 +492,10 @@ Partial Public Class Form1
             annualAmount4 = amount4 * year
             lblFurnitureOrAppliancesSub.Text = Format(annualAmount4, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtFurnitureOrAppliancesValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -492,6 +532,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         amount4 = CDec(txtFurnitureOrAppliancesValue.Text)
 
         If cmbFurnitureOrAppliancesPP.Text = "Weekly" Then
@@ -513,6 +554,10 @@ Partial Public Class Form1
             annualAmount4 = amount4 * year
             lblFurnitureOrAppliancesSub.Text = Format(annualAmount4, "#,###.00").ToString
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtFurnitureOrAppliancesValue.Focus()
+        End Try
     End Sub
     ' ReSharper restore UnusedVariable
     ' ReSharper restore ConvertToConstant.Local

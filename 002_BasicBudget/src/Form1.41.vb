@@ -23,6 +23,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' CDec runs only after IsNumeric has accepted the text. Without that check, non-numeric
         ' input would throw here.
         Dim decInsuranceValue As Decimal = CDec(Me.txtInsuranceValue.Text)
@@ -65,6 +66,10 @@ Partial Public Class Form1
             Me.lblInsuranceSub.Text = Format(decInsuranceTotal, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtInsuranceValue.Focus()
+        End Try
 
     End Sub
 
@@ -92,6 +97,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' This runs on every key release, so the label follows the box while typing. Typing 12
         ' first shows the total for 1, then the total for 12.
         Dim decInsuranceValue As Decimal = CDec(Me.txtInsuranceValue.Text)
@@ -129,6 +135,10 @@ Partial Public Class Form1
 
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtInsuranceValue.Focus()
+        End Try
 
     End Sub
 
@@ -153,6 +163,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim decGardenValue As Decimal = CDec(Me.txtGardenValue.Text)
 
         If Me.cmbGardenPP.Text = "Weekly" Then
@@ -187,6 +198,10 @@ Partial Public Class Form1
             Me.lblGardenSub.Text = Format(decGardenTotal, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtGardenValue.Focus()
+        End Try
 
 
     End Sub
@@ -214,6 +229,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim decGardenValue As Decimal = CDec(Me.txtGardenValue.Text)
 
         If Me.cmbGardenPP.Text = "Weekly" Then
@@ -249,6 +265,10 @@ Partial Public Class Form1
 
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtGardenValue.Focus()
+        End Try
 
     End Sub
 
@@ -272,6 +292,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim decSupermarketValue As Decimal = CDec(Me.txtSupermarketValue.Text)
 
         If Me.cmbSupermarketPP.Text = "Weekly" Then
@@ -306,6 +327,10 @@ Partial Public Class Form1
             Me.lblSupermarketSub.Text = Format(decSupermarketTotal, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSupermarketValue.Focus()
+        End Try
 
     End Sub
 
@@ -332,6 +357,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim decSupermarketValue As Decimal = CDec(Me.txtSupermarketValue.Text)
 
         If Me.cmbSupermarketPP.Text = "Weekly" Then
@@ -367,6 +393,10 @@ Partial Public Class Form1
 
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSupermarketValue.Focus()
+        End Try
 
     End Sub
 
@@ -390,6 +420,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim decFruitVegValue As Decimal = CDec(Me.txtFruitVegetablesValue.Text)
 
         If Me.cmbFruitVegetablesPP.Text = "Weekly" Then
@@ -423,6 +454,10 @@ Partial Public Class Form1
             Me.lblFruitVegetablesSub.Text = Format(decFruitVegTotal, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtFruitVegetablesValue.Focus()
+        End Try
 
 
     End Sub
@@ -450,6 +485,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim decFruitVegValue As Decimal = CDec(Me.txtFruitVegetablesValue.Text)
 
         If Me.cmbFruitVegetablesPP.Text = "Weekly" Then
@@ -485,6 +521,10 @@ Partial Public Class Form1
 
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtFruitVegetablesValue.Focus()
+        End Try
 
     End Sub
 
@@ -508,6 +548,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         Dim decDinerMealValue As Decimal = CDec(Me.txtButcherValue.Text)
 
         If Me.cmbButcherPP.Text = "Weekly" Then
@@ -542,6 +583,10 @@ Partial Public Class Form1
             Me.lblButcherSub.Text = Format(decDinerMealTotal, "#,###.00").ToString
 
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtButcherValue.Focus()
+        End Try
 
     End Sub
 

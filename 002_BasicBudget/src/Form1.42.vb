@@ -43,6 +43,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtButcherValue.Focus()
             Else
+                Try
                 ' This is reached only after IsNumeric passes, so the text is read as a number in
                 ' the current culture's format.
                 Dim txtValueAsNumber As Decimal = CType(txtButcherValue.Text, Decimal)
@@ -74,6 +75,10 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                     lblButcherSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtButcherValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -96,6 +101,7 @@ Partial Public Class Form1
             txtAlcoholValue.Focus()
             Exit Sub
         Else
+            Try
             ' The amount is multiplied by the payments per year of the chosen period, so 40
             ' monthly gives 480.00 and 40 quarterly gives 160.00.
             Dim txtValueAsNumber As Decimal = CType(txtAlcoholValue.Text, Decimal)
@@ -118,6 +124,10 @@ Partial Public Class Form1
                 Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                 lblAlcoholSub.Text = Format(CalcOutput, "#,###.00").ToString()
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtAlcoholValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -139,6 +149,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtAlcoholValue.Focus()
             Else
+                Try
                 ' The period is read from cmbAlcoholPP at each key release, so a new amount always
                 ' uses the period currently shown.
                 Dim txtValueAsNumber As Decimal = CType(txtAlcoholValue.Text, Decimal)
@@ -161,6 +172,10 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                     lblAlcoholSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtAlcoholValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -179,6 +194,7 @@ Partial Public Class Form1
             txtFoodCustOneValue.Focus()
             Exit Sub
         Else
+            Try
             Dim txtValueAsNumber As Decimal = CType(txtFoodCustOneValue.Text, Decimal)
             If cmbFoodCustOnePP.Text = "Weekly" Then
                 Dim CalcOutput As Decimal = txtValueAsNumber * Weekly
@@ -199,6 +215,10 @@ Partial Public Class Form1
                 Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                 lblFoodCustOneSub.Text = Format(CalcOutput, "#,###.00").ToString()
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtFoodCustOneValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -219,6 +239,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtFoodCustOneValue.Focus()
             Else
+                Try
                 Dim txtValueAsNumber As Decimal = CType(txtFoodCustOneValue.Text, Decimal)
                 If cmbFoodCustOnePP.Text = "Weekly" Then
                     Dim CalcOutput As Decimal = txtValueAsNumber * Weekly
@@ -239,6 +260,10 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                     lblFoodCustOneSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtFoodCustOneValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -257,6 +282,7 @@ Partial Public Class Form1
             txtFoodCustTwoValue.Focus()
             Exit Sub
         Else
+            Try
             Dim txtValueAsNumber As Decimal = CType(txtFoodCustTwoValue.Text, Decimal)
             If cmbFoodCustTwoPP.Text = "Weekly" Then
                 Dim CalcOutput As Decimal = txtValueAsNumber * Weekly
@@ -277,6 +303,10 @@ Partial Public Class Form1
                 Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                 lblFoodCustTwoSub.Text = Format(CalcOutput, "#,###.00").ToString()
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtFoodCustTwoValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -297,6 +327,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtFoodCustTwoValue.Focus()
             Else
+                Try
                 Dim txtValueAsNumber As Decimal = CType(txtFoodCustTwoValue.Text, Decimal)
                 If cmbFoodCustTwoPP.Text = "Weekly" Then
                     Dim CalcOutput As Decimal = txtValueAsNumber * Weekly
@@ -317,6 +348,10 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                     lblFoodCustTwoSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtFoodCustTwoValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -335,6 +370,7 @@ Partial Public Class Form1
             txtFoodCustThreeValue.Focus()
             Exit Sub
         Else
+            Try
             Dim txtValueAsNumber As Decimal = CType(txtFoodCustThreeValue.Text, Decimal)
             If cmbFoodCustThreePP.Text = "Weekly" Then
                 Dim CalcOutput As Decimal = txtValueAsNumber * Weekly
@@ -355,6 +391,10 @@ Partial Public Class Form1
                 Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                 lblFoodCustThreeSub.Text = Format(CalcOutput, "#,###.00").ToString()
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtFoodCustThreeValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -375,6 +415,7 @@ Partial Public Class Form1
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtFoodCustThreeValue.Focus()
             Else
+                Try
                 Dim txtValueAsNumber As Decimal = CType(txtFoodCustThreeValue.Text, Decimal)
                 If cmbFoodCustThreePP.Text = "Weekly" Then
                     Dim CalcOutput As Decimal = txtValueAsNumber * Weekly
@@ -395,6 +436,10 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
                     lblFoodCustThreeSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtFoodCustThreeValue.Focus()
+                End Try
             End If
         End If
     End Sub

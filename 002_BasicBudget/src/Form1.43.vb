@@ -33,6 +33,7 @@ Partial Public Class Form1
             ' Decimal keeps cents exact, so 0.10 weekly gives exactly 5.20 with no binary
             ' rounding.
             Dim MyPetCarePPValue As Decimal
+            Try
             ' CDec is only reached after IsNumeric succeeds. It reads the text with the current
             ' culture's decimal separator.
             MyPetCarePPValue = CDec(txtPetCareValue.Text)
@@ -69,6 +70,10 @@ Partial Public Class Form1
                 MyPetCarePPCalc = MyPetCarePPValue * 1
                 lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtPetCareValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -97,6 +102,7 @@ Partial Public Class Form1
                 txtPetCareValue.Focus()
             Else
                 Dim MyPetCarePPValue As Decimal
+                Try
                 MyPetCarePPValue = CDec(txtPetCareValue.Text)
                 ' Same periods and multipliers as cmbPetCarePP_SelectedIndexChanged. Keep the two
                 ' lists identical.
@@ -125,6 +131,10 @@ Partial Public Class Form1
                     MyPetCarePPCalc = MyPetCarePPValue * 1
                     lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtPetCareValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -147,6 +157,7 @@ Partial Public Class Form1
             txtSubscriptionsValue.Focus()
         Else
             Dim MySubscriptionsPPValue As Decimal
+            Try
             MySubscriptionsPPValue = CDec(txtSubscriptionsValue.Text)
             ' The period strings and multipliers must stay in step with
             ' txtSubscriptionsValue_KeyUp. Unmatched combo text leaves the label unchanged.
@@ -175,6 +186,10 @@ Partial Public Class Form1
                 MySubscriptionsPPCalc = MySubscriptionsPPValue * 1
                 lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtSubscriptionsValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -195,6 +210,7 @@ Partial Public Class Form1
                 txtSubscriptionsValue.Focus()
             Else
                 Dim MySubscriptionsPPValue As Decimal
+                Try
                 MySubscriptionsPPValue = CDec(txtSubscriptionsValue.Text)
                 ' Keep these multipliers identical to cmbSubscriptionsPP_SelectedIndexChanged.
                 If cmbSubscriptionsPP.Text = "Weekly" Then
@@ -222,6 +238,10 @@ Partial Public Class Form1
                     MySubscriptionsPPCalc = MySubscriptionsPPValue * 1
                     lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtSubscriptionsValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -244,6 +264,7 @@ Partial Public Class Form1
             txtBooksValue.Focus()
         Else
             Dim MyBooksPPValue As Decimal
+            Try
             MyBooksPPValue = CDec(txtBooksValue.Text)
             ' The period strings and multipliers must stay in step with txtBooksValue_KeyUp.
             ' Unmatched combo text leaves the label unchanged.
@@ -272,6 +293,10 @@ Partial Public Class Form1
                 MyBooksPPCalc = MyBooksPPValue * 1
                 lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtBooksValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -292,6 +317,7 @@ Partial Public Class Form1
                 txtBooksValue.Focus()
             Else
                 Dim MyBooksPPValue As Decimal
+                Try
                 MyBooksPPValue = CDec(txtBooksValue.Text)
                 ' Keep these multipliers identical to cmbBooksPP_SelectedIndexChanged.
                 If cmbBooksPP.Text = "Weekly" Then
@@ -319,6 +345,10 @@ Partial Public Class Form1
                     MyBooksPPCalc = MyBooksPPValue * 1
                     lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtBooksValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -341,6 +371,7 @@ Partial Public Class Form1
             txtGiftsValue.Focus()
         Else
             Dim MyGiftsPPValue As Decimal
+            Try
             MyGiftsPPValue = CDec(txtGiftsValue.Text)
             ' The period strings and multipliers must stay in step with txtGiftsValue_KeyUp.
             ' Unmatched combo text leaves the label unchanged.
@@ -369,6 +400,10 @@ Partial Public Class Form1
                 MyGiftsPPCalc = MyGiftsPPValue * 1
                 lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtGiftsValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -389,6 +424,7 @@ Partial Public Class Form1
                 txtGiftsValue.Focus()
             Else
                 Dim MyGiftsPPValue As Decimal
+                Try
                 MyGiftsPPValue = CDec(txtGiftsValue.Text)
                 ' Keep these multipliers identical to cmbGiftsPP_SelectedIndexChanged.
                 If cmbGiftsPP.Text = "Weekly" Then
@@ -416,6 +452,10 @@ Partial Public Class Form1
                     MyGiftsPPCalc = MyGiftsPPValue * 1
                     lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtGiftsValue.Focus()
+                End Try
             End If
         End If
     End Sub
@@ -438,6 +478,7 @@ Partial Public Class Form1
             txtDonationsValue.Focus()
         Else
             Dim MyDonationsPPValue As Decimal
+            Try
             MyDonationsPPValue = CDec(txtDonationsValue.Text)
             ' The period strings and multipliers must stay in step with txtDonationsValue_KeyUp.
             ' Unmatched combo text leaves the label unchanged.
@@ -466,6 +507,10 @@ Partial Public Class Form1
                 MyDonationsPPCalc = MyDonationsPPValue * 1
                 lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
             End If
+            Catch ex As OverflowException
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                txtDonationsValue.Focus()
+            End Try
         End If
     End Sub
 
@@ -486,6 +531,7 @@ Partial Public Class Form1
                 txtDonationsValue.Focus()
             Else
                 Dim MyDonationsPPValue As Decimal
+                Try
                 MyDonationsPPValue = CDec(txtDonationsValue.Text)
                 ' Keep these multipliers identical to cmbDonationsPP_SelectedIndexChanged.
                 If cmbDonationsPP.Text = "Weekly" Then
@@ -513,6 +559,10 @@ Partial Public Class Form1
                     MyDonationsPPCalc = MyDonationsPPValue * 1
                     lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
                 End If
+                Catch ex As OverflowException
+                    MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+                    txtDonationsValue.Focus()
+                End Try
             End If
         End If
     End Sub

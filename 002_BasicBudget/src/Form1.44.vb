@@ -29,6 +29,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' The pattern "#,###.00" drops a leading zero, so a value of 0 shows as ".00", not the
         ' "0.00" the KeyUp handler writes for an empty box. 1234.5 weekly gives 1234.5 * 52 =
         ' 64194, shown as "64,194.00".
@@ -68,6 +69,10 @@ Partial Public Class Form1
             dDocJeez = dDocValue * 1
             lblOtherCustOneSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtOtherCustOneValue.Focus()
+        End Try
 
 
     End Sub
@@ -97,6 +102,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         ' This runs only after IsNumeric has accepted the text, so CDec gets a string that parses
         ' as a number. Both follow the current culture's decimal and group separators.
         dDocValue = CDec(txtOtherCustOneValue.Text)
@@ -126,6 +132,10 @@ Partial Public Class Form1
             dDocJeez = dDocValue * 1
             lblOtherCustOneSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtOtherCustOneValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -147,6 +157,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         dDocValue = CDec(txtOtherCustTwoValue.Text)
 
         If cmbOtherCustTwoPP.Text = "Weekly" Then
@@ -174,6 +185,10 @@ Partial Public Class Form1
             dDocJeez = dDocValue * 1
             lblOtherCustTwoSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtOtherCustTwoValue.Focus()
+        End Try
     End Sub
 
     ''' <summary>
@@ -198,6 +213,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         dDocValue = CDec(txtOtherCustTwoValue.Text)
 
         If cmbOtherCustTwoPP.Text = "Weekly" Then
@@ -225,6 +241,10 @@ Partial Public Class Form1
             dDocJeez = dDocValue * 1
             lblOtherCustTwoSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtOtherCustTwoValue.Focus()
+        End Try
 
 
     End Sub
@@ -251,6 +271,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         dDocValue = CDec(txtSelfInFullValue.Text)
 
         If cmbFreqSelfFull.Text = "Weekly" Then
@@ -283,6 +304,10 @@ Partial Public Class Form1
         ' screen would keep showing a combined and annual total built from the old figure.
         lblCombinedFullTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSelfInFullValue.Focus()
+        End Try
 
     End Sub
 
@@ -313,6 +338,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         dDocValue = CDec(txtSelfInFullValue.Text)
 
         If cmbFreqSelfFull.Text = "Weekly" Then
@@ -345,6 +371,10 @@ Partial Public Class Form1
         ' written.
         lblCombinedFullTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSelfInFullValue.Focus()
+        End Try
 
     End Sub
 
@@ -367,6 +397,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         dDocValue = CDec(txtSelfInParttimeValue.Text)
 
         If cmbFreqSelfPart.Text = "Weekly" Then
@@ -397,6 +428,10 @@ Partial Public Class Form1
 
         lblCombinedPartTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSelfInParttimeValue.Focus()
+        End Try
 
     End Sub
 
@@ -425,6 +460,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         dDocValue = CDec(txtSelfInParttimeValue.Text)
 
         If cmbFreqSelfPart.Text = "Weekly" Then
@@ -455,6 +491,10 @@ Partial Public Class Form1
 
         lblCombinedPartTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSelfInParttimeValue.Focus()
+        End Try
 
     End Sub
 
@@ -479,6 +519,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        Try
         dDocValue = CDec(txtSelfInOvertimeValue.Text)
 
         If cmbFreqSelfOver.Text = "Weekly" Then
@@ -509,6 +550,10 @@ Partial Public Class Form1
 
         lblCombinedOverTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+        Catch ex As OverflowException
+            MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
+            txtSelfInOvertimeValue.Focus()
+        End Try
 
     End Sub
 

@@ -46,6 +46,7 @@ Partial Public Class Form1
         
         
 	Dim latestSelfInOverTimeInvest As Decimal
+	    Try
 	    ' Option Strict Off lets the text be assigned to a Decimal implicitly; the IsNumeric check
 	    ' above screens the text first.
 	    latestSelfInOverTimeInvest = txtSelfInOvertimeValue.Text
@@ -110,6 +111,10 @@ Partial Public Class Form1
         ' save handler will not run while the "Recalculate" marker is present.
         lblCombinedOverTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+	    Catch ex As OverflowException
+	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        txtSelfInOvertimeValue.Focus()
+	    End Try
         
         
         
@@ -144,6 +149,7 @@ Partial Public Class Form1
         
         
 	Dim latestPartnerFullTimeInvest As Decimal
+	    Try
 	    latestPartnerFullTimeInvest = txtPartInFullValue.Text
         
         
@@ -196,6 +202,10 @@ Partial Public Class Form1
         lblCombinedFullTimeSub.Text = "Recalculate"
         
         lblAnnualIncomeTotal.Text = ""
+	    Catch ex As OverflowException
+	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        txtPartInFullValue.Focus()
+	    End Try
         
         
         
@@ -235,6 +245,7 @@ Partial Public Class Form1
         
         
 	Dim latestPartnerFullTimeInvest As Decimal
+	    Try
 	    latestPartnerFullTimeInvest = txtPartInFullValue.Text
         
         
@@ -287,6 +298,10 @@ Partial Public Class Form1
         lblCombinedFullTimeSub.Text = "Recalculate"
         
         lblAnnualIncomeTotal.Text = ""
+	    Catch ex As OverflowException
+	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        txtPartInFullValue.Focus()
+	    End Try
         
         
         
@@ -316,6 +331,7 @@ Partial Public Class Form1
         
         
 	Dim latestPartnerPartTimeInvest As Decimal
+	    Try
 	    latestPartnerPartTimeInvest = txtPartInParttimeValue.Text
         
         
@@ -368,6 +384,10 @@ Partial Public Class Form1
         
         lblCombinedPartTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+	    Catch ex As OverflowException
+	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        txtPartInParttimeValue.Focus()
+	    End Try
         
         
     End Sub
@@ -406,6 +426,7 @@ Partial Public Class Form1
         
         
 	Dim latestPartnerPartTimeInvest As Decimal
+	    Try
 	    latestPartnerPartTimeInvest = txtPartInParttimeValue.Text
         
         
@@ -458,6 +479,10 @@ Partial Public Class Form1
         
         lblCombinedPartTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+	    Catch ex As OverflowException
+	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        txtPartInParttimeValue.Focus()
+	    End Try
         
         
         
@@ -489,6 +514,7 @@ Partial Public Class Form1
         
         
 	Dim latestPartOverTimeInvest As Decimal
+	    Try
 	    latestPartOverTimeInvest = txtPartInOvertimeValue.Text
         
         
@@ -543,6 +569,10 @@ Partial Public Class Form1
         
         lblCombinedOverTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+	    Catch ex As OverflowException
+	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        txtPartInOvertimeValue.Focus()
+	    End Try
         
         
         
@@ -581,6 +611,7 @@ Partial Public Class Form1
         
         
 	Dim latestPartOverTimeInvest As Decimal
+	    Try
 	    latestPartOverTimeInvest = txtPartInOvertimeValue.Text
         
         
@@ -635,6 +666,10 @@ Partial Public Class Form1
         
         lblCombinedOverTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
+	    Catch ex As OverflowException
+	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        txtPartInOvertimeValue.Focus()
+	    End Try
         
         
         
