@@ -126,6 +126,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for child sporting activities", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblChildrenSportsSubTotal.Text = "0.00"
             txtChildrenSportValue.Focus()
+            txtChildrenSportValue.SelectAll()
         ElseIf Not IsNumeric(txtChildrenSportValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtChildrenSportValue.Focus()
@@ -224,6 +225,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for child allowance", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblChildrenAllowancesSubTotal.Text = "0.00"
             txtChildrenAllowancesValue.Focus()
+            txtChildrenAllowancesValue.SelectAll()
         ElseIf Not IsNumeric(txtChildrenAllowancesValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtChildrenAllowancesValue.Focus()
@@ -323,6 +325,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom field value one", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblChildrenCustomOneSubTotal.Text = "0.00"
             txtChildrenCustomOneValue.Focus()
+            txtChildrenCustomOneValue.SelectAll()
         ElseIf Not IsNumeric(txtChildrenCustomOneValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtChildrenCustomOneValue.Focus()
@@ -423,6 +426,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom field value two", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblChildrenCustomTwoSubTotal.Text = "0.00"
             txtChildrenCustomTwoValue.Focus()
+            txtChildrenCustomTwoValue.SelectAll()
         ElseIf Not IsNumeric(txtChildrenCustomTwoValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtChildrenCustomTwoValue.Focus()

@@ -125,6 +125,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for restaurants bars clothing", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblRestaurantsBarsSubTotal.Text = "0.00"
             txtRestaurantsBarsValue.Focus()
+            txtRestaurantsBarsValue.SelectAll()
         Else
             ' Text such as "12a" fails here on every keystroke until it is corrected. Each failure
             ' shows the message box again and leaves the last good subtotal in the label.
@@ -215,6 +216,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for concerts and theaters", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblConcertsTheatersSubTotal.Text = "0.00"
             txtConcertsTheatersValue.Focus()
+            txtConcertsTheatersValue.SelectAll()
         Else
             If IsNumeric(txtConcertsTheatersValue.Text) = False Then
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
@@ -303,6 +305,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for videos and movies", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblMoviesVideosSubTotal.Text = "0.00"
             txtMoviesVideosValue.Focus()
+            txtMoviesVideosValue.SelectAll()
         Else
             If IsNumeric(txtMoviesVideosValue.Text) = False Then
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
@@ -391,6 +394,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for CDs and DVDs", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblCDsDVDsSubTotal.Text = "0.00"
             txtCDsDVDsValues.Focus()
+            txtCDsDVDsValues.SelectAll()
         Else
             If IsNumeric(txtCDsDVDsValues.Text) = False Then
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")

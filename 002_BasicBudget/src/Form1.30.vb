@@ -197,6 +197,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom entry one", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblEnterCusOneSubTotal.Text = "0.00"
             txtEnterCusOneValue.Focus()
+            txtEnterCusOneValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtEnterCusOneValue.Text) Then
@@ -297,6 +298,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for cutsom entry two", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblEnterCusTwoSubTotal.Text = "0.00"
             txtEnterCusTwoValue.Focus()
+            txtEnterCusTwoValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtEnterCusTwoValue.Text) Then
@@ -450,6 +452,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for sports and fitness", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblSportsFitnessSubTotal.Text = "0.00"
             txtSportsFitnessValues.Focus()
+            txtSportsFitnessValues.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtSportsFitnessValues.Text) Then

@@ -20,6 +20,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for registration value", vbExclamation, "Basic Budget - Form error")
             lblRegistrationSubTotal.Text = "0.00"
             txtRegistrationValue.Focus()
+            txtRegistrationValue.SelectAll()
             Exit Sub
         End If
 
@@ -125,6 +126,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for insurance value", vbExclamation, "Basic Budget - Form error")
             lblInsurancesSubTotal.Text = "0.00"
             txtInsurancesValue.Focus()
+            txtInsurancesValue.SelectAll()
             Exit Sub
         End If
 
@@ -213,6 +215,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for associations value", vbExclamation, "Basic Budget - Form error")
             lblAssociationsSubTotal.Text = "0.00"
             txtAssociationsValue.Focus()
+            txtAssociationsValue.SelectAll()
             Exit Sub
         End If
 
@@ -301,6 +304,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for maintenance value", vbExclamation, "Basic Budget - Form error")
             lblMaintenanceSubTotal.Text = "0.00"
             txtMaintenanceValue.Focus()
+            txtMaintenanceValue.SelectAll()
             Exit Sub
         End If
 
@@ -389,6 +393,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for petrol / oil value", vbExclamation, "Basic Budget - Form error")
             lblPetrolOilSubTotal.Text = "0.00"
             txtPetrolOilValue.Focus()
+            txtPetrolOilValue.SelectAll()
             Exit Sub
         End If
 

@@ -75,6 +75,7 @@ Partial Public Class Form1
             ' label.
             lblRepaymentsSubTotal.Text = "0.00"
             txtRepaymentsValue.Focus()
+            txtRepaymentsValue.SelectAll()
             Exit Sub
         End If
         ' A non-numeric entry stops here with a message. The label keeps its previous total until
@@ -179,6 +180,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for public transport value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblPublicTransportSubTotal.Text = "0.00"
             txtPublicTransportValue.Focus()
+            txtPublicTransportValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtPublicTransportValue.Text) Then
@@ -276,6 +278,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for categorie one value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblTransportCatOneSubTotal.Text = "0.00"
             txtTransportCatOneValue.Focus()
+            txtTransportCatOneValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtTransportCatOneValue.Text) Then
@@ -373,6 +376,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for category two value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblTransportCatTwoSubTotal.Text = "0.00"
             txtTransportCatTwoValue.Focus()
+            txtTransportCatTwoValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtTransportCatTwoValue.Text) Then

@@ -29,6 +29,7 @@ Partial Public Class Form1
             ' The message box takes focus while it is open, so focus is sent back to the amount
             ' box for correction.
             txtSelfClothingShoes.Focus()
+            txtSelfClothingShoes.SelectAll()
 
             ' Leaving here stops the conversion below from running, so the label keeps the "0.00"
             ' written above rather than the ".00" the format would give for zero.
@@ -186,6 +187,7 @@ Partial Public Class Form1
             lblSelfHairCar.Text = "0.00"
 
             txtSelfHairCare.Focus()
+            txtSelfHairCare.SelectAll()
 
             Exit Sub
 
@@ -333,6 +335,7 @@ Partial Public Class Form1
             lblSelfToiletrie.Text = "0.00"
 
             txtSelfToiletries.Focus()
+            txtSelfToiletries.SelectAll()
 
             Exit Sub
 
@@ -479,6 +482,7 @@ Partial Public Class Form1
             lblPartnerClothingShoe.Text = "0.00"
 
             txtPartnerClothingShoes.Focus()
+            txtPartnerClothingShoes.SelectAll()
 
             Exit Sub
 
@@ -625,6 +629,7 @@ Partial Public Class Form1
             lblPartnerHairCar.Text = "0.00"
 
             txtPartnerHairCare.Focus()
+            txtPartnerHairCare.SelectAll()
 
             Exit Sub
 

@@ -190,6 +190,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom one", 48, "Basic Budget - Form error")
             lblCustomSubOnePers.Text = "0.00"
             txtCustomOneValuePers.Focus()
+            txtCustomOneValuePers.SelectAll()
             Exit Sub
         End If
         If IsNumeric(txtCustomOneValuePers.Text) = False Then
@@ -283,6 +284,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom two", 48, "Basic Budget - Form error")
             lblCustomSubTwoPers.Text = "0.00"
             txtCustomTwoValuePers.Focus()
+            txtCustomTwoValuePers.SelectAll()
             Exit Sub
         End If
         If IsNumeric(txtCustomTwoValuePers.Text) = False Then
@@ -376,6 +378,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for personal loans", 48, "Basic Budget - Form error")
             lblPersonalLoansSub.Text = "0.00"
             txtPersonalLoansValue.Focus()
+            txtPersonalLoansValue.SelectAll()
             Exit Sub
         End If
         If IsNumeric(txtPersonalLoansValue.Text) = False Then

@@ -107,6 +107,7 @@ Partial Public Class Form1
             ' form that the format string would shorten to ".00".
             lblPartnerInsuranceSub.Text = "0.00"
             txtPartnerInsuranceValue.Focus()
+            txtPartnerInsuranceValue.SelectAll()
             Exit Sub
         End If
 
@@ -239,6 +240,7 @@ Partial Public Class Form1
             ' deleted.
             lblFinanCustOneSub.Text = "0.00"
             txtFinanCustOneValue.Focus()
+            txtFinanCustOneValue.SelectAll()
             Exit Sub
         End If
 
@@ -365,6 +367,7 @@ Partial Public Class Form1
             ' Zeroed directly without consulting the period, since every factor gives 0.
             lblFinanCustTwoSub.Text = "0.00"
             txtFinanCustTwoValue.Focus()
+            txtFinanCustTwoValue.SelectAll()
             Exit Sub
         End If
 
@@ -495,6 +498,7 @@ Partial Public Class Form1
             ' run.
             lblDocSub.Text = "0.00"
             txtDocValue.Focus()
+            txtDocValue.SelectAll()
             Exit Sub
         End If
 

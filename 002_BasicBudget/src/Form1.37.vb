@@ -31,6 +31,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the dentist section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblDentistSub.Text = "0.00"
             txtDentistValue.Focus()
+            txtDentistValue.SelectAll()
             Exit Sub
 
         ElseIf Not (IsNumeric(txtDentistValue.Text)) Then
@@ -182,6 +183,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the optometrist section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblOptometristSub.Text = "0.00"
             txtOptometristValue.Focus()
+            txtOptometristValue.SelectAll()
             Exit Sub
 
         ElseIf Not (IsNumeric(txtOptometristValue.Text)) Then
@@ -320,6 +322,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the specialist section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblSpecialistSub.Text = "0.00"
             txtSpecialistValue.Focus()
+            txtSpecialistValue.SelectAll()
             Exit Sub
 
         ElseIf Not (IsNumeric(txtSpecialistValue.Text)) Then
@@ -457,6 +460,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the pharmacy section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblPharmacySub.Text = "0.00"
             txtPharmacyValue.Focus()
+            txtPharmacyValue.SelectAll()
             Exit Sub
 
         ElseIf Not (IsNumeric(txtPharmacyValue.Text)) Then
@@ -595,6 +599,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom section one", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblHealthCustCatOneSub.Text = "0.00"
             txtHealthCustCatOneValue.Focus()
+            txtHealthCustCatOneValue.SelectAll()
             Exit Sub
 
         ElseIf Not (IsNumeric(txtHealthCustCatOneValue.Text)) Then

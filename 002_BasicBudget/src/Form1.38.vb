@@ -94,6 +94,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom section two", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblHealthCustCatTwoSub.Text = "0.00"
             txtHealthCustCatTwoValue.Focus()
+            txtHealthCustCatTwoValue.SelectAll()
 
         ElseIf Not IsNumeric(txtHealthCustCatTwoValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
@@ -225,6 +226,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for mortgage or rent value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblHomeMortgageOrRentSub.Text = "0.00"
             txtHomeMortgageOrRentValue.Focus()
+            txtHomeMortgageOrRentValue.SelectAll()
 
         ElseIf Not IsNumeric(txtHomeMortgageOrRentValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
@@ -354,6 +356,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for council rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblCouncilRatesSub.Text = "0.00"
             txtCouncilRatesValue.Focus()
+            txtCouncilRatesValue.SelectAll()
 
         ElseIf Not IsNumeric(txtCouncilRatesValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
@@ -481,6 +484,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for water rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblWaterSub.Text = "0.00"
             txtWaterValue.Focus()
+            txtWaterValue.SelectAll()
 
         ElseIf Not IsNumeric(txtWaterValue.Text) Then
             MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")

@@ -17,6 +17,7 @@ Partial Public Class Form1
             ' Focus goes back to the value box after the message closes so the user can type over
             ' the "0".
             txtSewageValue.Focus()
+            txtSewageValue.SelectAll()
             Exit Sub
         End If
 
@@ -151,6 +152,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for refuse rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblRefuseSub.Text = "0.00"
             txtRefuseValue.Focus()
+            txtRefuseValue.SelectAll()
             Exit Sub
         End If
 
@@ -264,6 +266,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for electricity rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblElectricitySub.Text = "0.00"
             txtElectricityValue.Focus()
+            txtElectricityValue.SelectAll()
             Exit Sub
         End If
 
@@ -375,6 +378,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for gas rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblGasSub.Text = "0.00"
             txtGasValue.Focus()
+            txtGasValue.SelectAll()
             Exit Sub
         End If
 
@@ -488,6 +492,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for home phone rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblHomePhoneSub.Text = "0.00"
             txtHomePhoneValue.Focus()
+            txtHomePhoneValue.SelectAll()
             Exit Sub
         End If
 

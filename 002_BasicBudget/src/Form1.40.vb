@@ -35,6 +35,7 @@ Partial Public Class Form1
                     MsgBoxStyle.OkOnly, MsgBoxStyle), "Basic Budget - Form error")
             lblMobilePhoneSub.Text = "0.00"
             txtMobilePhoneValue.Focus()
+            txtMobilePhoneValue.SelectAll()
             Exit Sub
         End If
 
@@ -170,6 +171,7 @@ Partial Public Class Form1
             ' Clears the subtotal so it no longer shows a figure for the deleted amount.
             lblMobilePhonePartnerSub.Text = "0.00"
             txtMobilePhonePartnerValue.Focus()
+            txtMobilePhonePartnerValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtMobilePhonePartnerValue.Text) Then
@@ -289,6 +291,7 @@ Partial Public Class Form1
                     MsgBoxStyle.OkOnly, MsgBoxStyle), "Basic Budget - Form error")
             lblBodyCorpSub.Text = "0.00"
             txtBodyCorpValue.Focus()
+            txtBodyCorpValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtBodyCorpValue.Text) Then
@@ -407,6 +410,7 @@ Partial Public Class Form1
                     MsgBoxStyle.OkOnly, MsgBoxStyle), "Basic Budget - Form error")
             lblRenovationsSub.Text = "0.00"
             txtRenovationsValue.Focus()
+            txtRenovationsValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtRenovationsValue.Text) Then
@@ -524,6 +528,7 @@ Partial Public Class Form1
                     MsgBoxStyle.OkOnly, MsgBoxStyle), "Basic Budget - Form error")
             lblFurnitureOrAppliancesSub.Text = "0.00"
             txtFurnitureOrAppliancesValue.Focus()
+            txtFurnitureOrAppliancesValue.SelectAll()
             Exit Sub
         End If
         If Not IsNumeric(txtFurnitureOrAppliancesValue.Text) Then

@@ -88,6 +88,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for insurance rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             Me.lblInsuranceSub.Text = "0.00"
             Me.txtInsuranceValue.Focus()
+            Me.txtInsuranceValue.SelectAll()
             Exit Sub
         End If
 
@@ -220,6 +221,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for garden rates", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             Me.lblGardenSub.Text = "0.00"
             Me.txtGardenValue.Focus()
+            Me.txtGardenValue.SelectAll()
             Exit Sub
         End If
 
@@ -348,6 +350,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the supermarket section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             Me.lblSupermarketSub.Text = "0.00"
             Me.txtSupermarketValue.Focus()
+            Me.txtSupermarketValue.SelectAll()
             Exit Sub
         End If
 
@@ -476,6 +479,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the fruit and vegetables section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             Me.lblFruitVegetablesSub.Text = "0.00"
             Me.txtFruitVegetablesValue.Focus()
+            Me.txtFruitVegetablesValue.SelectAll()
             Exit Sub
         End If
 

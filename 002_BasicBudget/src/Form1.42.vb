@@ -35,6 +35,7 @@ Partial Public Class Form1
             lblButcherSub.Text = "0.00"
             ' Focus returns to the box so the user can replace the "0" straight away.
             txtButcherValue.Focus()
+            txtButcherValue.SelectAll()
             Exit Sub
         Else
             ' For non-numeric text the subtotal keeps showing the last valid result; only the
@@ -143,6 +144,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the alcohol section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblAlcoholSub.Text = "0.00"
             txtAlcoholValue.Focus()
+            txtAlcoholValue.SelectAll()
             Exit Sub
         Else
             If IsNumeric(txtAlcoholValue.Text) <> True Then
@@ -233,6 +235,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom section one", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblFoodCustOneSub.Text = "0.00"
             txtFoodCustOneValue.Focus()
+            txtFoodCustOneValue.SelectAll()
             Exit Sub
         Else
             If IsNumeric(txtFoodCustOneValue.Text) <> True Then
@@ -321,6 +324,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom section two", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblFoodCustTwoSub.Text = "0.00"
             txtFoodCustTwoValue.Focus()
+            txtFoodCustTwoValue.SelectAll()
             Exit Sub
         Else
             If IsNumeric(txtFoodCustTwoValue.Text) <> True Then
@@ -409,6 +413,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for custom section three", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblFoodCustThreeSub.Text = "0.00"
             txtFoodCustThreeValue.Focus()
+            txtFoodCustThreeValue.SelectAll()
             Exit Sub
         Else
             If IsNumeric(txtFoodCustThreeValue.Text) <> True Then

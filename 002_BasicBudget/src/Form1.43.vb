@@ -94,6 +94,7 @@ Partial Public Class Form1
             ' The message box takes focus, so focus is returned to the amount box for further
             ' typing.
             txtPetCareValue.Focus()
+            txtPetCareValue.SelectAll()
         Else
             ' A partial entry such as a lone minus sign fails here, so the message can appear
             ' while the user is still typing.
@@ -204,6 +205,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the subscriptions section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblSubscriptionsSub.Text = "0.00"
             txtSubscriptionsValue.Focus()
+            txtSubscriptionsValue.SelectAll()
         Else
             If IsNumeric(txtSubscriptionsValue.Text) = False Then
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
@@ -311,6 +313,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the books section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblBooksSub.Text = "0.00"
             txtBooksValue.Focus()
+            txtBooksValue.SelectAll()
         Else
             If IsNumeric(txtBooksValue.Text) = False Then
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
@@ -418,6 +421,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the gifts section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblGiftsSub.Text = "0.00"
             txtGiftsValue.Focus()
+            txtGiftsValue.SelectAll()
         Else
             If IsNumeric(txtGiftsValue.Text) = False Then
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
@@ -525,6 +529,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the donations section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblDonationsSub.Text = "0.00"
             txtDonationsValue.Focus()
+            txtDonationsValue.SelectAll()
         Else
             If IsNumeric(txtDonationsValue.Text) = False Then
                 MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")

@@ -93,6 +93,7 @@ Partial Public Class Form1
             ' Set by hand to "0.00" rather than through Format, which would give ".00" for zero.
             lblOtherCustOneSub.Text = "0.00"
             txtOtherCustOneValue.Focus()
+            txtOtherCustOneValue.SelectAll()
             Exit Sub
         End If
 
@@ -202,6 +203,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for the custom two section", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblOtherCustTwoSub.Text = "0.00"
             txtOtherCustTwoValue.Focus()
+            txtOtherCustTwoValue.SelectAll()
             Exit Sub
         End If
 
@@ -325,6 +327,7 @@ Partial Public Class Form1
             ' next to the "Recalculate" marker.
             lblFulltimeSelfSub.Text = "0.00"
             txtSelfInFullValue.Focus()
+            txtSelfInFullValue.SelectAll()
             lblCombinedFullTimeSub.Text = "Recalculate"
             lblAnnualIncomeTotal.Text = ""
             Exit Sub
@@ -447,6 +450,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for your parttime income", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblParttimeSelfSub.Text = "0.00"
             txtSelfInParttimeValue.Focus()
+            txtSelfInParttimeValue.SelectAll()
             lblCombinedPartTimeSub.Text = "Recalculate"
             lblAnnualIncomeTotal.Text = ""
             Exit Sub

@@ -221,6 +221,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for your partner's full time income", 48, "Basic Budget - Form error")
             lblFulltimePartSub.Text = "0.00"
             txtPartInFullValue.Focus()
+            txtPartInFullValue.SelectAll()
             
             lblCombinedFullTimeSub.Text = "Recalculate"
             lblAnnualIncomeTotal.Text = ""
@@ -403,6 +404,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for your partner's parttime income", 48, "Basic Budget - Form error")
             lblParttimePartSub.Text = "0.00"
             txtPartInParttimeValue.Focus()
+            txtPartInParttimeValue.SelectAll()
             
             lblCombinedPartTimeSub.Text = "Recalculate"
             lblAnnualIncomeTotal.Text = ""
@@ -589,6 +591,7 @@ Partial Public Class Form1
             MsgBox("Please supply a value for your partner's overtime income", 48, "Basic Budget - Form error")
             lblOvertimePartSub.Text = "0.00"
             txtPartInOvertimeValue.Focus()
+            txtPartInOvertimeValue.SelectAll()
             
             lblCombinedOverTimeSub.Text = "Recalculate"
             lblAnnualIncomeTotal.Text = ""
