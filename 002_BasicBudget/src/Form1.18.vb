@@ -266,6 +266,7 @@ Partial Public Class Form1
             Case ""
                 Me.cboChildrenPPCustomTwo.SelectedIndex = 0
         End Select
+        Return True
 
     End Function
 

@@ -309,6 +309,7 @@ Partial Public Class Form1
         ElseIf CustCatTwoPayPeriod = "" Then
             Me.cboTransportCatTwoPP.SelectedIndex = 0
         End If
+        Return True
 
     End Function
 

@@ -173,7 +173,7 @@ Partial Public Class Form1
             ' If database access error occurred set the following flag to true
             entertainmentDB = True
             ' Leaving here skips all the combo box code below, so every pay period selection stays
-            ' as it was. The function returns False, the same as on success.
+            ' as it was. The function returns False.
             Exit Function
         End Try
 
@@ -316,6 +316,7 @@ Partial Public Class Form1
             cboEnterCusTwoPP.SelectedIndex = 0
         End If
         ' ------------------------------------------------------------------------------------------------------------
+        Return True
 
     End Function
 

@@ -443,6 +443,7 @@ Partial Public Class Form1
         ElseIf HomeGardenPayPeriodTemp = "" Then
             cmbGardenPP.SelectedIndex = 0
         End If
+        Return True
 
 
     End Function

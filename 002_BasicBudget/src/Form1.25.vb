@@ -226,6 +226,7 @@ Partial Public Class Form1
         ElseIf strCustCat3PP = "" Then
             cmbFoodCustThreePP.SelectedIndex = 0
         End If
+        Return True
 
     End Function
 #End Region

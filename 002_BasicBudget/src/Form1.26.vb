@@ -249,6 +249,7 @@ Partial Public Class Form1
         ElseIf othTwoPayPeriodString = "" Then
             cmbOtherCustTwoPP.SelectedIndex = 0
         End If
+        Return True
 
     End Function
 

@@ -185,6 +185,7 @@ VoidSection:
             cmbFreqPartOver.SelectedIndex = 0
         End If
 #End Region
+        Return True
     End Function
 
 #End Region

@@ -1540,6 +1540,7 @@ Partial Public Class Form1
         ' The grand total label shows the figure from the line above, already annualised, with
         ' thousands grouped and two decimals.
         lblGrandYearlyTotal.Text = Format(GrandTotal, "#,###.00").ToString
+        Return True
 
     End Function
 

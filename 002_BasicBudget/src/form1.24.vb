@@ -237,8 +237,7 @@ Partial Public Class Form1
             Me.cmbHealthCustCatTwoPP.SelectedIndex = 0
         End If
 
-        ' Nothing converts to False for a Boolean return.
-        Return Nothing
+        Return True
 
     End Function
 End Class
