@@ -221,6 +221,7 @@ Partial Public Class Form1
             ' KeyPreview lets the about form receive key events before its child controls do.
             .KeyPreview = True
             .ShowDialog()
+            .Dispose()
 
         End With
 
