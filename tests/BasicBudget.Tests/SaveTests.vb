@@ -44,6 +44,41 @@ Public Class SaveTests
     End Sub
 
     <Fact>
+    Public Sub SaveWithLettersInAnAmountShowsTheFormError()
+        Dim boxes As List(Of String) = Ui.Run(
+            Sub()
+                Dim main As Form1 = StartForm1()
+                For Each page As Tab In Tab.All.Values
+                    TypeInto(main, page.Rows(0)(0), "ten")
+                    ClickOn(main, page.Save)
+                Next
+                main.Dispose()
+            End Sub)
+        Assert.Equal(Enumerable.Repeat({"Please use numbers only", "Please enter a valid amount in every value box"}, Tab.All.Count).SelectMany(Function(pair) pair), boxes)
+    End Sub
+
+    <Fact>
+    Public Sub SaveUnderACommaCultureKeepsTheCents()
+        Dim boxes As List(Of String) = Ui.Run(
+            Sub()
+                Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                Try
+                    Dim main As Form1 = StartForm1()
+                    TypeInto(main, "txtWaterValue", "12,5")
+                    ClickOn(main, "btnSaveHomeData")
+                    main.Dispose()
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
+                End Try
+                Dim again As Form1 = StartForm1()
+                Assert.Equal("12.50", TextOf(again, "txtWaterValue"))
+                again.Dispose()
+            End Sub)
+        Assert.Equal({"Home budget data successfully captured"}, boxes)
+    End Sub
+
+    <Fact>
     Public Sub SaveWithoutTheDatabaseShowsTheErrorAndWritesNothing()
         Dim database As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BB.mdb")
         Dim stored As String = Nothing

@@ -12,14 +12,16 @@ Public Class SubtotalTests
                     Assert.Equal(row(2) & " 24.68", row(2) & " " & TextOf(main, row(2)))
                     Pick(main, row(1), "Weekly")
                     Assert.Equal(row(2) & " 641.68", row(2) & " " & TextOf(main, row(2)))
+                    TypeInto(main, row(0), "1E30")
+                    Pick(main, row(1), "Monthly")
                 Next
                 main.Dispose()
             End Sub)
-        Assert.Empty(boxes)
+        Assert.Equal(Enumerable.Repeat("Please enter a smaller value", 2 * Tab.All(tabName).Rows.Length), boxes)
     End Sub
 
     <Fact>
-    Public Sub EmptyingAHomeAmountClearsItsSubtotal()
+    Public Sub EmptyingAHomeAmountClearsItsSubtotalAndTheNextDigitReplacesTheZero()
         Dim rows As String()() = Tab.All("Home").Rows.Where(Function(row) {"txtGasValue", "txtHomePhoneValue", "txtMobilePhoneValue", "txtRenovationsValue"}.Contains(row(0))).ToArray()
         Dim boxes As List(Of String) = Ui.Run(
             Sub()
@@ -31,6 +33,10 @@ Public Class SubtotalTests
                     TypeInto(main, row(0), "")
                     Assert.Equal("0", TextOf(main, row(0)))
                     Assert.Equal(row(2) & " 0.00", row(2) & " " & TextOf(main, row(2)))
+                    ' The next key typed goes where the caret is and replaces the selection.
+                    Find(Of TextBox)(main, row(0)).SelectedText = "5"
+                    TypeInto(main, row(0), TextOf(main, row(0)))
+                    Assert.Equal(row(2) & " 260.00", row(2) & " " & TextOf(main, row(2)))
                 Next
                 main.Dispose()
             End Sub)
