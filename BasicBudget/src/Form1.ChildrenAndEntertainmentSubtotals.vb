@@ -52,7 +52,7 @@ Partial Public Class Form1
                 ' "6 Monthly" has no named constant; the literal 2 is its payments per year, e.g.
                 ' 150 * 2 = 300.00. Any change to this factor has to be repeated in every handler
                 ' that has a "6 Monthly" branch.
-                Dim iSubTotal As Decimal = iChildrenOneValue * 2
+                Dim iSubTotal As Decimal = iChildrenOneValue * SixMonthly
                 lblChildrenCustomTwoSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboChildrenPPCustomTwo.Text = "Annually" Then
                 Dim iSubTotal As Decimal = iChildrenOneValue * Annually
@@ -95,7 +95,7 @@ Partial Public Class Form1
                 Dim iSubTotal As Decimal = iRestaurantsBarsValue * Quarterly
                 lblRestaurantsBarsSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboRestaurantsBarsPP.Text = "6 Monthly" Then
-                Dim iSubTotal As Decimal = iRestaurantsBarsValue * 2
+                Dim iSubTotal As Decimal = iRestaurantsBarsValue * SixMonthly
                 lblRestaurantsBarsSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboRestaurantsBarsPP.Text = "Annually" Then
                 Dim iSubTotal As Decimal = iRestaurantsBarsValue * Annually
@@ -148,7 +148,7 @@ Partial Public Class Form1
                     Dim iSubTotal As Decimal = iRestaurantsBarsValue * Quarterly
                     lblRestaurantsBarsSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
                 ElseIf cboRestaurantsBarsPP.Text = "6 Monthly" Then
-                    Dim iSubTotal As Decimal = iRestaurantsBarsValue * 2
+                    Dim iSubTotal As Decimal = iRestaurantsBarsValue * SixMonthly
                     lblRestaurantsBarsSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
                 ElseIf cboRestaurantsBarsPP.Text = "Annually" Then
                     Dim iSubTotal As Decimal = iRestaurantsBarsValue * Annually
@@ -191,7 +191,7 @@ Partial Public Class Form1
                 Dim iSubTotal As Decimal = iConcertsTheatersValue * Quarterly
                 lblConcertsTheatersSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboConcertsTheatersPP.Text = "6 Monthly" Then
-                Dim iSubTotal As Decimal = iConcertsTheatersValue * 2
+                Dim iSubTotal As Decimal = iConcertsTheatersValue * SixMonthly
                 lblConcertsTheatersSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboConcertsTheatersPP.Text = "Annually" Then
                 Dim iSubTotal As Decimal = iConcertsTheatersValue * Annually
@@ -237,7 +237,7 @@ Partial Public Class Form1
                     Dim iSubTotal As Decimal = iConcertsTheatersValue * Quarterly
                     lblConcertsTheatersSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
                 ElseIf cboConcertsTheatersPP.Text = "6 Monthly" Then
-                    Dim iSubTotal As Decimal = iConcertsTheatersValue * 2
+                    Dim iSubTotal As Decimal = iConcertsTheatersValue * SixMonthly
                     lblConcertsTheatersSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
                 ElseIf cboConcertsTheatersPP.Text = "Annually" Then
                     Dim iSubTotal As Decimal = iConcertsTheatersValue * Annually
@@ -280,7 +280,7 @@ Partial Public Class Form1
                 Dim iSubTotal As Decimal = iMoviesVideosValue * Quarterly
                 lblMoviesVideosSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboMoviesVideosPP.Text = "6 Monthly" Then
-                Dim iSubTotal As Decimal = iMoviesVideosValue * 2
+                Dim iSubTotal As Decimal = iMoviesVideosValue * SixMonthly
                 lblMoviesVideosSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboMoviesVideosPP.Text = "Annually" Then
                 Dim iSubTotal As Decimal = iMoviesVideosValue * Annually
@@ -326,7 +326,7 @@ Partial Public Class Form1
                     Dim iSubTotal As Decimal = iMoviesVideosValue * Quarterly
                     lblMoviesVideosSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
                 ElseIf cboMoviesVideosPP.Text = "6 Monthly" Then
-                    Dim iSubTotal As Decimal = iMoviesVideosValue * 2
+                    Dim iSubTotal As Decimal = iMoviesVideosValue * SixMonthly
                     lblMoviesVideosSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
                 ElseIf cboMoviesVideosPP.Text = "Annually" Then
                     Dim iSubTotal As Decimal = iMoviesVideosValue * Annually
@@ -369,7 +369,7 @@ Partial Public Class Form1
                 Dim iSubTotal As Decimal = iCDsDVDsValues * Quarterly
                 lblCDsDVDsSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboCDsDVDsPP.Text = "6 Monthly" Then
-                Dim iSubTotal As Decimal = iCDsDVDsValues * 2
+                Dim iSubTotal As Decimal = iCDsDVDsValues * SixMonthly
                 lblCDsDVDsSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
             ElseIf cboCDsDVDsPP.Text = "Annually" Then
                 Dim iSubTotal As Decimal = iCDsDVDsValues * Annually
@@ -415,7 +415,7 @@ Partial Public Class Form1
                     Dim iSubTotal As Decimal = iCDsDVDsValues * Quarterly
                     lblCDsDVDsSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
                 ElseIf cboCDsDVDsPP.Text = "6 Monthly" Then
-                    Dim iSubTotal As Decimal = iCDsDVDsValues * 2
+                    Dim iSubTotal As Decimal = iCDsDVDsValues * SixMonthly
                     lblCDsDVDsSubTotal.Text = Format(iSubTotal, "#,###.00").ToString
                 ElseIf cboCDsDVDsPP.Text = "Annually" Then
                     Dim iSubTotal As Decimal = iCDsDVDsValues * Annually

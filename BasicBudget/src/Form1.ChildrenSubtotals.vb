@@ -49,7 +49,7 @@ Partial Public Class Form1
                 lblChildrenEduFeeSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboCildrenPPEducationFee.Text = "6 Monthly" Then
                 Dim Total As Decimal
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenEduFeeSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboCildrenPPEducationFee.Text = "Annually" Then
                 Dim Total As Decimal
@@ -102,7 +102,7 @@ Partial Public Class Form1
                 lblChildrenEduFeeSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboCildrenPPEducationFee.Text = "6 Monthly" Then
                 Dim Total As Decimal
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenEduFeeSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboCildrenPPEducationFee.Text = "Annually" Then
                 Dim Total As Decimal
@@ -154,7 +154,7 @@ Partial Public Class Form1
             ElseIf cboChildrenPPSport.Text = "6 Monthly" Then
                 Dim Total As Decimal
                 ' Two payments a year.
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenSportsSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPSport.Text = "Annually" Then
                 Dim Total As Decimal
@@ -202,7 +202,7 @@ Partial Public Class Form1
                 lblChildrenSportsSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPSport.Text = "6 Monthly" Then
                 Dim Total As Decimal
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenSportsSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPSport.Text = "Annually" Then
                 Dim Total As Decimal
@@ -253,7 +253,7 @@ Partial Public Class Form1
             ElseIf cboChildrenPPAllowances.Text = "6 Monthly" Then
                 Dim Total As Decimal
                 ' Two payments a year.
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenAllowancesSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPAllowances.Text = "Annually" Then
                 Dim Total As Decimal
@@ -302,7 +302,7 @@ Partial Public Class Form1
                 lblChildrenAllowancesSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPAllowances.Text = "6 Monthly" Then
                 Dim Total As Decimal
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenAllowancesSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPAllowances.Text = "Annually" Then
                 Dim Total As Decimal
@@ -353,7 +353,7 @@ Partial Public Class Form1
             ElseIf cboChildrenPPCustomOne.Text = "6 Monthly" Then
                 Dim Total As Decimal
                 ' Two payments a year.
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenCustomOneSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPCustomOne.Text = "Annually" Then
                 Dim Total As Decimal
@@ -402,7 +402,7 @@ Partial Public Class Form1
                 lblChildrenCustomOneSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPCustomOne.Text = "6 Monthly" Then
                 Dim Total As Decimal
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenCustomOneSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPCustomOne.Text = "Annually" Then
                 Dim Total As Decimal
@@ -454,7 +454,7 @@ Partial Public Class Form1
             ElseIf cboChildrenPPCustomTwo.Text = "6 Monthly" Then
                 Dim Total As Decimal
                 ' Two payments a year.
-                Total = Fee * 2
+                Total = Fee * SixMonthly
                 lblChildrenCustomTwoSubTotal.Text = (Format(Total, "#,###.00")).ToString
             ElseIf cboChildrenPPCustomTwo.Text = "Annually" Then
                 Dim Total As Decimal

@@ -65,7 +65,7 @@ Partial Public Class Form1
         ElseIf cboClubsHobbiesPP.Text = "6 Monthly" Then
             ' Half-yearly payments have no named constant. The literal 2 is the number of payments
             ' a year, so 300 paid 6 monthly gives 600.00.
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblClubsHobbiesSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboClubsHobbiesPP.Text = "Annually" Then
@@ -121,7 +121,7 @@ Partial Public Class Form1
             decResult = decValue * Quarterly
             lblClubsHobbiesSubTotal.Text = Format(decResult, "#,###.00").ToString
         ElseIf cboClubsHobbiesPP.Text = "6 Monthly" Then
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblClubsHobbiesSubTotal.Text = Format(decResult, "#,###.00").ToString
         ElseIf cboClubsHobbiesPP.Text = "Annually" Then
             decResult = decValue * Annually
@@ -173,7 +173,7 @@ Partial Public Class Form1
             lblEnterCusOneSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboEnterCusOnePP.Text = "6 Monthly" Then
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblEnterCusOneSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboEnterCusOnePP.Text = "Annually" Then
@@ -224,7 +224,7 @@ Partial Public Class Form1
             decResult = decValue * Quarterly
             lblEnterCusOneSubTotal.Text = Format(decResult, "#,###.00").ToString
         ElseIf cboEnterCusOnePP.Text = "6 Monthly" Then
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblEnterCusOneSubTotal.Text = Format(decResult, "#,###.00").ToString
         ElseIf cboEnterCusOnePP.Text = "Annually" Then
             decResult = decValue * Annually
@@ -274,7 +274,7 @@ Partial Public Class Form1
             lblEnterCusTwoSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboEnterCusTwoPP.Text = "6 Monthly" Then
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblEnterCusTwoSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboEnterCusTwoPP.Text = "Annually" Then
@@ -325,7 +325,7 @@ Partial Public Class Form1
             decResult = decValue * Quarterly
             lblEnterCusTwoSubTotal.Text = Format(decResult, "#,###.00").ToString
         ElseIf cboEnterCusTwoPP.Text = "6 Monthly" Then
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblEnterCusTwoSubTotal.Text = Format(decResult, "#,###.00").ToString
         ElseIf cboEnterCusTwoPP.Text = "Annually" Then
             decResult = decValue * Annually
@@ -377,7 +377,7 @@ Partial Public Class Form1
             lblRegistrationSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboRegistrationPP.Text = "6 Monthly" Then
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblRegistrationSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboRegistrationPP.Text = "Annually" Then
@@ -428,7 +428,7 @@ Partial Public Class Form1
             lblSportsFitnessSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboSportsFitnessPP.Text = "6 Monthly" Then
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblSportsFitnessSubTotal.Text = Format(decResult, "#,###.00").ToString
 
         ElseIf cboSportsFitnessPP.Text = "Annually" Then
@@ -479,7 +479,7 @@ Partial Public Class Form1
             decResult = decValue * Quarterly
             lblSportsFitnessSubTotal.Text = Format(decResult, "#,###.00").ToString
         ElseIf cboSportsFitnessPP.Text = "6 Monthly" Then
-            decResult = decValue * 2
+            decResult = decValue * SixMonthly
             lblSportsFitnessSubTotal.Text = Format(decResult, "#,###.00").ToString
         ElseIf cboSportsFitnessPP.Text = "Annually" Then
             decResult = decValue * Annually

@@ -73,7 +73,7 @@ Partial Public Class Form1
                             Dim PartnerInsuranceV6Monthly As Decimal
                             ' There is no constant for half-yearly, so the literal 2 is the
                             ' factor: 300 entered as "6 Monthly" gives 600.00.
-                            PartnerInsuranceV6Monthly = Decimal.Multiply(PartnerInsuranceValue, 2)
+                            PartnerInsuranceV6Monthly = Decimal.Multiply(PartnerInsuranceValue, SixMonthly)
                             lblPartnerInsuranceSub.Text = Format(PartnerInsuranceV6Monthly, "#,###.00").ToString
                         Else
                             If cboPartnerInsurancePP.Text = "Annually" Then
@@ -145,7 +145,7 @@ Partial Public Class Form1
                     Else
                         If cboPartnerInsurancePP.Text = "6 Monthly" Then
                             Dim PartnerInsuranceV6Monthly As Decimal
-                            PartnerInsuranceV6Monthly = Decimal.Multiply(PartnerInsuranceValue, 2)
+                            PartnerInsuranceV6Monthly = Decimal.Multiply(PartnerInsuranceValue, SixMonthly)
                             lblPartnerInsuranceSub.Text = Format(PartnerInsuranceV6Monthly, "#,###.00").ToString
                         Else
                             If cboPartnerInsurancePP.Text = "Annually" Then
@@ -209,7 +209,7 @@ Partial Public Class Form1
                         ' half-yearly leaves the label untouched.
                         If cboFinanCustOnePP.Text = "6 Monthly" Then
                             Dim FinanCustOneV6Monthly As Decimal
-                            FinanCustOneV6Monthly = Decimal.Multiply(FinanCustOneValue, 2)
+                            FinanCustOneV6Monthly = Decimal.Multiply(FinanCustOneValue, SixMonthly)
                             lblFinanCustOneSub.Text = Format(FinanCustOneV6Monthly, "#,###.00").ToString
                         Else
                             If cboFinanCustOnePP.Text = "Annually" Then
@@ -276,7 +276,7 @@ Partial Public Class Form1
                     Else
                         If cboFinanCustOnePP.Text = "6 Monthly" Then
                             Dim FinanCustOneV6Monthly As Decimal
-                            FinanCustOneV6Monthly = Decimal.Multiply(FinanCustOneValue, 2)
+                            FinanCustOneV6Monthly = Decimal.Multiply(FinanCustOneValue, SixMonthly)
                             lblFinanCustOneSub.Text = Format(FinanCustOneV6Monthly, "#,###.00").ToString
                         Else
                             If cboFinanCustOnePP.Text = "Annually" Then
@@ -337,7 +337,7 @@ Partial Public Class Form1
                     Else
                         If cboFinanCustTwoPP.Text = "6 Monthly" Then
                             Dim FinanCustTwoV6Monthly As Decimal
-                            FinanCustTwoV6Monthly = Decimal.Multiply(FinanCustTwoValue, 2)
+                            FinanCustTwoV6Monthly = Decimal.Multiply(FinanCustTwoValue, SixMonthly)
                             lblFinanCustTwoSub.Text = Format(FinanCustTwoV6Monthly, "#,###.00").ToString
                         Else
                             If cboFinanCustTwoPP.Text = "Annually" Then
@@ -405,7 +405,7 @@ Partial Public Class Form1
                     Else
                         If cboFinanCustTwoPP.Text = "6 Monthly" Then
                             Dim FinanCustTwoV6Monthly As Decimal
-                            FinanCustTwoV6Monthly = Decimal.Multiply(FinanCustTwoValue, 2)
+                            FinanCustTwoV6Monthly = Decimal.Multiply(FinanCustTwoValue, SixMonthly)
                             lblFinanCustTwoSub.Text = Format(FinanCustTwoV6Monthly, "#,###.00").ToString
                         Else
                             If cboFinanCustTwoPP.Text = "Annually" Then
@@ -467,7 +467,7 @@ Partial Public Class Form1
                     Else
                         If cmbDocPP.Text = "6 Monthly" Then
                             Dim DocV6Monthly As Decimal
-                            DocV6Monthly = Decimal.Multiply(DocValue, 2)
+                            DocV6Monthly = Decimal.Multiply(DocValue, SixMonthly)
                             lblDocSub.Text = Format(DocV6Monthly, "#,###.00").ToString
                         Else
                             If cmbDocPP.Text = "Annually" Then
@@ -535,7 +535,7 @@ Partial Public Class Form1
                     Else
                         If cmbDocPP.Text = "6 Monthly" Then
                             Dim DocV6Monthly As Decimal
-                            DocV6Monthly = Decimal.Multiply(DocValue, 2)
+                            DocV6Monthly = Decimal.Multiply(DocValue, SixMonthly)
                             lblDocSub.Text = Format(DocV6Monthly, "#,###.00").ToString
                         Else
                             If cmbDocPP.Text = "Annually" Then
@@ -597,7 +597,7 @@ Partial Public Class Form1
                         If cmbDentistPP.Text = "6 Monthly" Then
                             Dim DentistV6Monthly As Decimal
                             ' A six-monthly check-up of 120 gives 120 × 2 = "240.00".
-                            DentistV6Monthly = Decimal.Multiply(DentistValue, 2)
+                            DentistV6Monthly = Decimal.Multiply(DentistValue, SixMonthly)
                             lblDentistSub.Text = Format(DentistV6Monthly, "#,###.00").ToString
                         Else
                             If cmbDentistPP.Text = "Annually" Then

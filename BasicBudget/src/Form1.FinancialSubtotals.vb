@@ -50,7 +50,7 @@ Partial Public Class Form1
             ElseIf cboCreditCardsPP.Text = "6 Monthly" Then
                 ' Six-monthly uses the literal 2 instead of a named constant, so 150 entered as "6
                 ' Monthly" gives 300.00.
-                Dim SMR As Decimal = PerPeriodValue * 2
+                Dim SMR As Decimal = PerPeriodValue * SixMonthly
                 lblCreditCardsSub.Text = Format(SMR, "#,###.00").ToString
             ElseIf cboCreditCardsPP.Text = "Annually" Then
                 Dim AR As Decimal = PerPeriodValue * Annually
@@ -98,7 +98,7 @@ Partial Public Class Form1
             Dim QR As Decimal = PerPeriodValue * Quarterly
             lblBankFeesAndChargesSub.Text = Format(QR, "#,###.00").ToString
         ElseIf cboBankFeesAndChargesPP.Text = "6 Monthly" Then
-            Dim SMR As Decimal = PerPeriodValue * 2
+            Dim SMR As Decimal = PerPeriodValue * SixMonthly
             lblBankFeesAndChargesSub.Text = Format(SMR, "#,###.00").ToString
         ElseIf cboBankFeesAndChargesPP.Text = "Annually" Then
             Dim AR As Decimal = PerPeriodValue * Annually
@@ -145,7 +145,7 @@ Partial Public Class Form1
                 Dim QR As Decimal = PerPeriodValue * Quarterly
                 lblBankFeesAndChargesSub.Text = Format(QR, "#,###.00").ToString
             ElseIf cboBankFeesAndChargesPP.Text = "6 Monthly" Then
-                Dim SMR As Decimal = PerPeriodValue * 2
+                Dim SMR As Decimal = PerPeriodValue * SixMonthly
                 lblBankFeesAndChargesSub.Text = Format(SMR, "#,###.00").ToString
             ElseIf cboBankFeesAndChargesPP.Text = "Annually" Then
                 Dim AR As Decimal = PerPeriodValue * Annually
@@ -189,7 +189,7 @@ Partial Public Class Form1
             Dim QR As Decimal = PerPeriodValue * Quarterly
             lblSelfTaxSub.Text = Format(QR, "#,###.00").ToString
         ElseIf cboSelfTaxPP.Text = "6 Monthly" Then
-            Dim SMR As Decimal = PerPeriodValue * 2
+            Dim SMR As Decimal = PerPeriodValue * SixMonthly
             lblSelfTaxSub.Text = Format(SMR, "#,###.00").ToString
         ElseIf cboSelfTaxPP.Text = "Annually" Then
             Dim AR As Decimal = PerPeriodValue * Annually
@@ -232,7 +232,7 @@ Partial Public Class Form1
                 Dim QR As Decimal = PerPeriodValue * Quarterly
                 lblSelfTaxSub.Text = Format(QR, "#,###.00").ToString
             ElseIf cboSelfTaxPP.Text = "6 Monthly" Then
-                Dim SMR As Decimal = PerPeriodValue * 2
+                Dim SMR As Decimal = PerPeriodValue * SixMonthly
                 lblSelfTaxSub.Text = Format(SMR, "#,###.00").ToString
             ElseIf cboSelfTaxPP.Text = "Annually" Then
                 Dim AR As Decimal = PerPeriodValue * Annually
@@ -276,7 +276,7 @@ Partial Public Class Form1
             Dim QR As Decimal = PerPeriodValue * Quarterly
             lblSelfInsuranceSub.Text = Format(QR, "#,###.00").ToString
         ElseIf cboSelfInsurancePP.Text = "6 Monthly" Then
-            Dim SMR As Decimal = PerPeriodValue * 2
+            Dim SMR As Decimal = PerPeriodValue * SixMonthly
             lblSelfInsuranceSub.Text = Format(SMR, "#,###.00").ToString
         ElseIf cboSelfInsurancePP.Text = "Annually" Then
             Dim AR As Decimal = PerPeriodValue * Annually
@@ -320,7 +320,7 @@ Partial Public Class Form1
                 Dim QR As Decimal = PerPeriodValue * Quarterly
                 lblSelfInsuranceSub.Text = Format(QR, "#,###.00").ToString
             ElseIf cboSelfInsurancePP.Text = "6 Monthly" Then
-                Dim SMR As Decimal = PerPeriodValue * 2
+                Dim SMR As Decimal = PerPeriodValue * SixMonthly
                 lblSelfInsuranceSub.Text = Format(SMR, "#,###.00").ToString
             ElseIf cboSelfInsurancePP.Text = "Annually" Then
                 Dim AR As Decimal = PerPeriodValue * Annually
@@ -364,7 +364,7 @@ Partial Public Class Form1
             Dim QR As Decimal = PerPeriodValue * Quarterly
             lblPartnerTaxSub.Text = Format(QR, "#,###.00").ToString
         ElseIf cboPartnerTaxPP.Text = "6 Monthly" Then
-            Dim SMR As Decimal = PerPeriodValue * 2
+            Dim SMR As Decimal = PerPeriodValue * SixMonthly
             lblPartnerTaxSub.Text = Format(SMR, "#,###.00").ToString
         ElseIf cboPartnerTaxPP.Text = "Annually" Then
             Dim AR As Decimal = PerPeriodValue * Annually
@@ -408,7 +408,7 @@ Partial Public Class Form1
                 Dim QR As Decimal = PerPeriodValue * Quarterly
                 lblPartnerTaxSub.Text = Format(QR, "#,###.00").ToString
             ElseIf cboPartnerTaxPP.Text = "6 Monthly" Then
-                Dim SMR As Decimal = PerPeriodValue * 2
+                Dim SMR As Decimal = PerPeriodValue * SixMonthly
                 lblPartnerTaxSub.Text = Format(SMR, "#,###.00").ToString
             ElseIf cboPartnerTaxPP.Text = "Annually" Then
                 Dim AR As Decimal = PerPeriodValue * Annually

@@ -70,7 +70,7 @@ Partial Public Class Form1
                 ElseIf cmbButcherPP.Text = "6 Monthly" Then
                     ' Half-yearly has no named constant; the literal 2 is its number of payments
                     ' per year, so 300 every six months gives 600.00.
-                    Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                    Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                     lblButcherSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbButcherPP.Text = "Annually" Then
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
@@ -119,7 +119,7 @@ Partial Public Class Form1
                 Dim CalcOutput As Decimal = txtValueAsNumber * Quarterly
                 lblAlcoholSub.Text = Format(CalcOutput, "#,###.00").ToString()
             ElseIf cmbAlcoholPP.Text = "6 Monthly" Then
-                Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                 lblAlcoholSub.Text = Format(CalcOutput, "#,###.00").ToString()
             ElseIf cmbAlcoholPP.Text = "Annually" Then
                 Dim CalcOutput As Decimal = txtValueAsNumber * Annually
@@ -168,7 +168,7 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Quarterly
                     lblAlcoholSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbAlcoholPP.Text = "6 Monthly" Then
-                    Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                    Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                     lblAlcoholSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbAlcoholPP.Text = "Annually" Then
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
@@ -211,7 +211,7 @@ Partial Public Class Form1
                 Dim CalcOutput As Decimal = txtValueAsNumber * Quarterly
                 lblFoodCustOneSub.Text = Format(CalcOutput, "#,###.00").ToString()
             ElseIf cmbFoodCustOnePP.Text = "6 Monthly" Then
-                Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                 lblFoodCustOneSub.Text = Format(CalcOutput, "#,###.00").ToString()
             ElseIf cmbFoodCustOnePP.Text = "Annually" Then
                 Dim CalcOutput As Decimal = txtValueAsNumber * Annually
@@ -257,7 +257,7 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Quarterly
                     lblFoodCustOneSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbFoodCustOnePP.Text = "6 Monthly" Then
-                    Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                    Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                     lblFoodCustOneSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbFoodCustOnePP.Text = "Annually" Then
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
@@ -300,7 +300,7 @@ Partial Public Class Form1
                 Dim CalcOutput As Decimal = txtValueAsNumber * Quarterly
                 lblFoodCustTwoSub.Text = Format(CalcOutput, "#,###.00").ToString()
             ElseIf cmbFoodCustTwoPP.Text = "6 Monthly" Then
-                Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                 lblFoodCustTwoSub.Text = Format(CalcOutput, "#,###.00").ToString()
             ElseIf cmbFoodCustTwoPP.Text = "Annually" Then
                 Dim CalcOutput As Decimal = txtValueAsNumber * Annually
@@ -346,7 +346,7 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Quarterly
                     lblFoodCustTwoSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbFoodCustTwoPP.Text = "6 Monthly" Then
-                    Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                    Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                     lblFoodCustTwoSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbFoodCustTwoPP.Text = "Annually" Then
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually
@@ -389,7 +389,7 @@ Partial Public Class Form1
                 Dim CalcOutput As Decimal = txtValueAsNumber * Quarterly
                 lblFoodCustThreeSub.Text = Format(CalcOutput, "#,###.00").ToString()
             ElseIf cmbFoodCustThreePP.Text = "6 Monthly" Then
-                Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                 lblFoodCustThreeSub.Text = Format(CalcOutput, "#,###.00").ToString()
             ElseIf cmbFoodCustThreePP.Text = "Annually" Then
                 Dim CalcOutput As Decimal = txtValueAsNumber * Annually
@@ -435,7 +435,7 @@ Partial Public Class Form1
                     Dim CalcOutput As Decimal = txtValueAsNumber * Quarterly
                     lblFoodCustThreeSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbFoodCustThreePP.Text = "6 Monthly" Then
-                    Dim CalcOutput As Decimal = txtValueAsNumber * 2
+                    Dim CalcOutput As Decimal = txtValueAsNumber * SixMonthly
                     lblFoodCustThreeSub.Text = Format(CalcOutput, "#,###.00").ToString()
                 ElseIf cmbFoodCustThreePP.Text = "Annually" Then
                     Dim CalcOutput As Decimal = txtValueAsNumber * Annually

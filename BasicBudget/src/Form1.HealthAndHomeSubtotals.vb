@@ -63,7 +63,7 @@ Partial Public Class Form1
 
                 ' Two payments a year. A literal is used here where the other periods use a named
                 ' constant.
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblHealthCustCatTwoSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbHealthCustCatTwoPP.Text = "Annually" Then
@@ -130,7 +130,7 @@ Partial Public Class Form1
 
             ElseIf cmbHealthCustCatTwoPP.Text = "6 Monthly" Then
 
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblHealthCustCatTwoSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbHealthCustCatTwoPP.Text = "Annually" Then
@@ -196,7 +196,7 @@ Partial Public Class Form1
 
             ElseIf cmbHomeMortgageOrRentPP.Text = "6 Monthly" Then
 
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblHomeMortgageOrRentSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbHomeMortgageOrRentPP.Text = "Annually" Then
@@ -265,7 +265,7 @@ Partial Public Class Form1
 
             ElseIf cmbHomeMortgageOrRentPP.Text = "6 Monthly" Then
 
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblHomeMortgageOrRentSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbHomeMortgageOrRentPP.Text = "Annually" Then
@@ -327,7 +327,7 @@ Partial Public Class Form1
 
             ElseIf cmbCouncilRatesPP.Text = "6 Monthly" Then
 
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblCouncilRatesSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbCouncilRatesPP.Text = "Annually" Then
@@ -394,7 +394,7 @@ Partial Public Class Form1
 
             ElseIf cmbCouncilRatesPP.Text = "6 Monthly" Then
 
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblCouncilRatesSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbCouncilRatesPP.Text = "Annually" Then
@@ -456,7 +456,7 @@ Partial Public Class Form1
 
             ElseIf cmbWaterPP.Text = "6 Monthly" Then
 
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblWaterSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbWaterPP.Text = "Annually" Then
@@ -522,7 +522,7 @@ Partial Public Class Form1
 
             ElseIf cmbWaterPP.Text = "6 Monthly" Then
 
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblWaterSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbWaterPP.Text = "Annually" Then
@@ -586,7 +586,7 @@ Partial Public Class Form1
 
             ElseIf cmbSewagePP.Text = "6 Monthly" Then
 
-                dec2 = dec1 * 2
+                dec2 = dec1 * SixMonthly
                 lblSewageSub.Text = Format(dec2, "#,###.00").ToString
 
             ElseIf cmbSewagePP.Text = "Annually" Then

@@ -78,7 +78,7 @@ Partial Public Class Form1
         ElseIf cmbDentistPP.Text = "6 Monthly" Then
 
             ' Two payments a year, e.g. 90 every six months = 180.00.
-            Dim Therapy1 As Decimal = (DentistValue * 2)
+            Dim Therapy1 As Decimal = (DentistValue * SixMonthly)
 
             lblDentistSub.Text = Format(Therapy1, "#,###.00").ToString
 
@@ -150,7 +150,7 @@ Partial Public Class Form1
 
         ElseIf cmbOptometristPP.Text = "6 Monthly" Then
 
-            Dim Therapy1 As Decimal = (OpticianValue * 2)
+            Dim Therapy1 As Decimal = (OpticianValue * SixMonthly)
 
             lblOptometristSub.Text = Format(Therapy1, "#,###.00").ToString
 
@@ -223,7 +223,7 @@ Partial Public Class Form1
 
         ElseIf cmbOptometristPP.Text = "6 Monthly" Then
 
-            Dim Therapy1 As Decimal = (OpticianValue * 2)
+            Dim Therapy1 As Decimal = (OpticianValue * SixMonthly)
 
             lblOptometristSub.Text = Format(Therapy1, "#,###.00").ToString
 
@@ -290,7 +290,7 @@ Partial Public Class Form1
 
         ElseIf cmbSpecialistPP.Text = "6 Monthly" Then
 
-            Dim Therapy1Result As Decimal = (SpecialistValue * 2)
+            Dim Therapy1Result As Decimal = (SpecialistValue * SixMonthly)
 
             lblSpecialistSub.Text = Format(Therapy1Result, "#,###.00").ToString
 
@@ -360,7 +360,7 @@ Partial Public Class Form1
 
         ElseIf cmbSpecialistPP.Text = "6 Monthly" Then
 
-            Dim Therapy1Result As Decimal = (SpecialistValue * 2)
+            Dim Therapy1Result As Decimal = (SpecialistValue * SixMonthly)
 
             lblSpecialistSub.Text = Format(Therapy1Result, "#,###.00").ToString
 
@@ -427,7 +427,7 @@ Partial Public Class Form1
 
         ElseIf cmbPharmacyPP.Text = "6 Monthly" Then
 
-            Dim Therapy1Result As Decimal = (PharmacyValue * 2)
+            Dim Therapy1Result As Decimal = (PharmacyValue * SixMonthly)
 
             lblPharmacySub.Text = Format(Therapy1Result, "#,###.00").ToString
 
@@ -500,7 +500,7 @@ Partial Public Class Form1
 
         ElseIf cmbPharmacyPP.Text = "6 Monthly" Then
 
-            Dim Therapy1Result As Decimal = (PharmacyValue * 2)
+            Dim Therapy1Result As Decimal = (PharmacyValue * SixMonthly)
 
             lblPharmacySub.Text = Format(Therapy1Result, "#,###.00").ToString
 
@@ -566,7 +566,7 @@ Partial Public Class Form1
 
         ElseIf cmbHealthCustCatOnePP.Text = "6 Monthly" Then
 
-            Dim Therapy1Result As Decimal = (HealthCustCatOneValue * 2)
+            Dim Therapy1Result As Decimal = (HealthCustCatOneValue * SixMonthly)
 
             lblHealthCustCatOneSub.Text = Format(Therapy1Result, "#,###.00").ToString
 
@@ -639,7 +639,7 @@ Partial Public Class Form1
 
         ElseIf cmbHealthCustCatOnePP.Text = "6 Monthly" Then
 
-            Dim Therapy1Result As Decimal = (HealthCustCatOneValue * 2)
+            Dim Therapy1Result As Decimal = (HealthCustCatOneValue * SixMonthly)
 
             lblHealthCustCatOneSub.Text = Format(Therapy1Result, "#,###.00").ToString
 

@@ -55,7 +55,7 @@ Partial Public Class Form1
 
         ElseIf Me.cmbInsurancePP.Text = "6 Monthly" Then
             ' "6 Monthly" has no named constant. The 2 here is its number of payments per year.
-            decInsuranceTotal = decInsuranceValue * 2
+            decInsuranceTotal = decInsuranceValue * SixMonthly
 
             Me.lblInsuranceSub.Text = Format(decInsuranceTotal, "#,###.00").ToString
 
@@ -124,7 +124,7 @@ Partial Public Class Form1
             Me.lblInsuranceSub.Text = Format(decInsuranceTotal, "#,###.00").ToString
 
         ElseIf Me.cmbInsurancePP.Text = "6 Monthly" Then
-            decInsuranceTotal = decInsuranceValue * 2
+            decInsuranceTotal = decInsuranceValue * SixMonthly
 
             Me.lblInsuranceSub.Text = Format(decInsuranceTotal, "#,###.00").ToString
 
@@ -188,7 +188,7 @@ Partial Public Class Form1
             Me.lblGardenSub.Text = Format(decGardenTotal, "#,###.00").ToString
 
         ElseIf Me.cmbGardenPP.Text = "6 Monthly" Then
-            decGardenTotal = decGardenValue * 2
+            decGardenTotal = decGardenValue * SixMonthly
 
             Me.lblGardenSub.Text = Format(decGardenTotal, "#,###.00").ToString
 
@@ -255,7 +255,7 @@ Partial Public Class Form1
             Me.lblGardenSub.Text = Format(decGardenTotal, "#,###.00").ToString
 
         ElseIf Me.cmbGardenPP.Text = "6 Monthly" Then
-            decGardenTotal = decGardenValue * 2
+            decGardenTotal = decGardenValue * SixMonthly
 
             Me.lblGardenSub.Text = Format(decGardenTotal, "#,###.00").ToString
 
@@ -318,7 +318,7 @@ Partial Public Class Form1
             Me.lblSupermarketSub.Text = Format(decSupermarketTotal, "#,###.00").ToString
 
         ElseIf Me.cmbSupermarketPP.Text = "6 Monthly" Then
-            decSupermarketTotal = decSupermarketValue * 2
+            decSupermarketTotal = decSupermarketValue * SixMonthly
 
             Me.lblSupermarketSub.Text = Format(decSupermarketTotal, "#,###.00").ToString
 
@@ -384,7 +384,7 @@ Partial Public Class Form1
             Me.lblSupermarketSub.Text = Format(decSupermarketTotal, "#,###.00").ToString
 
         ElseIf Me.cmbSupermarketPP.Text = "6 Monthly" Then
-            decSupermarketTotal = decSupermarketValue * 2
+            decSupermarketTotal = decSupermarketValue * SixMonthly
 
             Me.lblSupermarketSub.Text = Format(decSupermarketTotal, "#,###.00").ToString
 
@@ -447,7 +447,7 @@ Partial Public Class Form1
             Me.lblFruitVegetablesSub.Text = Format(decFruitVegTotal, "#,###.00").ToString
 
         ElseIf Me.cmbFruitVegetablesPP.Text = "6 Monthly" Then
-            decFruitVegTotal = decFruitVegValue * 2
+            decFruitVegTotal = decFruitVegValue * SixMonthly
 
             Me.lblFruitVegetablesSub.Text = Format(decFruitVegTotal, "#,###.00").ToString
 
@@ -513,7 +513,7 @@ Partial Public Class Form1
             Me.lblFruitVegetablesSub.Text = Format(decFruitVegTotal, "#,###.00").ToString
 
         ElseIf Me.cmbFruitVegetablesPP.Text = "6 Monthly" Then
-            decFruitVegTotal = decFruitVegValue * 2
+            decFruitVegTotal = decFruitVegValue * SixMonthly
 
             Me.lblFruitVegetablesSub.Text = Format(decFruitVegTotal, "#,###.00").ToString
 
@@ -576,7 +576,7 @@ Partial Public Class Form1
             Me.lblButcherSub.Text = Format(decDinerMealTotal, "#,###.00").ToString
 
         ElseIf Me.cmbButcherPP.Text = "6 Monthly" Then
-            decDinerMealTotal = decDinerMealValue * 2
+            decDinerMealTotal = decDinerMealValue * SixMonthly
 
             Me.lblButcherSub.Text = Format(decDinerMealTotal, "#,###.00").ToString
 

@@ -42,35 +42,35 @@ Partial Public Class Form1
             ' 52 weekly payments make a year, so 30 a week gives 1,560.00. Decimal.Multiply throws
             ' OverflowException if the product passes Decimal.MaxValue, and the Catch below
             ' reports it.
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             ' Format "#,###.00" always shows two decimals and groups thousands, but # adds no
             ' leading zero, so 1234.5 shows as 1,234.50 and 0.5 shows as .50.
             lblSewageSub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbSewagePP.Text = "Fortnightly" Then
             ' 26 fortnights make a year, so 45 a fortnight gives 1,170.00.
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblSewageSub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbSewagePP.Text = "Monthly" Then
             ' 12 months make a year, so 80 a month gives 960.00.
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblSewageSub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbSewagePP.Text = "Quarterly" Then
             ' 4 quarters make a year, so 250 a quarter gives 1,000.00.
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblSewageSub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbSewagePP.Text = "6 Monthly" Then
             ' Two half-years make a year, so 300 each gives 600.00.
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblSewageSub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbSewagePP.Text = "Annually" Then
             ' Multiplying by 1 keeps the annual case on the same calculation and formatting path
             ' as the other frequencies.
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblSewageSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -111,27 +111,27 @@ Partial Public Class Form1
         ' CALCULATIONS AND DISPLAY OF SUB TOTALS
         ' Calculate and display subtotal P/W
         If cmbRefusePP.Text = "Weekly" Then
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblRefuseSub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbRefusePP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblRefuseSub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbRefusePP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblRefuseSub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbRefusePP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblRefuseSub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbRefusePP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblRefuseSub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbRefusePP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblRefuseSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -170,27 +170,27 @@ Partial Public Class Form1
         ' CALCULATIONS AND DISPLAY OF SUB TOTALS
         ' Calculate and display subtotal P/W
         If cmbRefusePP.Text = "Weekly" Then
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblRefuseSub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbRefusePP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblRefuseSub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbRefusePP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblRefuseSub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbRefusePP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblRefuseSub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbRefusePP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblRefuseSub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbRefusePP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblRefuseSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -225,27 +225,27 @@ Partial Public Class Form1
         ' CALCULATIONS AND DISPLAY OF SUB TOTALS
         ' Calculate and display subtotal P/W
         If cmbElectricityPP.Text = "Weekly" Then
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblElectricitySub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbElectricityPP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblElectricitySub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbElectricityPP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblElectricitySub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbElectricityPP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblElectricitySub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbElectricityPP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblElectricitySub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbElectricityPP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblElectricitySub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -284,27 +284,27 @@ Partial Public Class Form1
         ' CALCULATIONS AND DISPLAY OF SUB TOTALS
         ' Calculate and display subtotal P/W
         If cmbElectricityPP.Text = "Weekly" Then
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblElectricitySub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbElectricityPP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblElectricitySub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbElectricityPP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblElectricitySub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbElectricityPP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblElectricitySub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbElectricityPP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblElectricitySub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbElectricityPP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblElectricitySub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -338,27 +338,27 @@ Partial Public Class Form1
         ' CALCULATIONS AND DISPLAY OF SUB TOTALS
         ' Calculate and display subtotal P/W
         If cmbGasPP.Text = "Weekly" Then
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblGasSub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbGasPP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblGasSub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbGasPP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblGasSub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbGasPP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblGasSub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbGasPP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblGasSub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbGasPP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblGasSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -396,27 +396,27 @@ Partial Public Class Form1
         ' CALCULATIONS AND DISPLAY OF SUB TOTALS
         ' Calculate and display subtotal P/W
         If cmbGasPP.Text = "Weekly" Then
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblGasSub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbGasPP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblGasSub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbGasPP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblGasSub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbGasPP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblGasSub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbGasPP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblGasSub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbGasPP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblGasSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -451,27 +451,27 @@ Partial Public Class Form1
         ' CALCULATIONS AND DISPLAY OF SUB TOTALS
         ' Calculate and display subtotal P/W
         If cmbHomePhonePP.Text = "Weekly" Then
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblHomePhoneSub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbHomePhonePP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblHomePhoneSub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbHomePhonePP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblHomePhoneSub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbHomePhonePP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblHomePhoneSub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbHomePhonePP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblHomePhoneSub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbHomePhonePP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblHomePhoneSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -510,27 +510,27 @@ Partial Public Class Form1
         ' CALCULATIONS AND DISPLAY OF SUB TOTALS
         ' Calculate and display subtotal P/W
         If cmbHomePhonePP.Text = "Weekly" Then
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblHomePhoneSub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbHomePhonePP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblHomePhoneSub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbHomePhonePP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblHomePhoneSub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbHomePhonePP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblHomePhoneSub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbHomePhonePP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblHomePhoneSub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbHomePhonePP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblHomePhoneSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -569,27 +569,27 @@ Partial Public Class Form1
         If cmbMobilePhonePP.Text = "Weekly" Then
             ' The same 52, 26, 12, 4, 2 and 1 multipliers as every other line item, so yearly
             ' subtotals across utilities stay comparable.
-            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, 52)
+            Dim decwSubtotal As Decimal = Decimal.Multiply(dblDeduction, Weekly)
             lblMobilePhoneSub.Text = Format(decwSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/F
         ElseIf cmbMobilePhonePP.Text = "Fortnightly" Then
-            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, 26)
+            Dim decfSubtotal As Decimal = Decimal.Multiply(dblDeduction, Fortnightly)
             lblMobilePhoneSub.Text = Format(decfSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/M
         ElseIf cmbMobilePhonePP.Text = "Monthly" Then
-            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, 12)
+            Dim decmSubtotal As Decimal = Decimal.Multiply(dblDeduction, Monthly)
             lblMobilePhoneSub.Text = Format(decmSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Q
         ElseIf cmbMobilePhonePP.Text = "Quarterly" Then
-            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, 4)
+            Dim decqSubtotal As Decimal = Decimal.Multiply(dblDeduction, Quarterly)
             lblMobilePhoneSub.Text = Format(decqSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/6M
         ElseIf cmbMobilePhonePP.Text = "6 Monthly" Then
-            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, 2)
+            Dim dec6MSubtotal As Decimal = Decimal.Multiply(dblDeduction, SixMonthly)
             lblMobilePhoneSub.Text = Format(dec6MSubtotal, "#,###.00").ToString
             ' Calculate and display subtotal P/Y
         ElseIf cmbMobilePhonePP.Text = "Annually" Then
-            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, 1)
+            Dim decaSubtotal As Decimal = Decimal.Multiply(dblDeduction, Annually)
             lblMobilePhoneSub.Text = Format(decaSubtotal, "#,###.00").ToString
         End If
         Catch ex As OverflowException

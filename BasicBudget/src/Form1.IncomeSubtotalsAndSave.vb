@@ -60,7 +60,7 @@ Partial Public Class Form1
             
 			Dim tmpValueSelfInOver As Decimal
 			' Decimal keeps cents exact, e.g. 19.99 weekly × 52 = 1039.48.
-			tmpValueSelfInOver = latestSelfInOverTimeInvest * 52
+			tmpValueSelfInOver = latestSelfInOverTimeInvest * Weekly
             
             ' "#,###.00" always gives two decimals with group separators, e.g. 1234.56 fortnightly
             ' × 26 = 32098.56, shown as "32,098.56". No integer digit is forced, so a result below
@@ -70,21 +70,21 @@ Partial Public Class Form1
         ElseIf cmbFreqSelfOver.Text = "Fortnightly" Then
             
 			Dim tmpValueSelfInOver As Decimal
-			tmpValueSelfInOver = latestSelfInOverTimeInvest * 26
+			tmpValueSelfInOver = latestSelfInOverTimeInvest * Fortnightly
             
             lblOvertimeSelfSub.Text = Format(tmpValueSelfInOver, "#,###.00").ToString()
             
         ElseIf cmbFreqSelfOver.Text = "Monthly" Then
             
 			Dim tmpValueSelfInOver As Decimal
-			tmpValueSelfInOver = latestSelfInOverTimeInvest * 12
+			tmpValueSelfInOver = latestSelfInOverTimeInvest * Monthly
             
             lblOvertimeSelfSub.Text = Format(tmpValueSelfInOver, "#,###.00").ToString()
             
         ElseIf cmbFreqSelfOver.Text = "Quarterly" Then
             
 			Dim tmpValueSelfInOver As Decimal
-			tmpValueSelfInOver = latestSelfInOverTimeInvest * 4
+			tmpValueSelfInOver = latestSelfInOverTimeInvest * Quarterly
             
             lblOvertimeSelfSub.Text = Format(tmpValueSelfInOver, "#,###.00").ToString()
             
@@ -92,7 +92,7 @@ Partial Public Class Form1
         ElseIf cmbFreqSelfOver.Text = "6 Monthly" Then
             
 			Dim tmpValueSelfInOver As Decimal
-			tmpValueSelfInOver = latestSelfInOverTimeInvest * 2
+			tmpValueSelfInOver = latestSelfInOverTimeInvest * SixMonthly
             
             lblOvertimeSelfSub.Text = Format(tmpValueSelfInOver, "#,###.00").ToString()
             
@@ -100,7 +100,7 @@ Partial Public Class Form1
         ElseIf cmbFreqSelfOver.Text = "Annually" Then
             
 			Dim tmpValueSelfInOver As Decimal
-			tmpValueSelfInOver = latestSelfInOverTimeInvest * 1
+			tmpValueSelfInOver = latestSelfInOverTimeInvest * Annually
             
             lblOvertimeSelfSub.Text = Format(tmpValueSelfInOver, "#,###.00").ToString()
             
@@ -157,42 +157,42 @@ Partial Public Class Form1
         If cmbFreqPartFull.Text = "Weekly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 52
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Weekly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "Fortnightly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 26
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Fortnightly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "Monthly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 12
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Monthly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "Quarterly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 4
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Quarterly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "6 Monthly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 2
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * SixMonthly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "Annually" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 1
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Annually
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
@@ -254,42 +254,42 @@ Partial Public Class Form1
         If cmbFreqPartFull.Text = "Weekly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 52
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Weekly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "Fortnightly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 26
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Fortnightly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "Monthly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 12
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Monthly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "Quarterly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 4
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Quarterly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "6 Monthly" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 2
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * SixMonthly
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartFull.Text = "Annually" Then
             
 			Dim tmpValuePartnerFullTime As Decimal
-			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * 1
+			tmpValuePartnerFullTime = latestPartnerFullTimeInvest * Annually
             
             lblFulltimePartSub.Text = Format(tmpValuePartnerFullTime, "#,###.00").ToString()
             
@@ -339,28 +339,28 @@ Partial Public Class Form1
         If cmbFreqPartPart.Text = "Weekly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 52
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Weekly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartPart.Text = "Fortnightly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 26
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Fortnightly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartPart.Text = "Monthly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 12
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Monthly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartPart.Text = "Quarterly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 4
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Quarterly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
@@ -368,7 +368,7 @@ Partial Public Class Form1
         ElseIf cmbFreqPartPart.Text = "6 Monthly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 2
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * SixMonthly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
@@ -376,7 +376,7 @@ Partial Public Class Form1
         ElseIf cmbFreqPartPart.Text = "Annually" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 1
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Annually
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
@@ -435,28 +435,28 @@ Partial Public Class Form1
         If cmbFreqPartPart.Text = "Weekly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 52
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Weekly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartPart.Text = "Fortnightly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 26
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Fortnightly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartPart.Text = "Monthly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 12
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Monthly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
         ElseIf cmbFreqPartPart.Text = "Quarterly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 4
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Quarterly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
@@ -464,7 +464,7 @@ Partial Public Class Form1
         ElseIf cmbFreqPartPart.Text = "6 Monthly" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 2
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * SixMonthly
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
@@ -472,7 +472,7 @@ Partial Public Class Form1
         ElseIf cmbFreqPartPart.Text = "Annually" Then
             
 			Dim tmpValuePartnerPartTime As Decimal
-			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * 1
+			tmpValuePartnerPartTime = latestPartnerPartTimeInvest * Annually
             
             lblParttimePartSub.Text = Format(tmpValuePartnerPartTime, "#,###.00").ToString()
             
@@ -524,7 +524,7 @@ Partial Public Class Form1
         If cmbFreqPartOver.Text = "Weekly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 52
+			tmpValuePartOver = latestPartOverTimeInvest * Weekly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
@@ -532,21 +532,21 @@ Partial Public Class Form1
         ElseIf cmbFreqPartOver.Text = "Fortnightly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 26
+			tmpValuePartOver = latestPartOverTimeInvest * Fortnightly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
         ElseIf cmbFreqPartOver.Text = "Monthly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 12
+			tmpValuePartOver = latestPartOverTimeInvest * Monthly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
         ElseIf cmbFreqPartOver.Text = "Quarterly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 4
+			tmpValuePartOver = latestPartOverTimeInvest * Quarterly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
@@ -554,7 +554,7 @@ Partial Public Class Form1
         ElseIf cmbFreqPartOver.Text = "6 Monthly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 2
+			tmpValuePartOver = latestPartOverTimeInvest * SixMonthly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
@@ -562,7 +562,7 @@ Partial Public Class Form1
         ElseIf cmbFreqPartOver.Text = "Annually" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 1
+			tmpValuePartOver = latestPartOverTimeInvest * Annually
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
@@ -622,7 +622,7 @@ Partial Public Class Form1
         If cmbFreqPartOver.Text = "Weekly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 52
+			tmpValuePartOver = latestPartOverTimeInvest * Weekly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
@@ -630,21 +630,21 @@ Partial Public Class Form1
         ElseIf cmbFreqPartOver.Text = "Fortnightly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 26
+			tmpValuePartOver = latestPartOverTimeInvest * Fortnightly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
         ElseIf cmbFreqPartOver.Text = "Monthly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 12
+			tmpValuePartOver = latestPartOverTimeInvest * Monthly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
         ElseIf cmbFreqPartOver.Text = "Quarterly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 4
+			tmpValuePartOver = latestPartOverTimeInvest * Quarterly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
@@ -652,7 +652,7 @@ Partial Public Class Form1
         ElseIf cmbFreqPartOver.Text = "6 Monthly" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 2
+			tmpValuePartOver = latestPartOverTimeInvest * SixMonthly
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             
@@ -660,7 +660,7 @@ Partial Public Class Form1
         ElseIf cmbFreqPartOver.Text = "Annually" Then
             
 			Dim tmpValuePartOver As Decimal
-			tmpValuePartOver = latestPartOverTimeInvest * 1
+			tmpValuePartOver = latestPartOverTimeInvest * Annually
             
             lblOvertimePartSub.Text = Format(tmpValuePartOver, "#,###.00").ToString()
             

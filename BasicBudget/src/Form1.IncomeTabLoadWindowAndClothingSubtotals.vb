@@ -255,27 +255,27 @@ VoidSection:
             Dim Val1 As Decimal
             ' Decimal multiplication throws OverflowException when the product exceeds the Decimal
             ' range, so the weekly branch overflows first.
-            Val1 = Value * 52
+            Val1 = Value * Weekly
             lblSubTotalsClothing.Text = Format(Val1, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "Fortnightly" Then
             Dim Val2 As Decimal
-            Val2 = Value * 26
+            Val2 = Value * Fortnightly
             lblSubTotalsClothing.Text = Format(Val2, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "Monthly" Then
             Dim Val3 As Decimal
-            Val3 = Value * 12
+            Val3 = Value * Monthly
             lblSubTotalsClothing.Text = Format(Val3, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "Quarterly" Then
             Dim Val4 As Decimal
-            Val4 = Value * 4
+            Val4 = Value * Quarterly
             lblSubTotalsClothing.Text = Format(Val4, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "6 Monthly" Then
             Dim Val5 As Decimal
-            Val5 = Value * 2
+            Val5 = Value * SixMonthly
             lblSubTotalsClothing.Text = Format(Val5, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "Annually" Then
             Dim Val6 As Decimal
-            Val6 = Value * 1
+            Val6 = Value * Annually
             lblSubTotalsClothing.Text = Format(Val6, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -310,27 +310,27 @@ VoidSection:
         ' Same multipliers as the frequency handler above. For example, 10 weekly gives 520.00.
         If cboPPClothing.Text = "Weekly" Then
             Dim Val1 As Decimal
-            Val1 = Value * 52
+            Val1 = Value * Weekly
             lblSubTotalsClothing.Text = Format(Val1, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "Fortnightly" Then
             Dim Val2 As Decimal
-            Val2 = Value * 26
+            Val2 = Value * Fortnightly
             lblSubTotalsClothing.Text = Format(Val2, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "Monthly" Then
             Dim Val3 As Decimal
-            Val3 = Value * 12
+            Val3 = Value * Monthly
             lblSubTotalsClothing.Text = Format(Val3, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "Quarterly" Then
             Dim Val4 As Decimal
-            Val4 = Value * 4
+            Val4 = Value * Quarterly
             lblSubTotalsClothing.Text = Format(Val4, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "6 Monthly" Then
             Dim Val5 As Decimal
-            Val5 = Value * 2
+            Val5 = Value * SixMonthly
             lblSubTotalsClothing.Text = Format(Val5, "#,###.00").ToString
         ElseIf cboPPClothing.Text = "Annually" Then
             Dim Val6 As Decimal
-            Val6 = Value * 1
+            Val6 = Value * Annually
             lblSubTotalsClothing.Text = Format(Val6, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -370,27 +370,27 @@ VoidSection:
         ' 3,600.00.
         If cboPPChildCare.Text = "Weekly" Then
             Dim Val1 As Decimal
-            Val1 = Value * 52
+            Val1 = Value * Weekly
             lblChildrenChildcareSubTotal.Text = Format(Val1, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "Fortnightly" Then
             Dim Val2 As Decimal
-            Val2 = Value * 26
+            Val2 = Value * Fortnightly
             lblChildrenChildcareSubTotal.Text = Format(Val2, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "Monthly" Then
             Dim Val3 As Decimal
-            Val3 = Value * 12
+            Val3 = Value * Monthly
             lblChildrenChildcareSubTotal.Text = Format(Val3, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "Quarterly" Then
             Dim Val4 As Decimal
-            Val4 = Value * 4
+            Val4 = Value * Quarterly
             lblChildrenChildcareSubTotal.Text = Format(Val4, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "6 Monthly" Then
             Dim Val5 As Decimal
-            Val5 = Value * 2
+            Val5 = Value * SixMonthly
             lblChildrenChildcareSubTotal.Text = Format(Val5, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "Annually" Then
             Dim Val6 As Decimal
-            Val6 = Value * 1
+            Val6 = Value * Annually
             lblChildrenChildcareSubTotal.Text = Format(Val6, "#,###.00").ToString
         End If
         Catch ex As OverflowException
@@ -418,27 +418,27 @@ VoidSection:
         ' Uses the newly selected frequency. For example, 100 quarterly gives 400.00.
         If cboPPChildCare.Text = "Weekly" Then
             Dim Val1 As Decimal
-            Val1 = Value * 52
+            Val1 = Value * Weekly
             lblChildrenChildcareSubTotal.Text = Format(Val1, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "Fortnightly" Then
             Dim Val2 As Decimal
-            Val2 = Value * 26
+            Val2 = Value * Fortnightly
             lblChildrenChildcareSubTotal.Text = Format(Val2, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "Monthly" Then
             Dim Val3 As Decimal
-            Val3 = Value * 12
+            Val3 = Value * Monthly
             lblChildrenChildcareSubTotal.Text = Format(Val3, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "Quarterly" Then
             Dim Val4 As Decimal
-            Val4 = Value * 4
+            Val4 = Value * Quarterly
             lblChildrenChildcareSubTotal.Text = Format(Val4, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "6 Monthly" Then
             Dim Val5 As Decimal
-            Val5 = Value * 2
+            Val5 = Value * SixMonthly
             lblChildrenChildcareSubTotal.Text = Format(Val5, "#,###.00").ToString
         ElseIf cboPPChildCare.Text = "Annually" Then
             Dim Val6 As Decimal
-            Val6 = Value * 1
+            Val6 = Value * Annually
             lblChildrenChildcareSubTotal.Text = Format(Val6, "#,###.00").ToString
         End If
         Catch ex As OverflowException

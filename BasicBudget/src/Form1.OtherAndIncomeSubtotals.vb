@@ -41,32 +41,32 @@ Partial Public Class Form1
             Dim dDocWeek As Decimal
             ' Weekly is counted as 52 payments a year, which covers 364 days. A yearly figure can
             ' therefore be a day's worth short of a calendar year.
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblOtherCustOneSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
             ' 26 fortnights a year. Example: 1,500 a fortnight gives 39,000.00.
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblOtherCustOneSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "Monthly" Then
             Dim dDocMonth As Decimal
             ' 12 payments a year. Example: 2,000 a month gives 24,000.00.
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblOtherCustOneSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
             ' 4 quarters a year. Example: 600 a quarter gives 2,400.00.
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblOtherCustOneSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
             ' 2 payments a year. Example: 5,000 every six months gives 10,000.00.
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblOtherCustOneSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "Annually" Then
             Dim dDocJeez As Decimal
             ' An annual amount is already yearly and passes through unchanged.
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblOtherCustOneSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
         Catch ex As OverflowException
@@ -110,27 +110,27 @@ Partial Public Class Form1
 
         If cmbOtherCustOnePP.Text = "Weekly" Then
             Dim dDocWeek As Decimal
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblOtherCustOneSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblOtherCustOneSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "Monthly" Then
             Dim dDocMonth As Decimal
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblOtherCustOneSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblOtherCustOneSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblOtherCustOneSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbOtherCustOnePP.Text = "Annually" Then
             Dim dDocJeez As Decimal
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblOtherCustOneSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
         Catch ex As OverflowException
@@ -163,27 +163,27 @@ Partial Public Class Form1
 
         If cmbOtherCustTwoPP.Text = "Weekly" Then
             Dim dDocWeek As Decimal
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblOtherCustTwoSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblOtherCustTwoSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "Monthly" Then
             Dim dDocMonth As Decimal
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblOtherCustTwoSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblOtherCustTwoSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblOtherCustTwoSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "Annually" Then
             Dim dDocJeez As Decimal
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblOtherCustTwoSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
         Catch ex As OverflowException
@@ -220,27 +220,27 @@ Partial Public Class Form1
 
         If cmbOtherCustTwoPP.Text = "Weekly" Then
             Dim dDocWeek As Decimal
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblOtherCustTwoSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblOtherCustTwoSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "Monthly" Then
             Dim dDocMonth As Decimal
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblOtherCustTwoSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblOtherCustTwoSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblOtherCustTwoSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbOtherCustTwoPP.Text = "Annually" Then
             Dim dDocJeez As Decimal
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblOtherCustTwoSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
         Catch ex As OverflowException
@@ -278,27 +278,27 @@ Partial Public Class Form1
 
         If cmbFreqSelfFull.Text = "Weekly" Then
             Dim dDocWeek As Decimal
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblFulltimeSelfSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblFulltimeSelfSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "Monthly" Then
             Dim dDocMonth As Decimal
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblFulltimeSelfSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblFulltimeSelfSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblFulltimeSelfSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "Annually" Then
             Dim dDocJeez As Decimal
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblFulltimeSelfSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
 
@@ -346,27 +346,27 @@ Partial Public Class Form1
 
         If cmbFreqSelfFull.Text = "Weekly" Then
             Dim dDocWeek As Decimal
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblFulltimeSelfSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblFulltimeSelfSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "Monthly" Then
             Dim dDocMonth As Decimal
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblFulltimeSelfSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblFulltimeSelfSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblFulltimeSelfSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbFreqSelfFull.Text = "Annually" Then
             Dim dDocJeez As Decimal
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblFulltimeSelfSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
 
@@ -405,27 +405,27 @@ Partial Public Class Form1
 
         If cmbFreqSelfPart.Text = "Weekly" Then
             Dim dDocWeek As Decimal
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblParttimeSelfSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblParttimeSelfSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "Monthly" Then
             Dim dDocMonth As Decimal
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblParttimeSelfSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblParttimeSelfSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblParttimeSelfSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "Annually" Then
             Dim dDocJeez As Decimal
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblParttimeSelfSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
 
@@ -469,27 +469,27 @@ Partial Public Class Form1
 
         If cmbFreqSelfPart.Text = "Weekly" Then
             Dim dDocWeek As Decimal
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblParttimeSelfSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblParttimeSelfSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "Monthly" Then
             Dim dDocMonth As Decimal
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblParttimeSelfSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblParttimeSelfSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblParttimeSelfSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbFreqSelfPart.Text = "Annually" Then
             Dim dDocJeez As Decimal
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblParttimeSelfSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
 
@@ -528,27 +528,27 @@ Partial Public Class Form1
 
         If cmbFreqSelfOver.Text = "Weekly" Then
             Dim dDocWeek As Decimal
-            dDocWeek = dDocValue * 52
+            dDocWeek = dDocValue * Weekly
             lblOvertimeSelfSub.Text = Format(dDocWeek, "#,###.00").ToString()
         ElseIf cmbFreqSelfOver.Text = "Fortnightly" Then
             Dim dDocFort As Decimal
-            dDocFort = dDocValue * 26
+            dDocFort = dDocValue * Fortnightly
             lblOvertimeSelfSub.Text = Format(dDocFort, "#,###.00").ToString()
         ElseIf cmbFreqSelfOver.Text = "Monthly" Then
             Dim dDocMonth As Decimal
-            dDocMonth = dDocValue * 12
+            dDocMonth = dDocValue * Monthly
             lblOvertimeSelfSub.Text = Format(dDocMonth, "#,###.00").ToString()
         ElseIf cmbFreqSelfOver.Text = "Quarterly" Then
             Dim dDocQuart As Decimal
-            dDocQuart = dDocValue * 4
+            dDocQuart = dDocValue * Quarterly
             lblOvertimeSelfSub.Text = Format(dDocQuart, "#,###.00").ToString()
         ElseIf cmbFreqSelfOver.Text = "6 Monthly" Then
             Dim dDoc6Month As Decimal
-            dDoc6Month = dDocValue * 2
+            dDoc6Month = dDocValue * SixMonthly
             lblOvertimeSelfSub.Text = Format(dDoc6Month, "#,###.00").ToString()
         ElseIf cmbFreqSelfOver.Text = "Annually" Then
             Dim dDocJeez As Decimal
-            dDocJeez = dDocValue * 1
+            dDocJeez = dDocValue * Annually
             lblOvertimeSelfSub.Text = Format(dDocJeez, "#,###.00").ToString()
         End If
 

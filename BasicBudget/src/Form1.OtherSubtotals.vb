@@ -44,30 +44,30 @@ Partial Public Class Form1
                 Dim MyPetCarePPCalc As Decimal
                 ' Periods per year are 52 weekly, 26 fortnightly, 12 monthly, 4 quarterly, 2
                 ' six-monthly and 1 annually. For example, 15.50 weekly gives 806.00.
-                MyPetCarePPCalc = MyPetCarePPValue * 52
+                MyPetCarePPCalc = MyPetCarePPValue * Weekly
                 ' "#,###.00" groups thousands and always shows two decimals, so 1234.5 shows as
                 ' 1,234.50. The # before the point drops a zero integer part, so 0.5 shows as .50.
                 lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
             ElseIf cmbPetCarePP.Text = "Fortnightly" Then
                 Dim MyPetCarePPCalc As Decimal
-                MyPetCarePPCalc = MyPetCarePPValue * 26
+                MyPetCarePPCalc = MyPetCarePPValue * Fortnightly
                 lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
             ElseIf cmbPetCarePP.Text = "Monthly" Then
                 Dim MyPetCarePPCalc As Decimal
-                MyPetCarePPCalc = MyPetCarePPValue * 12
+                MyPetCarePPCalc = MyPetCarePPValue * Monthly
                 lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
             ElseIf cmbPetCarePP.Text = "Quarterly" Then
                 Dim MyPetCarePPCalc As Decimal
-                MyPetCarePPCalc = MyPetCarePPValue * 4
+                MyPetCarePPCalc = MyPetCarePPValue * Quarterly
                 lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
             ElseIf cmbPetCarePP.Text = "6 Monthly" Then
                 Dim MyPetCarePPCalc As Decimal
-                MyPetCarePPCalc = MyPetCarePPValue * 2
+                MyPetCarePPCalc = MyPetCarePPValue * SixMonthly
                 lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
             ElseIf cmbPetCarePP.Text = "Annually" Then
                 Dim MyPetCarePPCalc As Decimal
                 ' The factor of 1 keeps this branch shaped like the others.
-                MyPetCarePPCalc = MyPetCarePPValue * 1
+                MyPetCarePPCalc = MyPetCarePPValue * Annually
                 lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
             End If
             Catch ex As OverflowException
@@ -109,27 +109,27 @@ Partial Public Class Form1
                 ' lists identical.
                 If cmbPetCarePP.Text = "Weekly" Then
                     Dim MyPetCarePPCalc As Decimal
-                    MyPetCarePPCalc = MyPetCarePPValue * 52
+                    MyPetCarePPCalc = MyPetCarePPValue * Weekly
                     lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
                 ElseIf cmbPetCarePP.Text = "Fortnightly" Then
                     Dim MyPetCarePPCalc As Decimal
-                    MyPetCarePPCalc = MyPetCarePPValue * 26
+                    MyPetCarePPCalc = MyPetCarePPValue * Fortnightly
                     lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
                 ElseIf cmbPetCarePP.Text = "Monthly" Then
                     Dim MyPetCarePPCalc As Decimal
-                    MyPetCarePPCalc = MyPetCarePPValue * 12
+                    MyPetCarePPCalc = MyPetCarePPValue * Monthly
                     lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
                 ElseIf cmbPetCarePP.Text = "Quarterly" Then
                     Dim MyPetCarePPCalc As Decimal
-                    MyPetCarePPCalc = MyPetCarePPValue * 4
+                    MyPetCarePPCalc = MyPetCarePPValue * Quarterly
                     lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
                 ElseIf cmbPetCarePP.Text = "6 Monthly" Then
                     Dim MyPetCarePPCalc As Decimal
-                    MyPetCarePPCalc = MyPetCarePPValue * 2
+                    MyPetCarePPCalc = MyPetCarePPValue * SixMonthly
                     lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
                 ElseIf cmbPetCarePP.Text = "Annually" Then
                     Dim MyPetCarePPCalc As Decimal
-                    MyPetCarePPCalc = MyPetCarePPValue * 1
+                    MyPetCarePPCalc = MyPetCarePPValue * Annually
                     lblPetCareSub.Text = Format(MyPetCarePPCalc, "#,###.00").ToString
                 End If
                 Catch ex As OverflowException
@@ -164,27 +164,27 @@ Partial Public Class Form1
             ' txtSubscriptionsValue_KeyUp. Unmatched combo text leaves the label unchanged.
             If cmbSubscriptionsPP.Text = "Weekly" Then
                 Dim MySubscriptionsPPCalc As Decimal
-                MySubscriptionsPPCalc = MySubscriptionsPPValue * 52
+                MySubscriptionsPPCalc = MySubscriptionsPPValue * Weekly
                 lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
             ElseIf cmbSubscriptionsPP.Text = "Fortnightly" Then
                 Dim MySubscriptionsPPCalc As Decimal
-                MySubscriptionsPPCalc = MySubscriptionsPPValue * 26
+                MySubscriptionsPPCalc = MySubscriptionsPPValue * Fortnightly
                 lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
             ElseIf cmbSubscriptionsPP.Text = "Monthly" Then
                 Dim MySubscriptionsPPCalc As Decimal
-                MySubscriptionsPPCalc = MySubscriptionsPPValue * 12
+                MySubscriptionsPPCalc = MySubscriptionsPPValue * Monthly
                 lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
             ElseIf cmbSubscriptionsPP.Text = "Quarterly" Then
                 Dim MySubscriptionsPPCalc As Decimal
-                MySubscriptionsPPCalc = MySubscriptionsPPValue * 4
+                MySubscriptionsPPCalc = MySubscriptionsPPValue * Quarterly
                 lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
             ElseIf cmbSubscriptionsPP.Text = "6 Monthly" Then
                 Dim MySubscriptionsPPCalc As Decimal
-                MySubscriptionsPPCalc = MySubscriptionsPPValue * 2
+                MySubscriptionsPPCalc = MySubscriptionsPPValue * SixMonthly
                 lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
             ElseIf cmbSubscriptionsPP.Text = "Annually" Then
                 Dim MySubscriptionsPPCalc As Decimal
-                MySubscriptionsPPCalc = MySubscriptionsPPValue * 1
+                MySubscriptionsPPCalc = MySubscriptionsPPValue * Annually
                 lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
             End If
             Catch ex As OverflowException
@@ -217,27 +217,27 @@ Partial Public Class Form1
                 ' Keep these multipliers identical to cmbSubscriptionsPP_SelectedIndexChanged.
                 If cmbSubscriptionsPP.Text = "Weekly" Then
                     Dim MySubscriptionsPPCalc As Decimal
-                    MySubscriptionsPPCalc = MySubscriptionsPPValue * 52
+                    MySubscriptionsPPCalc = MySubscriptionsPPValue * Weekly
                     lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
                 ElseIf cmbSubscriptionsPP.Text = "Fortnightly" Then
                     Dim MySubscriptionsPPCalc As Decimal
-                    MySubscriptionsPPCalc = MySubscriptionsPPValue * 26
+                    MySubscriptionsPPCalc = MySubscriptionsPPValue * Fortnightly
                     lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
                 ElseIf cmbSubscriptionsPP.Text = "Monthly" Then
                     Dim MySubscriptionsPPCalc As Decimal
-                    MySubscriptionsPPCalc = MySubscriptionsPPValue * 12
+                    MySubscriptionsPPCalc = MySubscriptionsPPValue * Monthly
                     lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
                 ElseIf cmbSubscriptionsPP.Text = "Quarterly" Then
                     Dim MySubscriptionsPPCalc As Decimal
-                    MySubscriptionsPPCalc = MySubscriptionsPPValue * 4
+                    MySubscriptionsPPCalc = MySubscriptionsPPValue * Quarterly
                     lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
                 ElseIf cmbSubscriptionsPP.Text = "6 Monthly" Then
                     Dim MySubscriptionsPPCalc As Decimal
-                    MySubscriptionsPPCalc = MySubscriptionsPPValue * 2
+                    MySubscriptionsPPCalc = MySubscriptionsPPValue * SixMonthly
                     lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
                 ElseIf cmbSubscriptionsPP.Text = "Annually" Then
                     Dim MySubscriptionsPPCalc As Decimal
-                    MySubscriptionsPPCalc = MySubscriptionsPPValue * 1
+                    MySubscriptionsPPCalc = MySubscriptionsPPValue * Annually
                     lblSubscriptionsSub.Text = Format(MySubscriptionsPPCalc, "#,###.00").ToString
                 End If
                 Catch ex As OverflowException
@@ -272,27 +272,27 @@ Partial Public Class Form1
             ' Unmatched combo text leaves the label unchanged.
             If cmbBooksPP.Text = "Weekly" Then
                 Dim MyBooksPPCalc As Decimal
-                MyBooksPPCalc = MyBooksPPValue * 52
+                MyBooksPPCalc = MyBooksPPValue * Weekly
                 lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
             ElseIf cmbBooksPP.Text = "Fortnightly" Then
                 Dim MyBooksPPCalc As Decimal
-                MyBooksPPCalc = MyBooksPPValue * 26
+                MyBooksPPCalc = MyBooksPPValue * Fortnightly
                 lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
             ElseIf cmbBooksPP.Text = "Monthly" Then
                 Dim MyBooksPPCalc As Decimal
-                MyBooksPPCalc = MyBooksPPValue * 12
+                MyBooksPPCalc = MyBooksPPValue * Monthly
                 lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
             ElseIf cmbBooksPP.Text = "Quarterly" Then
                 Dim MyBooksPPCalc As Decimal
-                MyBooksPPCalc = MyBooksPPValue * 4
+                MyBooksPPCalc = MyBooksPPValue * Quarterly
                 lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
             ElseIf cmbBooksPP.Text = "6 Monthly" Then
                 Dim MyBooksPPCalc As Decimal
-                MyBooksPPCalc = MyBooksPPValue * 2
+                MyBooksPPCalc = MyBooksPPValue * SixMonthly
                 lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
             ElseIf cmbBooksPP.Text = "Annually" Then
                 Dim MyBooksPPCalc As Decimal
-                MyBooksPPCalc = MyBooksPPValue * 1
+                MyBooksPPCalc = MyBooksPPValue * Annually
                 lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
             End If
             Catch ex As OverflowException
@@ -325,27 +325,27 @@ Partial Public Class Form1
                 ' Keep these multipliers identical to cmbBooksPP_SelectedIndexChanged.
                 If cmbBooksPP.Text = "Weekly" Then
                     Dim MyBooksPPCalc As Decimal
-                    MyBooksPPCalc = MyBooksPPValue * 52
+                    MyBooksPPCalc = MyBooksPPValue * Weekly
                     lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
                 ElseIf cmbBooksPP.Text = "Fortnightly" Then
                     Dim MyBooksPPCalc As Decimal
-                    MyBooksPPCalc = MyBooksPPValue * 26
+                    MyBooksPPCalc = MyBooksPPValue * Fortnightly
                     lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
                 ElseIf cmbBooksPP.Text = "Monthly" Then
                     Dim MyBooksPPCalc As Decimal
-                    MyBooksPPCalc = MyBooksPPValue * 12
+                    MyBooksPPCalc = MyBooksPPValue * Monthly
                     lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
                 ElseIf cmbBooksPP.Text = "Quarterly" Then
                     Dim MyBooksPPCalc As Decimal
-                    MyBooksPPCalc = MyBooksPPValue * 4
+                    MyBooksPPCalc = MyBooksPPValue * Quarterly
                     lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
                 ElseIf cmbBooksPP.Text = "6 Monthly" Then
                     Dim MyBooksPPCalc As Decimal
-                    MyBooksPPCalc = MyBooksPPValue * 2
+                    MyBooksPPCalc = MyBooksPPValue * SixMonthly
                     lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
                 ElseIf cmbBooksPP.Text = "Annually" Then
                     Dim MyBooksPPCalc As Decimal
-                    MyBooksPPCalc = MyBooksPPValue * 1
+                    MyBooksPPCalc = MyBooksPPValue * Annually
                     lblBooksSub.Text = Format(MyBooksPPCalc, "#,###.00").ToString
                 End If
                 Catch ex As OverflowException
@@ -380,27 +380,27 @@ Partial Public Class Form1
             ' Unmatched combo text leaves the label unchanged.
             If cmbGiftsPP.Text = "Weekly" Then
                 Dim MyGiftsPPCalc As Decimal
-                MyGiftsPPCalc = MyGiftsPPValue * 52
+                MyGiftsPPCalc = MyGiftsPPValue * Weekly
                 lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
             ElseIf cmbGiftsPP.Text = "Fortnightly" Then
                 Dim MyGiftsPPCalc As Decimal
-                MyGiftsPPCalc = MyGiftsPPValue * 26
+                MyGiftsPPCalc = MyGiftsPPValue * Fortnightly
                 lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
             ElseIf cmbGiftsPP.Text = "Monthly" Then
                 Dim MyGiftsPPCalc As Decimal
-                MyGiftsPPCalc = MyGiftsPPValue * 12
+                MyGiftsPPCalc = MyGiftsPPValue * Monthly
                 lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
             ElseIf cmbGiftsPP.Text = "Quarterly" Then
                 Dim MyGiftsPPCalc As Decimal
-                MyGiftsPPCalc = MyGiftsPPValue * 4
+                MyGiftsPPCalc = MyGiftsPPValue * Quarterly
                 lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
             ElseIf cmbGiftsPP.Text = "6 Monthly" Then
                 Dim MyGiftsPPCalc As Decimal
-                MyGiftsPPCalc = MyGiftsPPValue * 2
+                MyGiftsPPCalc = MyGiftsPPValue * SixMonthly
                 lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
             ElseIf cmbGiftsPP.Text = "Annually" Then
                 Dim MyGiftsPPCalc As Decimal
-                MyGiftsPPCalc = MyGiftsPPValue * 1
+                MyGiftsPPCalc = MyGiftsPPValue * Annually
                 lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
             End If
             Catch ex As OverflowException
@@ -433,27 +433,27 @@ Partial Public Class Form1
                 ' Keep these multipliers identical to cmbGiftsPP_SelectedIndexChanged.
                 If cmbGiftsPP.Text = "Weekly" Then
                     Dim MyGiftsPPCalc As Decimal
-                    MyGiftsPPCalc = MyGiftsPPValue * 52
+                    MyGiftsPPCalc = MyGiftsPPValue * Weekly
                     lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
                 ElseIf cmbGiftsPP.Text = "Fortnightly" Then
                     Dim MyGiftsPPCalc As Decimal
-                    MyGiftsPPCalc = MyGiftsPPValue * 26
+                    MyGiftsPPCalc = MyGiftsPPValue * Fortnightly
                     lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
                 ElseIf cmbGiftsPP.Text = "Monthly" Then
                     Dim MyGiftsPPCalc As Decimal
-                    MyGiftsPPCalc = MyGiftsPPValue * 12
+                    MyGiftsPPCalc = MyGiftsPPValue * Monthly
                     lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
                 ElseIf cmbGiftsPP.Text = "Quarterly" Then
                     Dim MyGiftsPPCalc As Decimal
-                    MyGiftsPPCalc = MyGiftsPPValue * 4
+                    MyGiftsPPCalc = MyGiftsPPValue * Quarterly
                     lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
                 ElseIf cmbGiftsPP.Text = "6 Monthly" Then
                     Dim MyGiftsPPCalc As Decimal
-                    MyGiftsPPCalc = MyGiftsPPValue * 2
+                    MyGiftsPPCalc = MyGiftsPPValue * SixMonthly
                     lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
                 ElseIf cmbGiftsPP.Text = "Annually" Then
                     Dim MyGiftsPPCalc As Decimal
-                    MyGiftsPPCalc = MyGiftsPPValue * 1
+                    MyGiftsPPCalc = MyGiftsPPValue * Annually
                     lblGiftsSub.Text = Format(MyGiftsPPCalc, "#,###.00").ToString
                 End If
                 Catch ex As OverflowException
@@ -488,27 +488,27 @@ Partial Public Class Form1
             ' Unmatched combo text leaves the label unchanged.
             If cmbDonationsPP.Text = "Weekly" Then
                 Dim MyDonationsPPCalc As Decimal
-                MyDonationsPPCalc = MyDonationsPPValue * 52
+                MyDonationsPPCalc = MyDonationsPPValue * Weekly
                 lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
             ElseIf cmbDonationsPP.Text = "Fortnightly" Then
                 Dim MyDonationsPPCalc As Decimal
-                MyDonationsPPCalc = MyDonationsPPValue * 26
+                MyDonationsPPCalc = MyDonationsPPValue * Fortnightly
                 lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
             ElseIf cmbDonationsPP.Text = "Monthly" Then
                 Dim MyDonationsPPCalc As Decimal
-                MyDonationsPPCalc = MyDonationsPPValue * 12
+                MyDonationsPPCalc = MyDonationsPPValue * Monthly
                 lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
             ElseIf cmbDonationsPP.Text = "Quarterly" Then
                 Dim MyDonationsPPCalc As Decimal
-                MyDonationsPPCalc = MyDonationsPPValue * 4
+                MyDonationsPPCalc = MyDonationsPPValue * Quarterly
                 lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
             ElseIf cmbDonationsPP.Text = "6 Monthly" Then
                 Dim MyDonationsPPCalc As Decimal
-                MyDonationsPPCalc = MyDonationsPPValue * 2
+                MyDonationsPPCalc = MyDonationsPPValue * SixMonthly
                 lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
             ElseIf cmbDonationsPP.Text = "Annually" Then
                 Dim MyDonationsPPCalc As Decimal
-                MyDonationsPPCalc = MyDonationsPPValue * 1
+                MyDonationsPPCalc = MyDonationsPPValue * Annually
                 lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
             End If
             Catch ex As OverflowException
@@ -541,27 +541,27 @@ Partial Public Class Form1
                 ' Keep these multipliers identical to cmbDonationsPP_SelectedIndexChanged.
                 If cmbDonationsPP.Text = "Weekly" Then
                     Dim MyDonationsPPCalc As Decimal
-                    MyDonationsPPCalc = MyDonationsPPValue * 52
+                    MyDonationsPPCalc = MyDonationsPPValue * Weekly
                     lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
                 ElseIf cmbDonationsPP.Text = "Fortnightly" Then
                     Dim MyDonationsPPCalc As Decimal
-                    MyDonationsPPCalc = MyDonationsPPValue * 26
+                    MyDonationsPPCalc = MyDonationsPPValue * Fortnightly
                     lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
                 ElseIf cmbDonationsPP.Text = "Monthly" Then
                     Dim MyDonationsPPCalc As Decimal
-                    MyDonationsPPCalc = MyDonationsPPValue * 12
+                    MyDonationsPPCalc = MyDonationsPPValue * Monthly
                     lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
                 ElseIf cmbDonationsPP.Text = "Quarterly" Then
                     Dim MyDonationsPPCalc As Decimal
-                    MyDonationsPPCalc = MyDonationsPPValue * 4
+                    MyDonationsPPCalc = MyDonationsPPValue * Quarterly
                     lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
                 ElseIf cmbDonationsPP.Text = "6 Monthly" Then
                     Dim MyDonationsPPCalc As Decimal
-                    MyDonationsPPCalc = MyDonationsPPValue * 2
+                    MyDonationsPPCalc = MyDonationsPPValue * SixMonthly
                     lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
                 ElseIf cmbDonationsPP.Text = "Annually" Then
                     Dim MyDonationsPPCalc As Decimal
-                    MyDonationsPPCalc = MyDonationsPPValue * 1
+                    MyDonationsPPCalc = MyDonationsPPValue * Annually
                     lblDonationsSub.Text = Format(MyDonationsPPCalc, "#,###.00").ToString
                 End If
                 Catch ex As OverflowException

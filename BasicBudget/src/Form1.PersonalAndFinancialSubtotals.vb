@@ -64,7 +64,7 @@ Partial Public Class Form1
         ElseIf cboPartnerToiletriesCosmetics.Text = "6 Monthly" Then
             ' "6 Monthly" has no named constant, so the literal 2 is its payments per year. For
             ' example, 150 every six months shows as 300.00.
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblPartnerToiletriesCosmetic.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboPartnerToiletriesCosmetics.Text = "Annually" Then
             SubValue = PerValue * Annually
@@ -122,7 +122,7 @@ Partial Public Class Form1
             SubValue = PerValue * Quarterly
             lblPartnerToiletriesCosmetic.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboPartnerToiletriesCosmetics.Text = "6 Monthly" Then
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblPartnerToiletriesCosmetic.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboPartnerToiletriesCosmetics.Text = "Annually" Then
             SubValue = PerValue * Annually
@@ -168,7 +168,7 @@ Partial Public Class Form1
             SubValue = PerValue * Quarterly
             lblCustomSubOnePers.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCustomePPOnePers.Text = "6 Monthly" Then
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblCustomSubOnePers.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCustomePPOnePers.Text = "Annually" Then
             SubValue = PerValue * Annually
@@ -219,7 +219,7 @@ Partial Public Class Form1
             SubValue = PerValue * Quarterly
             lblCustomSubOnePers.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCustomePPOnePers.Text = "6 Monthly" Then
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblCustomSubOnePers.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCustomePPOnePers.Text = "Annually" Then
             SubValue = PerValue * Annually
@@ -263,7 +263,7 @@ Partial Public Class Form1
             SubValue = PerValue * Quarterly
             lblCustomSubTwoPers.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCustomePPTwoPers.Text = "6 Monthly" Then
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblCustomSubTwoPers.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCustomePPTwoPers.Text = "Annually" Then
             SubValue = PerValue * Annually
@@ -313,7 +313,7 @@ Partial Public Class Form1
             SubValue = PerValue * Quarterly
             lblCustomSubTwoPers.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCustomePPTwoPers.Text = "6 Monthly" Then
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblCustomSubTwoPers.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCustomePPTwoPers.Text = "Annually" Then
             SubValue = PerValue * Annually
@@ -357,7 +357,7 @@ Partial Public Class Form1
             SubValue = PerValue * Quarterly
             lblPersonalLoansSub.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboPersonalLoansPP.Text = "6 Monthly" Then
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblPersonalLoansSub.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboPersonalLoansPP.Text = "Annually" Then
             SubValue = PerValue * Annually
@@ -407,7 +407,7 @@ Partial Public Class Form1
             SubValue = PerValue * Quarterly
             lblPersonalLoansSub.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboPersonalLoansPP.Text = "6 Monthly" Then
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblPersonalLoansSub.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboPersonalLoansPP.Text = "Annually" Then
             SubValue = PerValue * Annually
@@ -456,7 +456,7 @@ Partial Public Class Form1
             SubValue = PerValue * Quarterly
             lblCreditCardsSub.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCreditCardsPP.Text = "6 Monthly" Then
-            SubValue = PerValue * 2
+            SubValue = PerValue * SixMonthly
             lblCreditCardsSub.Text = Format(SubValue, "#,###.00").ToString
         ElseIf cboCreditCardsPP.Text = "Annually" Then
             SubValue = PerValue * Annually

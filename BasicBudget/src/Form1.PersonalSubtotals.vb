@@ -74,7 +74,7 @@ Partial Public Class Form1
             ElseIf cboSelfClothingShoes.Text = "6 Monthly" Then
 
                 ' Two payments a year, so 300 every six months gives 600.00.
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblSelfClothingShoes.Text = Format(temp6, "#,###.00").ToString
 
@@ -145,7 +145,7 @@ Partial Public Class Form1
 
             ElseIf cboSelfHairCare.Text = "6 Monthly" Then
 
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblSelfHairCar.Text = Format(temp6, "#,###.00").ToString
 
@@ -224,7 +224,7 @@ Partial Public Class Form1
 
             ElseIf cboSelfHairCare.Text = "6 Monthly" Then
 
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblSelfHairCar.Text = Format(temp6, "#,###.00").ToString
 
@@ -294,7 +294,7 @@ Partial Public Class Form1
 
             ElseIf cboSelfToiletries.Text = "6 Monthly" Then
 
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblSelfToiletrie.Text = Format(temp6, "#,###.00").ToString
 
@@ -372,7 +372,7 @@ Partial Public Class Form1
 
             ElseIf cboSelfToiletries.Text = "6 Monthly" Then
 
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblSelfToiletrie.Text = Format(temp6, "#,###.00").ToString
 
@@ -441,7 +441,7 @@ Partial Public Class Form1
 
             ElseIf cboPartnerClothingShoes.Text = "6 Monthly" Then
 
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblPartnerClothingShoe.Text = Format(temp6, "#,###.00").ToString
 
@@ -519,7 +519,7 @@ Partial Public Class Form1
 
             ElseIf cboPartnerClothingShoes.Text = "6 Monthly" Then
 
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblPartnerClothingShoe.Text = Format(temp6, "#,###.00").ToString
 
@@ -588,7 +588,7 @@ Partial Public Class Form1
 
             ElseIf cboPartnerHairCare.Text = "6 Monthly" Then
 
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblPartnerHairCar.Text = Format(temp6, "#,###.00").ToString
 
@@ -666,7 +666,7 @@ Partial Public Class Form1
 
             ElseIf cboPartnerHairCare.Text = "6 Monthly" Then
 
-                Dim temp6 As Decimal = tempvar * 2
+                Dim temp6 As Decimal = tempvar * SixMonthly
 
                 lblPartnerHairCar.Text = Format(temp6, "#,###.00").ToString
 

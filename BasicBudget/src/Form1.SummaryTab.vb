@@ -1317,19 +1317,19 @@ Partial Public Class Form1
         '///////////////////////////////////////////////////////////////////////////////////////////
         '///////////////////////////////////////////////////////////////////////////////////////////
 
-        ChildrenWeekly = ChildrenWeeklyTotal * 52
+        ChildrenWeekly = ChildrenWeeklyTotal * Weekly
         ' Each period sum is scaled to a year: 52 weeks, 26 fortnights, 12 months, 4 quarters, 2
         ' half years and 1 year. For example, 40 weekly plus 100 monthly gives 40 * 52 + 100 * 12
         ' = 2,080 + 1,200 = 3,280 a year. Note that 52 weeks and 26 fortnights both come to 364
         ' days, one or two days short of a calendar year. The same six factors are repeated for
         ' every category below, so a change to one factor has to be repeated in all nine blocks.
-        ChildrenFortnightly = ChildrenFortnightlyTotal * 26
-        ChildrenMonthly = ChildrenMonthlyTotal * 12
-        ChildrenQuarterly = ChildrenQuarterlyTotal * 4
-        ChildrenSixMonthly = ChildrenSixMonthlyTotal * 2
+        ChildrenFortnightly = ChildrenFortnightlyTotal * Fortnightly
+        ChildrenMonthly = ChildrenMonthlyTotal * Monthly
+        ChildrenQuarterly = ChildrenQuarterlyTotal * Quarterly
+        ChildrenSixMonthly = ChildrenSixMonthlyTotal * SixMonthly
         ' Multiplying by 1 changes nothing. It keeps the annual line in the same shape as the
         ' other five, so the six rows read alike.
-        ChildrenAnnually = ChildrenAnnuallyTotal * 1
+        ChildrenAnnually = ChildrenAnnuallyTotal * Annually
 
         ' These labels show the raw per-period sums, not the annualised figures. Only the yearly
         ' total label uses the scaled values. The "#,###.00" pattern groups thousands and always
@@ -1349,12 +1349,12 @@ Partial Public Class Form1
         lblChildrenYearlyTotal.Text = Format(ChildrenTotal, "#,###.00").ToString
 
         'Other
-        OtherWeekly = OtherWeeklyTotal * 52
-        OtherFortnightly = OtherFortnightlyTotal * 26
-        OtherMonthly = OtherMonthlyTotal * 12
-        OtherQuarterly = OtherQuarterlyTotal * 4
-        OtherSixMonthly = OtherSixMonthlyTotal * 2
-        OtherAnnually = OtherAnnuallyTotal * 1
+        OtherWeekly = OtherWeeklyTotal * Weekly
+        OtherFortnightly = OtherFortnightlyTotal * Fortnightly
+        OtherMonthly = OtherMonthlyTotal * Monthly
+        OtherQuarterly = OtherQuarterlyTotal * Quarterly
+        OtherSixMonthly = OtherSixMonthlyTotal * SixMonthly
+        OtherAnnually = OtherAnnuallyTotal * Annually
 
         lblOtherWeeklySumm.Text = Format(OtherWeeklyTotal, "#,###.00").ToString
         lblOtherFortnightlySumm.Text = Format(OtherFortnightlyTotal, "#,###.00").ToString
@@ -1367,12 +1367,12 @@ Partial Public Class Form1
         lblOtherYearlyTotal.Text = Format(OtherTotal, "#,###.00").ToString
 
         'Home
-        HomeWeekly = HomeWeeklyTotal * 52
-        HomeFortnightly = HomeFortnightlyTotal * 26
-        HomeMonthly = HomeMonthlyTotal * 12
-        HomeQuarterly = HomeQuarterlyTotal * 4
-        HomeSixMonthly = HomeSixMonthlyTotal * 2
-        HomeAnnually = HomeAnnuallyTotal * 1
+        HomeWeekly = HomeWeeklyTotal * Weekly
+        HomeFortnightly = HomeFortnightlyTotal * Fortnightly
+        HomeMonthly = HomeMonthlyTotal * Monthly
+        HomeQuarterly = HomeQuarterlyTotal * Quarterly
+        HomeSixMonthly = HomeSixMonthlyTotal * SixMonthly
+        HomeAnnually = HomeAnnuallyTotal * Annually
 
         lblHomeWeeklySumm.Text = Format(HomeWeeklyTotal, "#,###.00").ToString
         lblHomeFortnightlySumm.Text = Format(HomeFortnightlyTotal, "#,###.00").ToString
@@ -1385,14 +1385,14 @@ Partial Public Class Form1
         lblHomeYearlyTotal.Text = Format(HomeTotal, "#,###.00").ToString
 
         'Financial
-        FinancialWeekly = FinancialWeeklyTotal * 52
-        FinancialFortnightly = FinancialFortnightlyTotal * 26
-        FinancialMonthly = FinancialMonthlyTotal * 12
-        FinancialQuarterly = FinancialQuarterlyTotal * 4
-        FinancialSixMonthly = FinancialSixMonthlyTotal * 2
+        FinancialWeekly = FinancialWeeklyTotal * Weekly
+        FinancialFortnightly = FinancialFortnightlyTotal * Fortnightly
+        FinancialMonthly = FinancialMonthlyTotal * Monthly
+        FinancialQuarterly = FinancialQuarterlyTotal * Quarterly
+        FinancialSixMonthly = FinancialSixMonthlyTotal * SixMonthly
         ' This reads the lower-case financialAnnuallyTotal declared above. Because names are not
         ' case sensitive, the spelling difference does not matter to the compiler.
-        FinancialAnnually = financialAnnuallyTotal * 1
+        FinancialAnnually = financialAnnuallyTotal * Annually
 
         ' The Financial labels use the shorter Fin prefix, while the variables use the full word
         ' Financial.
@@ -1407,12 +1407,12 @@ Partial Public Class Form1
         lblFinYearlyTotal.Text = Format(FinancialTotal, "#,###.00").ToString
 
         'Entertainment
-        EntWeekly = EntWeeklyTotal * 52
-        EntFortnightly = EntFortnightlyTotal * 26
-        EntMonthly = EntMonthlyTotal * 12
-        EntQuarterly = EntQuarterlyTotal * 4
-        EntSixMonthly = EntSixMonthlyTotal * 2
-        EntAnnually = EntAnnuallyTotal * 1
+        EntWeekly = EntWeeklyTotal * Weekly
+        EntFortnightly = EntFortnightlyTotal * Fortnightly
+        EntMonthly = EntMonthlyTotal * Monthly
+        EntQuarterly = EntQuarterlyTotal * Quarterly
+        EntSixMonthly = EntSixMonthlyTotal * SixMonthly
+        EntAnnually = EntAnnuallyTotal * Annually
 
         ' The Entertainment label names do not share one prefix: the weekly label starts with
         ' lblEntert and the rest with lblEnter. Any rename in the designer has to be matched here
@@ -1428,12 +1428,12 @@ Partial Public Class Form1
         lblEnterYearlyTotal.Text = Format(EntTotal, "#,###.00").ToString
 
         'Personal
-        PersWeekly = PersWeeklyTotal * 52
-        PersFortnightly = PersFortnightlyTotal * 26
-        PersMonthly = PersMonthlyTotal * 12
-        PersQuarterly = PersQuarterlyTotal * 4
-        PersSixMonthly = PersSixMonthlyTotal * 2
-        PersAnnually = PersAnnuallyTotal * 1
+        PersWeekly = PersWeeklyTotal * Weekly
+        PersFortnightly = PersFortnightlyTotal * Fortnightly
+        PersMonthly = PersMonthlyTotal * Monthly
+        PersQuarterly = PersQuarterlyTotal * Quarterly
+        PersSixMonthly = PersSixMonthlyTotal * SixMonthly
+        PersAnnually = PersAnnuallyTotal * Annually
 
         lblPersonalWeeklySumm.Text = Format(PersWeeklyTotal, "#,###.00").ToString
         lblPersonalFortnightlySumm.Text = Format(PersFortnightlyTotal, "#,###.00").ToString
@@ -1448,12 +1448,12 @@ Partial Public Class Form1
         lblPersonalYearlyTotal.Text = Format(PersTotal, "#,###.00").ToString
 
         'Transport
-        TransWeekly = TransWeeklyTotal * 52
-        TransFortnightly = TransFortnightlyTotal * 26
-        TransMonthly = TransMonthlyTotal * 12
-        TransQuarterly = TransQuarterlyTotal * 4
-        TransSixMonthly = TransSixMonthlyTotal * 2
-        TransAnnually = TransAnnuallyTotal * 1
+        TransWeekly = TransWeeklyTotal * Weekly
+        TransFortnightly = TransFortnightlyTotal * Fortnightly
+        TransMonthly = TransMonthlyTotal * Monthly
+        TransQuarterly = TransQuarterlyTotal * Quarterly
+        TransSixMonthly = TransSixMonthlyTotal * SixMonthly
+        TransAnnually = TransAnnuallyTotal * Annually
 
         lblTransWeeklySumm.Text = Format(TransWeeklyTotal, "#,###.00").ToString
         lblTransFortnightlySumm.Text = Format(TransFortnightlyTotal, "#,###.00").ToString
@@ -1468,12 +1468,12 @@ Partial Public Class Form1
         lblTransYearlyTotal.Text = Format(TransTotal, "#,###.00").ToString
 
         'Health
-        HealthWeekly = HealthWeeklyTotal * 52
-        HealthFortnightly = HealthFortnightlyTotal * 26
-        HealthMonthly = HealthMonthlyTotal * 12
-        HealthQuarterly = HealthQuarterlyTotal * 4
-        HealthSixMonthly = HealthSixMonthlyTotal * 2
-        HealthAnnually = HealthAnnuallyTotal * 1
+        HealthWeekly = HealthWeeklyTotal * Weekly
+        HealthFortnightly = HealthFortnightlyTotal * Fortnightly
+        HealthMonthly = HealthMonthlyTotal * Monthly
+        HealthQuarterly = HealthQuarterlyTotal * Quarterly
+        HealthSixMonthly = HealthSixMonthlyTotal * SixMonthly
+        HealthAnnually = HealthAnnuallyTotal * Annually
 
         lblHealthWeeklySumm.Text = Format(HealthWeeklyTotal, "#,###.00").ToString
         lblHealthFortnightlySumm.Text = Format(HealthFortnightlyTotal, "#,###.00").ToString
@@ -1486,12 +1486,12 @@ Partial Public Class Form1
         lblHealthYearlyTotal.Text = Format(HealthTotal, "#,###.00").ToString
 
         'Food
-        FoodWeekly = FoodWeeklyTotal * 52
-        FoodFortnightly = FoodFortnightlyTotal * 26
-        FoodMonthly = FoodMonthlyTotal * 12
-        FoodQuarterly = FoodQuarterlyTotal * 4
-        FoodSixMonthly = FoodSixMonthlyTotal * 2
-        FoodAnnually = FoodAnnuallyTotal * 1
+        FoodWeekly = FoodWeeklyTotal * Weekly
+        FoodFortnightly = FoodFortnightlyTotal * Fortnightly
+        FoodMonthly = FoodMonthlyTotal * Monthly
+        FoodQuarterly = FoodQuarterlyTotal * Quarterly
+        FoodSixMonthly = FoodSixMonthlyTotal * SixMonthly
+        FoodAnnually = FoodAnnuallyTotal * Annually
 
         lblFoodWeeklySumm.Text = Format(FoodWeeklyTotal, "#,###.00").ToString
         lblFoodFortnightlySumm.Text = Format(FoodFortnightlyTotal, "#,###.00").ToString

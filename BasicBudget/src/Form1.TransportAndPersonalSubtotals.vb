@@ -48,7 +48,7 @@ Partial Public Class Form1
                 Dim intActual As Decimal
                 ' Paid twice a year, so the factor is 2. This period has no named constant, so a
                 ' change to its factor has to be made in this literal in every handler.
-                intActual = rpv * 2
+                intActual = rpv * SixMonthly
                 lblRepaymentsSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboRepaymentsPP.Text = "Annually" Then
                 Dim intActual As Decimal
@@ -108,7 +108,7 @@ Partial Public Class Form1
                 lblRepaymentsSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboRepaymentsPP.Text = "6 Monthly" Then
                 Dim intActual As Decimal
-                intActual = rpv * 2
+                intActual = rpv * SixMonthly
                 lblRepaymentsSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboRepaymentsPP.Text = "Annually" Then
                 Dim intActual As Decimal
@@ -156,7 +156,7 @@ Partial Public Class Form1
                 lblPublicTransportSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboPublicTransportPP.Text = "6 Monthly" Then
                 Dim intActual As Decimal
-                intActual = ptv * 2
+                intActual = ptv * SixMonthly
                 lblPublicTransportSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboPublicTransportPP.Text = "Annually" Then
                 Dim intActual As Decimal
@@ -209,7 +209,7 @@ Partial Public Class Form1
                 lblPublicTransportSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboPublicTransportPP.Text = "6 Monthly" Then
                 Dim intActual As Decimal
-                intActual = ptv * 2
+                intActual = ptv * SixMonthly
                 lblPublicTransportSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboPublicTransportPP.Text = "Annually" Then
                 Dim intActual As Decimal
@@ -255,7 +255,7 @@ Partial Public Class Form1
                 lblTransportCatOneSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboTransportCatOnePP.Text = "6 Monthly" Then
                 Dim intActual As Decimal
-                intActual = tovalue * 2
+                intActual = tovalue * SixMonthly
                 lblTransportCatOneSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboTransportCatOnePP.Text = "Annually" Then
                 Dim intActual As Decimal
@@ -307,7 +307,7 @@ Partial Public Class Form1
                 lblTransportCatOneSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboTransportCatOnePP.Text = "6 Monthly" Then
                 Dim intActual As Decimal
-                intActual = tovalue * 2
+                intActual = tovalue * SixMonthly
                 lblTransportCatOneSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboTransportCatOnePP.Text = "Annually" Then
                 Dim intActual As Decimal
@@ -353,7 +353,7 @@ Partial Public Class Form1
                 lblTransportCatTwoSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboTransportCatTwoPP.Text = "6 Monthly" Then
                 Dim intActual As Decimal
-                intActual = tovalue * 2
+                intActual = tovalue * SixMonthly
                 lblTransportCatTwoSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboTransportCatTwoPP.Text = "Annually" Then
                 Dim intActual As Decimal
@@ -405,7 +405,7 @@ Partial Public Class Form1
                 lblTransportCatTwoSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboTransportCatTwoPP.Text = "6 Monthly" Then
                 Dim intActual As Decimal
-                intActual = tovalue * 2
+                intActual = tovalue * SixMonthly
                 lblTransportCatTwoSubTotal.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboTransportCatTwoPP.Text = "Annually" Then
                 Dim intActual As Decimal
@@ -453,7 +453,7 @@ Partial Public Class Form1
                 lblSelfClothingShoes.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboSelfClothingShoes.Text = "6 Monthly" Then
                 Dim intActual As Decimal
-                intActual = tovalue * 2
+                intActual = tovalue * SixMonthly
                 lblSelfClothingShoes.Text = Format(intActual, "#,###.00").ToString
             ElseIf cboSelfClothingShoes.Text = "Annually" Then
                 Dim intActual As Decimal

@@ -55,7 +55,7 @@ Partial Public Class Form1
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboRegistrationPP.Text = "6 Monthly" Then
             ' Twice a year, for example 300 paid 6 monthly gives 600.00.
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblRegistrationSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboRegistrationPP.Text = "Annually" Then
             subTotal = total * Annually
@@ -102,7 +102,7 @@ Partial Public Class Form1
             subTotal = total * Quarterly
             lblInsurancesSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboInsurancesPP.Text = "6 Monthly" Then
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblInsurancesSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboInsurancesPP.Text = "Annually" Then
             subTotal = total * Annually
@@ -152,7 +152,7 @@ Partial Public Class Form1
             subTotal = total * Quarterly
             lblInsurancesSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboInsurancesPP.Text = "6 Monthly" Then
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblInsurancesSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboInsurancesPP.Text = "Annually" Then
             subTotal = total * Annually
@@ -194,7 +194,7 @@ Partial Public Class Form1
             subTotal = total * Quarterly
             lblAssociationsSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboAssociationsPP.Text = "6 Monthly" Then
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblAssociationsSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboAssociationsPP.Text = "Annually" Then
             subTotal = total * Annually
@@ -241,7 +241,7 @@ Partial Public Class Form1
             subTotal = total * Quarterly
             lblAssociationsSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboAssociationsPP.Text = "6 Monthly" Then
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblAssociationsSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboAssociationsPP.Text = "Annually" Then
             subTotal = total * Annually
@@ -283,7 +283,7 @@ Partial Public Class Form1
             subTotal = total * Quarterly
             lblMaintenanceSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboMaintenancePP.Text = "6 Monthly" Then
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblMaintenanceSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboMaintenancePP.Text = "Annually" Then
             subTotal = total * Annually
@@ -330,7 +330,7 @@ Partial Public Class Form1
             subTotal = total * Quarterly
             lblMaintenanceSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboMaintenancePP.Text = "6 Monthly" Then
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblMaintenanceSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboMaintenancePP.Text = "Annually" Then
             subTotal = total * Annually
@@ -372,7 +372,7 @@ Partial Public Class Form1
             subTotal = total * Quarterly
             lblPetrolOilSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboPetrolOilPP.Text = "6 Monthly" Then
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblPetrolOilSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboPetrolOilPP.Text = "Annually" Then
             subTotal = total * Annually
@@ -419,7 +419,7 @@ Partial Public Class Form1
             subTotal = total * Quarterly
             lblPetrolOilSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboPetrolOilPP.Text = "6 Monthly" Then
-            subTotal = total * 2
+            subTotal = total * SixMonthly
             lblPetrolOilSubTotal.Text = Format(subTotal, "#,###.00").ToString
         ElseIf cboPetrolOilPP.Text = "Annually" Then
             subTotal = total * Annually
