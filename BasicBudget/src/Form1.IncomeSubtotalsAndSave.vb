@@ -13,9 +13,7 @@ Partial Public Class Form1
         ' and shows this warning.
         If txtSelfInOvertimeValue.Text = "" Then
             txtSelfInOvertimeValue.Text = "0"
-            ' Style 48 shows the exclamation icon; 16, used for the numeric errors, shows the
-            ' critical icon.
-            MsgBox("Please supply a value for your overtime income", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for your overtime income", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             ' Written directly rather than formatted, because "#,###.00" renders zero as ".00".
             lblOvertimeSelfSub.Text = "0.00"
             txtSelfInOvertimeValue.Focus()
@@ -34,7 +32,7 @@ Partial Public Class Form1
             
             ' Non-numeric text leaves the yearly subtotal at its last value; only the combined and
             ' annual totals are invalidated.
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtSelfInOvertimeValue.Focus()
             
             lblCombinedOverTimeSub.Text = "Recalculate"
@@ -112,7 +110,7 @@ Partial Public Class Form1
         lblCombinedOverTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
 	    Catch ex As OverflowException
-	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
 	        txtSelfInOvertimeValue.Focus()
 	    End Try
         
@@ -137,7 +135,7 @@ Partial Public Class Form1
         '--test for numeric input
         If Not IsNumeric(txtPartInFullValue.Text) Then
             
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartInFullValue.Focus()
             
             lblCombinedFullTimeSub.Text = "Recalculate"
@@ -203,7 +201,7 @@ Partial Public Class Form1
         
         lblAnnualIncomeTotal.Text = ""
 	    Catch ex As OverflowException
-	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
 	        txtPartInFullValue.Focus()
 	    End Try
         
@@ -218,7 +216,7 @@ Partial Public Class Form1
         
         If txtPartInFullValue.Text = "" Then
             txtPartInFullValue.Text = "0"
-            MsgBox("Please supply a value for your partner's full time income", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for your partner's full time income", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblFulltimePartSub.Text = "0.00"
             txtPartInFullValue.Focus()
             txtPartInFullValue.SelectAll()
@@ -234,7 +232,7 @@ Partial Public Class Form1
         '--test for numeric input
         If Not IsNumeric(txtPartInFullValue.Text) Then
             
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartInFullValue.Focus()
             
             lblCombinedFullTimeSub.Text = "Recalculate"
@@ -300,7 +298,7 @@ Partial Public Class Form1
         
         lblAnnualIncomeTotal.Text = ""
 	    Catch ex As OverflowException
-	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
 	        txtPartInFullValue.Focus()
 	    End Try
         
@@ -321,7 +319,7 @@ Partial Public Class Form1
         '--test for numeric input
         If Not IsNumeric(txtPartInParttimeValue.Text) Then
             
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartInParttimeValue.Focus()
             
             lblCombinedPartTimeSub.Text = "Recalculate"
@@ -386,7 +384,7 @@ Partial Public Class Form1
         lblCombinedPartTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
 	    Catch ex As OverflowException
-	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
 	        txtPartInParttimeValue.Focus()
 	    End Try
         
@@ -401,7 +399,7 @@ Partial Public Class Form1
         
         If txtPartInParttimeValue.Text = "" Then
             txtPartInParttimeValue.Text = "0"
-            MsgBox("Please supply a value for your partner's parttime income", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for your partner's parttime income", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblParttimePartSub.Text = "0.00"
             txtPartInParttimeValue.Focus()
             txtPartInParttimeValue.SelectAll()
@@ -417,7 +415,7 @@ Partial Public Class Form1
         '--test for numeric input
         If Not IsNumeric(txtPartInParttimeValue.Text) Then
             
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartInParttimeValue.Focus()
             
             lblCombinedPartTimeSub.Text = "Recalculate"
@@ -482,7 +480,7 @@ Partial Public Class Form1
         lblCombinedPartTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
 	    Catch ex As OverflowException
-	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
 	        txtPartInParttimeValue.Focus()
 	    End Try
         
@@ -504,7 +502,7 @@ Partial Public Class Form1
         '--test for numeric input
         If Not IsNumeric(txtPartInOvertimeValue.Text) Then
             
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartInOvertimeValue.Focus()
             
             lblCombinedOverTimeSub.Text = "Recalculate"
@@ -572,7 +570,7 @@ Partial Public Class Form1
         lblCombinedOverTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
 	    Catch ex As OverflowException
-	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
 	        txtPartInOvertimeValue.Focus()
 	    End Try
         
@@ -588,7 +586,7 @@ Partial Public Class Form1
         
         If txtPartInOvertimeValue.Text = "" Then
             txtPartInOvertimeValue.Text = "0"
-            MsgBox("Please supply a value for your partner's overtime income", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for your partner's overtime income", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblOvertimePartSub.Text = "0.00"
             txtPartInOvertimeValue.Focus()
             txtPartInOvertimeValue.SelectAll()
@@ -603,7 +601,7 @@ Partial Public Class Form1
         '--test for numeric input
         If Not IsNumeric(txtPartInOvertimeValue.Text) Then
             
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartInOvertimeValue.Focus()
             
             lblCombinedOverTimeSub.Text = "Recalculate"
@@ -670,7 +668,7 @@ Partial Public Class Form1
         lblCombinedOverTimeSub.Text = "Recalculate"
         lblAnnualIncomeTotal.Text = ""
 	    Catch ex As OverflowException
-	        MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+	        MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
 	        txtPartInOvertimeValue.Focus()
 	    End Try
         
@@ -747,7 +745,7 @@ Partial Public Class Form1
         ' text "Recalculate", which is not a number. Each combined label is converted to Decimal
         ' only after its own marker check has passed.
         If lblCombinedFullTimeSub.Text = "Recalculate" Then
-            MsgBox("Please click on Calculate Incomes", 16, "Basic Budget - Form error")
+            MsgBox("Please click on Calculate Incomes", MsgBoxStyle.Critical, "Basic Budget - Form error")
             Exit Sub
         End If
         
@@ -757,7 +755,7 @@ Partial Public Class Form1
 		tmpFullTimeCombinedDBtext = lblCombinedFullTimeSub.Text
         
         If lblCombinedPartTimeSub.Text = "Recalculate" Then
-            MsgBox("Please click on Calculate Incomes", 16, "Basic Budget - Form error")
+            MsgBox("Please click on Calculate Incomes", MsgBoxStyle.Critical, "Basic Budget - Form error")
             Exit Sub
         End If
         
@@ -765,7 +763,7 @@ Partial Public Class Form1
 		tmpPartTimeCombinedDBtext = lblCombinedPartTimeSub.Text
         
         If lblCombinedOverTimeSub.Text = "Recalculate" Then
-            MsgBox("Please click on Calculate Incomes", 16, "Basic Budget - Form error")
+            MsgBox("Please click on Calculate Incomes", MsgBoxStyle.Critical, "Basic Budget - Form error")
             Exit Sub
         End If
         
@@ -792,17 +790,17 @@ Partial Public Class Form1
 			myData.saveIncomeData(tmpSelfFullDBtext, tmpSelfFullTimeCombCriteriaDBtext, tmpSelfFullCombinedValueDBtext, tmpPartInFullDBtext, tmpPartInFullTimeCombCriteriaDBtext, tmpPartInFullCombinedValueDBtext, tmpSelfParttimeDBtext, tmpSelfPartTimeCombCriteriaDBtext, tmpSelfPartCombinedValueDBtext, tmpPartInParttimeDBtext, tmpPartInPartTimeCombCriteriaDBtext, tmpPartInPartCombinedValueDBtext, tmpSelfInOvertimeDBtext, tmpSelfOverTimeCombCriteriaDBtext, tmpSelfOverCombinedValueDBtext, tmpPartInOvertimeDBtext, tmpPartInOverTimeCombCriteriaDBtext, tmpPartInOverCombinedValueDBtext, tmpFullTimeCombinedDBtext, tmpPartTimeCombinedDBtext, tmpOverTimeCombinedDBtext, tmpTotalAnnualIncomeValueDBtext)
 			
 		Catch ex As InvalidCastException
-			MsgBox("Please enter a valid amount in every value box", 48, "Basic Budget - Form error")
+			MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
 			Exit Sub
 		Catch ex As Exception
 			' Any exception from creating the data layer or from the save ends here with one
 			' generic message. The success message and the tab refresh below run only when the
 			' call returned normally.
-			MsgBox("An error has occurred while trying to save data", 16, "Basic Budget - Database error")
+			MsgBox("An error has occurred while trying to save data", MsgBoxStyle.Critical, "Basic Budget - Database error")
 			Exit Sub
 		End Try
 		
-		MsgBox("Income budget data successfully captured", 64, "Basic Budget")
+		MsgBox("Income budget data successfully captured", MsgBoxStyle.Information, "Basic Budget")
 		
 		' Reached only after saveIncomeData returned without an exception.
 		PrepIncomeTabForm()

@@ -30,7 +30,7 @@ Partial Public Class Form1
         If IsNumeric(txtPartnerToiletriesCosmetics.Text) = False Then
             ' Style 16 shows the critical icon for bad text. The empty-box message uses 48, the
             ' exclamation icon.
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartnerToiletriesCosmetics.Focus()
             Exit Sub
         Else
@@ -39,7 +39,7 @@ Partial Public Class Form1
             ' accepted, and the current culture decides the decimal and group separators.
             PerValue = txtPartnerToiletriesCosmetics.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtPartnerToiletriesCosmetics.Focus()
             End Try
         End If
@@ -84,7 +84,7 @@ Partial Public Class Form1
         ' resets it to "0" and warns straight away.
         If txtPartnerToiletriesCosmetics.Text = "" Then
             txtPartnerToiletriesCosmetics.Text = "0"
-            MsgBox("Please supply a value for toiletries and cosmetics value", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for toiletries and cosmetics value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             ' This is written as a literal because Format(0, "#,###.00") gives ".00". This branch
             ' therefore always shows "0.00".
             lblPartnerToiletriesCosmetic.Text = "0.00"
@@ -95,7 +95,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         If IsNumeric(txtPartnerToiletriesCosmetics.Text) = False Then
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPartnerToiletriesCosmetics.Focus()
             Exit Sub
         Else
@@ -104,7 +104,7 @@ Partial Public Class Form1
             ' assigned from empty text.
             PerValue = txtPartnerToiletriesCosmetics.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtPartnerToiletriesCosmetics.Focus()
             End Try
         End If
@@ -143,14 +143,14 @@ Partial Public Class Form1
             txtCustomOneValuePers.Text = "0"
         End If
         If IsNumeric(txtCustomOneValuePers.Text) = False Then
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtCustomOneValuePers.Focus()
             Exit Sub
         Else
             Try
             PerValue = txtCustomOneValuePers.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtCustomOneValuePers.Focus()
             End Try
         End If
@@ -187,21 +187,21 @@ Partial Public Class Form1
             ' The empty box is refilled with "0" before the warning, so the next check sees a
             ' number.
             txtCustomOneValuePers.Text = "0"
-            MsgBox("Please supply a value for custom one", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for custom one", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblCustomSubOnePers.Text = "0.00"
             txtCustomOneValuePers.Focus()
             txtCustomOneValuePers.SelectAll()
             Exit Sub
         End If
         If IsNumeric(txtCustomOneValuePers.Text) = False Then
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtCustomOneValuePers.Focus()
             Exit Sub
         Else
             Try
             PerValue = txtCustomOneValuePers.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtCustomOneValuePers.Focus()
             End Try
         End If
@@ -238,14 +238,14 @@ Partial Public Class Form1
             txtCustomTwoValuePers.Text = "0"
         End If
         If IsNumeric(txtCustomTwoValuePers.Text) = False Then
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtCustomTwoValuePers.Focus()
             Exit Sub
         Else
             Try
             PerValue = txtCustomTwoValuePers.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtCustomTwoValuePers.Focus()
             End Try
         End If
@@ -281,21 +281,21 @@ Partial Public Class Form1
         If txtCustomTwoValuePers.Text = "" Then
             ' The same reset-then-warn order applies as for custom item one.
             txtCustomTwoValuePers.Text = "0"
-            MsgBox("Please supply a value for custom two", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for custom two", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblCustomSubTwoPers.Text = "0.00"
             txtCustomTwoValuePers.Focus()
             txtCustomTwoValuePers.SelectAll()
             Exit Sub
         End If
         If IsNumeric(txtCustomTwoValuePers.Text) = False Then
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtCustomTwoValuePers.Focus()
             Exit Sub
         Else
             Try
             PerValue = txtCustomTwoValuePers.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtCustomTwoValuePers.Focus()
             End Try
         End If
@@ -332,14 +332,14 @@ Partial Public Class Form1
             txtPersonalLoansValue.Text = "0"
         End If
         If IsNumeric(txtPersonalLoansValue.Text) = False Then
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPersonalLoansValue.Focus()
             Exit Sub
         Else
             Try
             PerValue = txtPersonalLoansValue.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtPersonalLoansValue.Focus()
             End Try
         End If
@@ -375,21 +375,21 @@ Partial Public Class Form1
         If txtPersonalLoansValue.Text = "" Then
             ' The same reset-then-warn order applies as for the other items.
             txtPersonalLoansValue.Text = "0"
-            MsgBox("Please supply a value for personal loans", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for personal loans", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
             lblPersonalLoansSub.Text = "0.00"
             txtPersonalLoansValue.Focus()
             txtPersonalLoansValue.SelectAll()
             Exit Sub
         End If
         If IsNumeric(txtPersonalLoansValue.Text) = False Then
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtPersonalLoansValue.Focus()
             Exit Sub
         Else
             Try
             PerValue = txtPersonalLoansValue.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtPersonalLoansValue.Focus()
             End Try
         End If
@@ -427,7 +427,7 @@ Partial Public Class Form1
             txtCreditCardsValue.Text = "0"
         End If
         If IsNumeric(txtCreditCardsValue.Text) = False Then
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
             txtCreditCardsValue.Focus()
             Exit Sub
         Else
@@ -436,7 +436,7 @@ Partial Public Class Form1
             ' input never gets this far.
             PerValue = txtCreditCardsValue.Text
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtCreditCardsValue.Focus()
             End Try
         End If

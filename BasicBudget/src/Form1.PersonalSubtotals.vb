@@ -22,7 +22,7 @@ Partial Public Class Form1
 
             ' Style 48 shows an exclamation icon. The "Please use numbers only" messages use 16, a
             ' critical-stop icon, so an empty amount reads as a warning and bad text as an error.
-            MsgBox("Please supply a value for clothing and shoes value", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for clothing and shoes value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
 
             lblSelfClothingShoes.Text = "0.00"
 
@@ -86,13 +86,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtSelfClothingShoes.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtSelfClothingShoes.Focus()
 
@@ -157,13 +157,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtSelfHairCare.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtSelfHairCare.Focus()
 
@@ -182,7 +182,7 @@ Partial Public Class Form1
 
             txtSelfHairCare.Text = "0"
 
-            MsgBox("Please supply a value for hair care value", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for hair care value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
 
             lblSelfHairCar.Text = "0.00"
 
@@ -236,13 +236,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtSelfHairCare.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtSelfHairCare.Focus()
 
@@ -306,13 +306,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtSelfToiletries.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtSelfToiletries.Focus()
 
@@ -330,7 +330,7 @@ Partial Public Class Form1
 
             txtSelfToiletries.Text = "0"
 
-            MsgBox("Please supply a value for toiletries value", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for toiletries value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
 
             lblSelfToiletrie.Text = "0.00"
 
@@ -384,13 +384,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtSelfToiletries.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtSelfToiletries.Focus()
 
@@ -453,13 +453,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtPartnerClothingShoes.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtPartnerClothingShoes.Focus()
 
@@ -477,7 +477,7 @@ Partial Public Class Form1
 
             txtPartnerClothingShoes.Text = "0"
 
-            MsgBox("Please supply a value for clothing and shoes value", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for clothing and shoes value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
 
             lblPartnerClothingShoe.Text = "0.00"
 
@@ -531,13 +531,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtPartnerClothingShoes.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtPartnerClothingShoes.Focus()
 
@@ -600,13 +600,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtPartnerHairCare.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtPartnerHairCare.Focus()
 
@@ -624,7 +624,7 @@ Partial Public Class Form1
 
             txtPartnerHairCare.Text = "0"
 
-            MsgBox("Please supply a value for hair care value", 48, "Basic Budget - Form error")
+            MsgBox("Please supply a value for hair care value", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
 
             lblPartnerHairCar.Text = "0.00"
 
@@ -679,13 +679,13 @@ Partial Public Class Form1
 
             End If
             Catch ex As OverflowException
-                MsgBox("Please enter a smaller value", 16, "Basic Budget - General form error")
+                MsgBox("Please enter a smaller value", MsgBoxStyle.Critical, "Basic Budget - General form error")
                 txtPartnerHairCare.Focus()
             End Try
 
         Else
 
-            MsgBox("Please use numbers only", 16, "Basic Budget - General form error")
+            MsgBox("Please use numbers only", MsgBoxStyle.Critical, "Basic Budget - General form error")
 
             txtPartnerHairCare.Focus()
 
