@@ -177,6 +177,7 @@ Partial Public Class Form1
         '/////////////////////////////////////////////////////////////////////////////
         'CHILDREN/OTHER/HOME/FINANCIAL/ENTERTAINMENT/PERSONAL/TRANSPORT/HEALTH/FOOD****************************************************
 
+        Try
         If cboPPClothing.SelectedIndex = 0 Then
             ChildrenWeeklyTotal = CType(txtChildrenClothingValue.Text, Decimal)
         ElseIf cboPPClothing.SelectedIndex = 1 Then
@@ -1309,11 +1310,15 @@ Partial Public Class Form1
             FoodSixMonthlyTotal = FoodSixMonthlyTotal + CType(txtFoodCustThreeValue.Text, Decimal)
         ElseIf cmbFoodCustThreePP.SelectedIndex = 5 Then
             ' Every text conversion in the method happens above this point, and the first label is
-            ' written below it. A bad entry in any box with a period selected therefore throws
+            ' written below it. A bad entry in any box with a period selected is therefore caught
             ' before any summary label changes, and all labels keep the values from the previous
             ' run.
             FoodAnnuallyTotal = FoodAnnuallyTotal + CType(txtFoodCustThreeValue.Text, Decimal)
         End If
+        Catch ex As InvalidCastException
+            MsgBox("Please enter a valid amount in every value box", MsgBoxStyle.Exclamation, "Basic Budget - Form error")
+            Return False
+        End Try
         '///////////////////////////////////////////////////////////////////////////////////////////
         '///////////////////////////////////////////////////////////////////////////////////////////
 

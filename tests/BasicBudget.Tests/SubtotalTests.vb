@@ -66,9 +66,12 @@ Public Class SubtotalTests
                 Assert.Equal("37.50", TextOf(main, "lblPeriodTotalWeekly"))
                 Assert.Equal("100.25", TextOf(main, "lblPeriodTotalMonthly"))
                 Assert.Equal("3,153.00", TextOf(main, "lblGrandYearlyTotal"))
+                TypeInto(main, "txtChildrenClothingValue", "x")
+                ClickOn(main, "btnSaveHealthData")
+                Assert.Equal("3,153.00", TextOf(main, "lblGrandYearlyTotal"))
                 main.Dispose()
             End Sub)
-        Assert.Equal({"Health budget data successfully captured"}, boxes)
+        Assert.Equal({"Health budget data successfully captured", "Please use numbers only", "Health budget data successfully captured", "Please enter a valid amount in every value box"}, boxes)
     End Sub
 
     <Fact>
